@@ -1014,7 +1014,7 @@ Public Class BMPGraphics
     End Function
 
 
-    Public Shared ReadOnly Property CromaticityDiagramBMP(ByVal IBMP As Bitmap, ByVal CentroXY As PointF, ByVal sObserver As String, ByVal DrawColor As Color, ByVal Scale As Single, ByVal sProjection As String, ByVal bMainWlDotted As Boolean) As Bitmap
+    Public Shared ReadOnly Property CromaticityDiagramBMP(ByVal IBMP As Bitmap, ByVal CentroXY As PointF, ByVal sObserver As String, ByVal DrawColor As Color, ByVal Scale As Single, Optional ByVal sProjection As String = Nothing, Optional ByVal bMainWlDotted As Boolean = False) As Bitmap
         Get
             Return DrawCD(IBMP, CentroXY, sObserver, DrawColor, Scale, sProjection, bMainWlDotted)
         End Get
@@ -1251,41 +1251,41 @@ Public Class BMPGraphics
 
         Select Case sObserver
             Case "CIE '31"
-                PR.X = Monitor.CMonitor.Phosphores.xRCIE31
-                PR.Y = Monitor.CMonitor.Phosphores.yRCIE31
-                PG.X = Monitor.CMonitor.Phosphores.xGCIE31
-                PG.Y = Monitor.CMonitor.Phosphores.yGCIE31
-                PB.X = Monitor.CMonitor.Phosphores.xBCIE31
-                PB.Y = Monitor.CMonitor.Phosphores.yBCIE31
+                PR.X = Monitor.f.Phosphores.xRCIE31
+                PR.Y = Monitor.f.Phosphores.yRCIE31
+                PG.X = Monitor.f.Phosphores.xGCIE31
+                PG.Y = Monitor.f.Phosphores.yGCIE31
+                PB.X = Monitor.f.Phosphores.xBCIE31
+                PB.Y = Monitor.f.Phosphores.yBCIE31
             Case "CIE '64"
-                PR.X = Monitor.CMonitor.Phosphores.xRCIE64
-                PR.Y = Monitor.CMonitor.Phosphores.yRCIE64
-                PG.X = Monitor.CMonitor.Phosphores.xGCIE64
-                PG.Y = Monitor.CMonitor.Phosphores.yGCIE64
-                PB.X = Monitor.CMonitor.Phosphores.xBCIE64
-                PB.Y = Monitor.CMonitor.Phosphores.yBCIE64
+                PR.X = Monitor.f.Phosphores.xRCIE64
+                PR.Y = Monitor.f.Phosphores.yRCIE64
+                PG.X = Monitor.f.Phosphores.xGCIE64
+                PG.Y = Monitor.f.Phosphores.yGCIE64
+                PB.X = Monitor.f.Phosphores.xBCIE64
+                PB.Y = Monitor.f.Phosphores.yBCIE64
 
             Case "VOS XYZ"
-                PR.X = Monitor.CMonitor.Phosphores.xRVOS
-                PR.Y = Monitor.CMonitor.Phosphores.yRVOS
-                PG.X = Monitor.CMonitor.Phosphores.xGVOS
-                PG.Y = Monitor.CMonitor.Phosphores.yGVOS
-                PB.X = Monitor.CMonitor.Phosphores.xBVOS
-                PB.Y = Monitor.CMonitor.Phosphores.yBVOS
+                PR.X = Monitor.f.Phosphores.xRVOS
+                PR.Y = Monitor.f.Phosphores.yRVOS
+                PG.X = Monitor.f.Phosphores.xGVOS
+                PG.Y = Monitor.f.Phosphores.yGVOS
+                PB.X = Monitor.f.Phosphores.xBVOS
+                PB.Y = Monitor.f.Phosphores.yBVOS
             Case "SS2 XYZ"
-                PR.X = Monitor.CMonitor.Phosphores.xRSS2
-                PR.Y = Monitor.CMonitor.Phosphores.yRSS2
-                PG.X = Monitor.CMonitor.Phosphores.xGSS2
-                PG.Y = Monitor.CMonitor.Phosphores.yGSS2
-                PB.X = Monitor.CMonitor.Phosphores.xBSS2
-                PB.Y = Monitor.CMonitor.Phosphores.yBSS2
+                PR.X = Monitor.f.Phosphores.xRSS2
+                PR.Y = Monitor.f.Phosphores.yRSS2
+                PG.X = Monitor.f.Phosphores.xGSS2
+                PG.Y = Monitor.f.Phosphores.yGSS2
+                PB.X = Monitor.f.Phosphores.xBSS2
+                PB.Y = Monitor.f.Phosphores.yBSS2
             Case "SS10 XYZ"
-                PR.X = Monitor.CMonitor.Phosphores.xRSS10
-                PR.Y = Monitor.CMonitor.Phosphores.yRSS10
-                PG.X = Monitor.CMonitor.Phosphores.xGSS10
-                PG.Y = Monitor.CMonitor.Phosphores.yGSS10
-                PB.X = Monitor.CMonitor.Phosphores.xBSS10
-                PB.Y = Monitor.CMonitor.Phosphores.yBSS10
+                PR.X = Monitor.f.Phosphores.xRSS10
+                PR.Y = Monitor.f.Phosphores.yRSS10
+                PG.X = Monitor.f.Phosphores.xGSS10
+                PG.Y = Monitor.f.Phosphores.yGSS10
+                PB.X = Monitor.f.Phosphores.xBSS10
+                PB.Y = Monitor.f.Phosphores.yBSS10
 
         End Select
 
@@ -1384,7 +1384,7 @@ Public Class BMPGraphics
 
     End Function
 
-    Public Shared ReadOnly Property MonitorGammutOnCDBMP(ByVal IBMP As Bitmap, ByVal CentroXY As PointF, ByVal sObserver As String, ByVal DrawColor As Color, ByVal Scale As Single, ByVal sProjection As String) As Bitmap
+    Public Shared ReadOnly Property MonitorGammutOnCDBMP(ByVal IBMP As Bitmap, ByVal CentroXY As PointF, ByVal sObserver As String, ByVal DrawColor As Color, ByVal Scale As Single, Optional ByVal sProjection As String = Nothing) As Bitmap
         Get
             Return DrawMGOnCD(IBMP, CentroXY, sObserver, DrawColor, Scale, sProjection)
         End Get
@@ -1447,7 +1447,7 @@ Public Class BMPGraphics
 
     End Function
 
-    Public Shared ReadOnly Property ColorGammutOnCDBMP(ByVal IBMP As Bitmap, ByVal CentroXY As PointF, ByVal sObserver As String, ByVal Ylum As Int32, ByVal Scale As Single, ByVal sProjection As String) As Bitmap
+    Public Shared ReadOnly Property ColorGammutOnCDBMP(ByVal IBMP As Bitmap, ByVal CentroXY As PointF, ByVal sObserver As String, ByVal Ylum As Int32, ByVal Scale As Single, Optional ByVal sProjection As String = Nothing) As Bitmap
         Get
             Return ColorMGOnCD(IBMP, CentroXY, sObserver, Ylum, Scale, sProjection)
         End Get
@@ -2243,26 +2243,26 @@ Public Class BMPGraphics
 
         Select Case sObserver
             Case "VOS LMS"
-                xR = Monitor.CMonitor.Phosphores.xRVOS
-                yR = Monitor.CMonitor.Phosphores.yRVOS
-                xG = Monitor.CMonitor.Phosphores.xGVOS
-                yG = Monitor.CMonitor.Phosphores.yGVOS
-                xB = Monitor.CMonitor.Phosphores.xBVOS
-                yB = Monitor.CMonitor.Phosphores.yBVOS
+                xR = Monitor.f.Phosphores.xRVOS
+                yR = Monitor.f.Phosphores.yRVOS
+                xG = Monitor.f.Phosphores.xGVOS
+                yG = Monitor.f.Phosphores.yGVOS
+                xB = Monitor.f.Phosphores.xBVOS
+                yB = Monitor.f.Phosphores.yBVOS
             Case "SS2 LMS"
-                xR = Monitor.CMonitor.Phosphores.xRSS2
-                yR = Monitor.CMonitor.Phosphores.yRSS2
-                xG = Monitor.CMonitor.Phosphores.xGSS2
-                yG = Monitor.CMonitor.Phosphores.yGSS2
-                xB = Monitor.CMonitor.Phosphores.xBSS2
-                yB = Monitor.CMonitor.Phosphores.yBSS2
+                xR = Monitor.f.Phosphores.xRSS2
+                yR = Monitor.f.Phosphores.yRSS2
+                xG = Monitor.f.Phosphores.xGSS2
+                yG = Monitor.f.Phosphores.yGSS2
+                xB = Monitor.f.Phosphores.xBSS2
+                yB = Monitor.f.Phosphores.yBSS2
             Case "SS10 LMS"
-                xR = Monitor.CMonitor.Phosphores.xRSS10
-                yR = Monitor.CMonitor.Phosphores.yRSS10
-                xG = Monitor.CMonitor.Phosphores.xGSS10
-                yG = Monitor.CMonitor.Phosphores.yGSS10
-                xB = Monitor.CMonitor.Phosphores.xBSS10
-                yB = Monitor.CMonitor.Phosphores.yBSS10
+                xR = Monitor.f.Phosphores.xRSS10
+                yR = Monitor.f.Phosphores.yRSS10
+                xG = Monitor.f.Phosphores.xGSS10
+                yG = Monitor.f.Phosphores.yGSS10
+                xB = Monitor.f.Phosphores.xBSS10
+                yB = Monitor.f.Phosphores.yBSS10
         End Select
 
         LMSC = ColorSpace.ConvertxyzccTolmscc(sObserver, xR, yR, 1.0! - xR - yR)

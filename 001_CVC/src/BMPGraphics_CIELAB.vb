@@ -105,41 +105,41 @@ Partial Public Class BMPGraphics
         ' Any other name leaves all primaries at (0, 0).
         Select Case sObserver
             Case "CIE '31"
-                PR.X = Monitor.CMonitor.Phosphores.xRCIE31
-                PR.Y = Monitor.CMonitor.Phosphores.yRCIE31
-                PG.X = Monitor.CMonitor.Phosphores.xGCIE31
-                PG.Y = Monitor.CMonitor.Phosphores.yGCIE31
-                PB.X = Monitor.CMonitor.Phosphores.xBCIE31
-                PB.Y = Monitor.CMonitor.Phosphores.yBCIE31
+                PR.X = Monitor.f.Phosphores.xRCIE31
+                PR.Y = Monitor.f.Phosphores.yRCIE31
+                PG.X = Monitor.f.Phosphores.xGCIE31
+                PG.Y = Monitor.f.Phosphores.yGCIE31
+                PB.X = Monitor.f.Phosphores.xBCIE31
+                PB.Y = Monitor.f.Phosphores.yBCIE31
             Case "CIE '64"
-                PR.X = Monitor.CMonitor.Phosphores.xRCIE64
-                PR.Y = Monitor.CMonitor.Phosphores.yRCIE64
-                PG.X = Monitor.CMonitor.Phosphores.xGCIE64
-                PG.Y = Monitor.CMonitor.Phosphores.yGCIE64
-                PB.X = Monitor.CMonitor.Phosphores.xBCIE64
-                PB.Y = Monitor.CMonitor.Phosphores.yBCIE64
+                PR.X = Monitor.f.Phosphores.xRCIE64
+                PR.Y = Monitor.f.Phosphores.yRCIE64
+                PG.X = Monitor.f.Phosphores.xGCIE64
+                PG.Y = Monitor.f.Phosphores.yGCIE64
+                PB.X = Monitor.f.Phosphores.xBCIE64
+                PB.Y = Monitor.f.Phosphores.yBCIE64
 
             Case "VOS"
-                PR.X = Monitor.CMonitor.Phosphores.xRVOS
-                PR.Y = Monitor.CMonitor.Phosphores.yRVOS
-                PG.X = Monitor.CMonitor.Phosphores.xGVOS
-                PG.Y = Monitor.CMonitor.Phosphores.yGVOS
-                PB.X = Monitor.CMonitor.Phosphores.xBVOS
-                PB.Y = Monitor.CMonitor.Phosphores.yBVOS
+                PR.X = Monitor.f.Phosphores.xRVOS
+                PR.Y = Monitor.f.Phosphores.yRVOS
+                PG.X = Monitor.f.Phosphores.xGVOS
+                PG.Y = Monitor.f.Phosphores.yGVOS
+                PB.X = Monitor.f.Phosphores.xBVOS
+                PB.Y = Monitor.f.Phosphores.yBVOS
             Case "SS2"
-                PR.X = Monitor.CMonitor.Phosphores.xRSS2
-                PR.Y = Monitor.CMonitor.Phosphores.yRSS2
-                PG.X = Monitor.CMonitor.Phosphores.xGSS2
-                PG.Y = Monitor.CMonitor.Phosphores.yGSS2
-                PB.X = Monitor.CMonitor.Phosphores.xBSS2
-                PB.Y = Monitor.CMonitor.Phosphores.yBSS2
+                PR.X = Monitor.f.Phosphores.xRSS2
+                PR.Y = Monitor.f.Phosphores.yRSS2
+                PG.X = Monitor.f.Phosphores.xGSS2
+                PG.Y = Monitor.f.Phosphores.yGSS2
+                PB.X = Monitor.f.Phosphores.xBSS2
+                PB.Y = Monitor.f.Phosphores.yBSS2
             Case "SS10"
-                PR.X = Monitor.CMonitor.Phosphores.xRSS10
-                PR.Y = Monitor.CMonitor.Phosphores.yRSS10
-                PG.X = Monitor.CMonitor.Phosphores.xGSS10
-                PG.Y = Monitor.CMonitor.Phosphores.yGSS10
-                PB.X = Monitor.CMonitor.Phosphores.xBSS10
-                PB.Y = Monitor.CMonitor.Phosphores.yBSS10
+                PR.X = Monitor.f.Phosphores.xRSS10
+                PR.Y = Monitor.f.Phosphores.yRSS10
+                PG.X = Monitor.f.Phosphores.xGSS10
+                PG.Y = Monitor.f.Phosphores.yGSS10
+                PB.X = Monitor.f.Phosphores.xBSS10
+                PB.Y = Monitor.f.Phosphores.yBSS10
 
         End Select
 

@@ -1,27 +1,27 @@
 Imports System.Data
-Imports System.Data.OleDb
+Imports Mono.Data.Sqlite
 
 ''' <summary>
-''' Static helpers over one Access file. Every failure is reported in a message box and swallowed,
+''' Static helpers over one SQLite file. Every failure is reported in a message box and swallowed,
 ''' never passed to the caller.
 ''' </summary>
 Public Class CVCDatabase
 
     Private Shared DataBaseProviderPath As String
     Private Shared DataBaseDiskPath As String
-    Private Shared DataBaseConnection As OleDbConnection
-    Private Shared DBDataAdapter As OleDbDataAdapter
+    Private Shared DataBaseConnection As SqliteConnection
+    Private Shared DBDataAdapter As SqliteDataAdapter
 
     ''' <summary>
-    ''' Creates a new, unopened connection on each call. The file must sit next to the executable.
-    ''' The Jet 4.0 provider exists only for 32-bit processes.
+    ''' Creates a new, unopened connection on each call. The file must sit next to the executable;
+    ''' a missing file is reported when the connection opens, not created empty.
     ''' </summary>
     Public Shared Sub OpenDatabase()
 
         Try
-            DataBaseDiskPath = Application.StartupPath & "\CVC2015.mdb"
-            DataBaseProviderPath = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DataBaseDiskPath
-            DataBaseConnection = New OleDbConnection(DataBaseProviderPath)
+            DataBaseDiskPath = IO.Path.Combine(Application.StartupPath, "CVC2015.db")
+            DataBaseProviderPath = "Data Source=" & DataBaseDiskPath & ";FailIfMissing=True"
+            DataBaseConnection = New SqliteConnection(DataBaseProviderPath)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -35,12 +35,12 @@ Public Class CVCDatabase
     Public Shared Function DoSelectQuery(ByVal sSQLQuery As String) As DataSet
 
         Dim DBDataSet As DataSet = Nothing
-        Dim DBCMD As OleDbCommand
+        Dim DBCMD As SqliteCommand
 
         Try
             OpenDatabase()
-            DBCMD = New OleDbCommand(sSQLQuery, DataBaseConnection)
-            DBDataAdapter = New OleDbDataAdapter(DBCMD)
+            DBCMD = New SqliteCommand(sSQLQuery, DataBaseConnection)
+            DBDataAdapter = New SqliteDataAdapter(DBCMD)
             DBDataAdapter.SelectCommand = DBCMD
             DBDataSet = New DataSet
             DBDataSet.Tables.Add("Data")
@@ -59,14 +59,14 @@ Public Class CVCDatabase
     Public Shared Function DoSelectQueryDataView(ByVal sSQLQuery As String) As System.Data.DataView
 
         Dim DBDataSet As DataSet = Nothing
-        Dim DBCMD As OleDbCommand
+        Dim DBCMD As SqliteCommand
         Dim dataT As DataTable = Nothing
         Dim tDataView As DataView = Nothing
 
         Try
             OpenDatabase()
-            DBCMD = New OleDbCommand(sSQLQuery, DataBaseConnection)
-            DBDataAdapter = New OleDbDataAdapter(DBCMD)
+            DBCMD = New SqliteCommand(sSQLQuery, DataBaseConnection)
+            DBDataAdapter = New SqliteDataAdapter(DBCMD)
             DBDataAdapter.SelectCommand = DBCMD
             DBDataSet = New DataSet
             DBDataSet.Tables.Add("Data")
@@ -84,12 +84,12 @@ Public Class CVCDatabase
 
     Public Shared Sub DoUpdateQuery(ByVal sSQLQuery As String)
 
-        Dim DBCMD As OleDbCommand
+        Dim DBCMD As SqliteCommand
 
         Try
             OpenDatabase()
-            DBCMD = New OleDbCommand(sSQLQuery, DataBaseConnection)
-            DBDataAdapter = New OleDbDataAdapter(DBCMD)
+            DBCMD = New SqliteCommand(sSQLQuery, DataBaseConnection)
+            DBDataAdapter = New SqliteDataAdapter(DBCMD)
             DBDataAdapter.UpdateCommand = DBCMD
             ' Unlike Fill, ExecuteNonQuery needs an already open connection.
             DBCMD.Connection.Open()

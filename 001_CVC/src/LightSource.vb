@@ -78,7 +78,7 @@ Public Class LightSource
         Dim ColorSWT As System.Drawing.Color      ' Farbe der Kachel als .Net-Color
         Dim FakedSWT As Boolean
         Public Sub New(ByVal i As Integer)
-            Me.Spectrum = New CVC.LightSource.struct_SpectrumSWT(i)
+            Me.Spectrum = New Global.CVC.LightSource.struct_SpectrumSWT(i)
         End Sub
     End Structure
 

@@ -320,6 +320,7 @@ Public Class Monitor
         tMonitor.CurrentSettings.VerticalResolution = GetDeviceCaps(dc, VERTRES)
         tMonitor.CurrentSettings.BitsPerPixel = GetDeviceCaps(dc, BITSPIXEL)
         tMonitor.CurrentSettings.VerticalRefresh = GetDeviceCaps(dc, VREFRESH)
+        CalculateResizeRatio()
 
     End Sub
 

@@ -180,7 +180,7 @@ Public Class Utility
         Dim RefWhite As ReferenceWhite.struct_ReferenceWhite
         ' Resolves the named reference white for the observer and then uses the spectrum overload,
         ' so both paths give the same result.
-        RefWhite = CVC.ReferenceWhite.ReferenceWhite(sObserver, sReferenceWhite)
+        RefWhite = Global.CVC.ReferenceWhite.ReferenceWhite(sObserver, sReferenceWhite)
         XYZ = XYZNSLObjectFromSpectrum(sObserver, RefWhite.Spectrum, OpaqueSource, Only400700)
         Return XYZ
     End Function

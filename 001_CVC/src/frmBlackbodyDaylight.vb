@@ -1,7 +1,7 @@
 Public Class frmBlackbodyDaylight
     Private ColorePunti As Color()
-    Private SUN As CVC.LightSource.struct_SpectrumDayLight 'spettro della luce naturale
-    Private Ill As CVC.ReferenceWhite.struct_ReferenceWhite 'illuminante 
+    Private SUN As Global.CVC.LightSource.struct_SpectrumDayLight 'spettro della luce naturale
+    Private Ill As Global.CVC.ReferenceWhite.struct_ReferenceWhite 'illuminante 
     Private MaxIll As Single
     Private OffBmpIll As Bitmap
     Private OffGraphIll As Graphics
@@ -24,7 +24,7 @@ Public Class frmBlackbodyDaylight
         Monitor.AdjustForm(Me)
         Me.ShowIcon = False
         PlaceLabels()
-        SUN = CVC.LightSource.SpectrumDayLight300
+        SUN = Global.CVC.LightSource.SpectrumDayLight300
         ' Repaints redraw from OffBmpIll. Anything drawn through CreateGraphics alone would be
         ' lost when the box is invalidated.
         AddHandler PBSpectra.Paint, AddressOf PictureBoxIlluminante_Paint

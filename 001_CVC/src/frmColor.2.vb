@@ -359,7 +359,7 @@ Partial Public Class frmColor
         ByVal sReferenceWhite As String, _
         ByVal XYZColor As struct_XYZ)
 
-        Dim CIECSv As CIEColorSystems.struct_CIEColorSystems
+        Dim CIECSv As ColorSpace.struct_CIEColorSystems
 
         sObs = sObserver
         sRW = sReferenceWhite
@@ -380,7 +380,7 @@ Partial Public Class frmColor
           ByVal ReferenceWhite As ReferenceWhite.struct_ReferenceWhite, _
           ByVal XYZColor As struct_XYZ)
 
-        Dim CIECSv As CIEColorSystems.struct_CIEColorSystems
+        Dim CIECSv As ColorSpace.struct_CIEColorSystems
         sObs = sObserver
         RWv = ReferenceWhite
         CIECSv = RWv.CIEColorSystems

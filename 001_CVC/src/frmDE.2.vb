@@ -39,7 +39,7 @@ Partial Public Class frmDE
         FromIngr = 1
         sObs = sObserver
         sRW = sReferenceWhite
-        RWv = get_ReferenceWhite(sObs, sReferenceWhite)
+        RWv = ReferenceWhite.ReferenceWhite(sObs, sReferenceWhite)
         XYZN = RWv.CIEColorSystems.XYZ
         XYZSt = XYZStandard
         XYZBc = XYZBatch
@@ -91,7 +91,7 @@ Partial Public Class frmDE
         FromIngr = 2
         sObs = sObserver
         sRW = sReferenceWhite
-        RWv = get_ReferenceWhite(sObs, sReferenceWhite)
+        RWv = ReferenceWhite.ReferenceWhite(sObs, sReferenceWhite)
         XYZN = RWv.CIEColorSystems.XYZ
 
         LabstSt = LabstarStandard
@@ -255,7 +255,7 @@ Partial Public Class frmDE
     Private Sub GetColor()
 
         ' Stored in the field so GetGrey can reuse the same factors when the grey slider moves.
-        rgbfct = get_RGBFactor(sObs, XYZN.X, XYZN.Y, XYZN.Z)
+        rgbfct = RGBFactor(sObs, XYZN.X, XYZN.Y, XYZN.Z)
 
         Dim RGBSmpl As struct_RGB
         Dim RGBBatch As struct_RGB

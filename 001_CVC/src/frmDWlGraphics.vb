@@ -209,7 +209,7 @@ Public Class frmDWlGraphics
     End Sub
 
     Private Sub PrendiCMFeDiagCrom()
-        Dim d As CMFCC.struct_CMF = CMFCC.get_CMF(sObs)
+        Dim d As CMFCC.struct_CMF = CMFCC.CMF(sObs)
         Npcmf = d.WaveLength.Length
         ' ReDim to Npcmf gives Npcmf + 1 elements. The extra last element lets
         ' CalcolaOndaDominante read i + 1 on the final segment, which joins the last sample back
@@ -520,8 +520,8 @@ Public Class frmDWlGraphics
     End Sub
 
     Private Sub DrawxyYReference()
-        OffBMP = get_CromaticityDiagramBMP(OffBMP, CentroXY, sObs, Color.Black, FS, Nothing, False)
-        OffBMP = get_MonitorGammutOnCDBMP(OffBMP, CentroXY, sObs, Color.Black, FS, Nothing)
+        OffBMP = CromaticityDiagramBMP(OffBMP, CentroXY, sObs, Color.Black, FS, Nothing, False)
+        OffBMP = MonitorGammutOnCDBMP(OffBMP, CentroXY, sObs, Color.Black, FS, Nothing)
     End Sub
 
 
@@ -549,7 +549,7 @@ Public Class frmDWlGraphics
 
         ' *** Visualizza q
         Dim Kn As Single
-        Kn = ColorSpace.get_RGBFactor(sObs, XYZN.X, XYZN.Y, XYZN.Z)
+        Kn = ColorSpace.RGBFactor(sObs, XYZN.X, XYZN.Y, XYZN.Z)
 
         Dim XYZQ As ColorSpace.struct_XYZ
         XYZQ = ColorSpace.ConvertxyYToXYZ(xQ, yQ, Y)
@@ -563,7 +563,7 @@ Public Class frmDWlGraphics
     End Sub
 
     Private Sub VisualizzaAssi()
-        OffBMP = get_AxisCDBMP(OffBMP, CentroXY, Color.Black, FS)
+        OffBMP = AxisCDBMP(OffBMP, CentroXY, Color.Black, FS)
     End Sub
 
     Private Sub ResettaPendici()

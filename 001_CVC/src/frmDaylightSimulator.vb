@@ -60,7 +60,7 @@ Public Class frmDaylightSimulator
         Dim i, iUbound As Integer
         'Osservatore
         sOss = "CIE '64"
-        cmf = CMFCC.get_CMF(sOss)
+        cmf = CMFCC.CMF(sOss)
         'Carica  eTavola 6 Metameri 
         GetT6Metamers()
         'Carica la Tavola 7 Sample 
@@ -99,33 +99,33 @@ Public Class frmDaylightSimulator
 
 
     Private Sub GetT6Metamers()
-        T6M1 = DaylightSimulator.get_T6Metamer("CIE' 64", "T6_Metamer1")
-        T6M2 = DaylightSimulator.get_T6Metamer("CIE' 64", "T6_Metamer2")
-        T6M3 = DaylightSimulator.get_T6Metamer("CIE' 64", "T6_Metamer3")
-        T6M4 = DaylightSimulator.get_T6Metamer("CIE' 64", "T6_Metamer4")
-        T6M5 = DaylightSimulator.get_T6Metamer("CIE' 64", "T6_Metamer5")
+        T6M1 = DaylightSimulator.T6Metamer("CIE' 64", "T6_Metamer1")
+        T6M2 = DaylightSimulator.T6Metamer("CIE' 64", "T6_Metamer2")
+        T6M3 = DaylightSimulator.T6Metamer("CIE' 64", "T6_Metamer3")
+        T6M4 = DaylightSimulator.T6Metamer("CIE' 64", "T6_Metamer4")
+        T6M5 = DaylightSimulator.T6Metamer("CIE' 64", "T6_Metamer5")
     End Sub
 
     Private Sub GetT7Samples()
-        T7S1 = DaylightSimulator.get_T7Sample("CIE' 64", "T7_Sample1")
-        T7S2 = DaylightSimulator.get_T7Sample("CIE' 64", "T7_Sample2")
-        T7S3 = DaylightSimulator.get_T7Sample("CIE' 64", "T7_Sample3")
+        T7S1 = DaylightSimulator.T7Sample("CIE' 64", "T7_Sample1")
+        T7S2 = DaylightSimulator.T7Sample("CIE' 64", "T7_Sample2")
+        T7S3 = DaylightSimulator.T7Sample("CIE' 64", "T7_Sample3")
 
     End Sub
 
     Private Sub GetT8Ds()
-        T8D50 = DaylightSimulator.get_T8D("CIE' 64", "T8_D50")
-        T8D55 = DaylightSimulator.get_T8D("CIE' 64", "T8_D55")
-        T8D65 = DaylightSimulator.get_T8D("CIE' 64", "T8_D65")
-        T8D75 = DaylightSimulator.get_T8D("CIE' 64", "T8_D75")
+        T8D50 = DaylightSimulator.T8D("CIE' 64", "T8_D50")
+        T8D55 = DaylightSimulator.T8D("CIE' 64", "T8_D55")
+        T8D65 = DaylightSimulator.T8D("CIE' 64", "T8_D65")
+        T8D75 = DaylightSimulator.T8D("CIE' 64", "T8_D75")
 
     End Sub
 
     Private Sub GetISDs()
-        ISD50 = DaylightSimulator.get_IllSD("CIE' 64", "D50")
-        ISD55 = DaylightSimulator.get_IllSD("CIE' 64", "D55")
-        ISD65 = DaylightSimulator.get_IllSD("CIE' 64", "D65")
-        ISD75 = DaylightSimulator.get_IllSD("CIE' 64", "D75")
+        ISD50 = DaylightSimulator.IllSD("CIE' 64", "D50")
+        ISD55 = DaylightSimulator.IllSD("CIE' 64", "D55")
+        ISD65 = DaylightSimulator.IllSD("CIE' 64", "D65")
+        ISD75 = DaylightSimulator.IllSD("CIE' 64", "D75")
 
     End Sub
 

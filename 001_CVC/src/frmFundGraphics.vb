@@ -121,7 +121,7 @@ Public Class frmFundGraphics
     Private Sub GetAllInfo()
         ' Computed first because GetGrey and GetColor pass rgbfct to the monitor conversion.
         ' GetWhite converts without it.
-        rgbfct = CVC.ColorSpace.RGBFactor(Me.sObs, XYZN.X, XYZN.Y, XYZN.Z)
+        rgbfct = Global.CVC.ColorSpace.RGBFactor(Me.sObs, XYZN.X, XYZN.Y, XYZN.Z)
 
         ' GetGrey must run before DrawAllCD because VisualizzaPendici paints label backgrounds
         ' with Greyv. GetColor must run before the drawing steps because they read myColor, xyYC
@@ -248,7 +248,7 @@ Public Class frmFundGraphics
         ' monitor conversion must return values in that range.
         Me.Whitev = Color.FromArgb(_RGB.R, _RGB.G, _RGB.B)
         Me.xyYN = ColorSpace.ConvertXYZToxyY(Me.XYZN.X, Me.XYZN.Y, Me.XYZN.Z)
-        Me.lmsccN = CVC.ColorSpace.ConvertXYZTolmscc(Me.sObs, Me.XYZN.X, Me.XYZN.Y, Me.XYZN.Z)
+        Me.lmsccN = Global.CVC.ColorSpace.ConvertXYZTolmscc(Me.sObs, Me.XYZN.X, Me.XYZN.Y, Me.XYZN.Z)
     End Sub
     Private Sub GetGrey()
 
@@ -284,7 +284,7 @@ Public Class frmFundGraphics
         Me.lblych.Text = CStr(Math.Round(CDbl(Me.xyYC.y), 4))
 
         Me.LMSC = ColorSpace.ConvertXYZToLMS(Me.sObs, Me.XYZC.X, Me.XYZC.Y, Me.XYZC.Z)
-        Me.lmsccC = CVC.ColorSpace.ConvertXYZTolmscc(Me.sObs, Me.XYZC.X, Me.XYZC.Y, Me.XYZC.Z)
+        Me.lmsccC = Global.CVC.ColorSpace.ConvertXYZTolmscc(Me.sObs, Me.XYZC.X, Me.XYZC.Y, Me.XYZC.Z)
 
         Me.lblL.Text = CStr(Math.Round(CDbl(Me.LMSC.L), 4))
         Me.lblM.Text = CStr(Math.Round(CDbl(Me.LMSC.M), 4))

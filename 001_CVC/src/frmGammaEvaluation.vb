@@ -62,7 +62,7 @@ Public Class frmGammaEvaluation
         SBLuminosita.Value = 255
 
         OffBmpMezza = New Bitmap(PBMezza.Width, PBMezza.Height)
-        OffBmpMezza = CVC.BMPGraphics.GammaLines(OffBmpMezza, Color.Black, Even)
+        OffBmpMezza = Global.CVC.BMPGraphics.GammaLines(OffBmpMezza, Color.Black, Even)
         OffGraphMezza = PBMezza.CreateGraphics
         OffGraphMezza.Clear(BGC)
         OffGraphMezza.DrawImage(OffBmpMezza, 0, 0)
@@ -377,7 +377,7 @@ Public Class frmGammaEvaluation
         ' A new bitmap is transparent, so BGC shows through wherever GammaLines leaves pixels
         ' unpainted.
         OffBmpMezza = New Bitmap(PBMezza.Width, PBMezza.Height)
-        OffBmpMezza = CVC.BMPGraphics.GammaLines(OffBmpMezza, Color.Black, Even)
+        OffBmpMezza = Global.CVC.BMPGraphics.GammaLines(OffBmpMezza, Color.Black, Even)
         ' Draws straight to the screen; PBMezza_Paint redraws only the bitmap when the control is
         ' invalidated.
         OffGraphMezza = PBMezza.CreateGraphics

@@ -39,7 +39,7 @@ Public Class frmIlluminantSpectra
         Ingr = 1
         PBDefaultColor = New BMPGraphics.struct_PBColorDefault("frmIlluminant")
         sIll = sIlluminant
-        Ill = ReferenceWhite.get_ReferenceWhite("CIE '31", sIll)
+        Ill = ReferenceWhite.ReferenceWhite("CIE '31", sIll)
         lblMaxIll.Text = CStr(Ill.Spectrum.MaxValue)
         Call PreparaIlluminante()
         Call ShowIlluminant()
@@ -85,12 +85,12 @@ Public Class frmIlluminantSpectra
         ' In custom-draw mode only the wavelength frame is drawn, leaving the chart empty for
         ' clicked points.
         If CUSTOMDRAW Then
-            OffBmpIll = BMPGraphics.get_MainWavelengthsBMP(OffBmpIll, PBDefaultColor.Wavelength360And780)
+            OffBmpIll = BMPGraphics.MainWavelengthsBMP(OffBmpIll, PBDefaultColor.Wavelength360And780)
         Else
             If ADDILLPOINT = True Then
-                OffBmpIll = BMPGraphics.get_ReferenceWhiteBMP(OffBmpIll, sIll, 1, PBDefaultColor.Wavelength360And780)
+                OffBmpIll = BMPGraphics.ReferenceWhiteBMP(OffBmpIll, sIll, 1, PBDefaultColor.Wavelength360And780)
             Else
-                OffBmpIll = BMPGraphics.get_ReferenceWhiteBMP(OffBmpIll, sIll, PBDefaultColor.Wavelength360And780)
+                OffBmpIll = BMPGraphics.ReferenceWhiteBMP(OffBmpIll, sIll, PBDefaultColor.Wavelength360And780)
             End If
         End If
     End Sub
@@ -170,7 +170,7 @@ Public Class frmIlluminantSpectra
         CRWSpectrum = Spectrum.GetLagrangeInterpolation(CRWSpectrum, 360, 780)
         ReferenceWhite.CustomReferenceWhiteSpectrum = CRWSpectrum
 
-        OffBmpIll = BMPGraphics.get_ReferenceWhiteBMP(OffBmpIll, CRWSpectrum, 1, PBDefaultColor.MainWavelength)
+        OffBmpIll = BMPGraphics.ReferenceWhiteBMP(OffBmpIll, CRWSpectrum, 1, PBDefaultColor.MainWavelength)
         ShowIlluminant()
         SetMaIllLabel(CRWSpectrum.MaxValue)
         ButtonDrawI.Enabled = False

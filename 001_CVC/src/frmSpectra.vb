@@ -140,7 +140,7 @@ Public Class frmSpectra
     End Sub
     Private Sub CalcolaIlluminante(ByVal sIll As String)
 
-        Ill = get_ReferenceWhite("CIE '31", sIll)
+        Ill = ReferenceWhite.ReferenceWhite("CIE '31", sIll)
 
         lblMaxSpectra.Text = Ill.Spectrum.MaxValue
 
@@ -150,7 +150,7 @@ Public Class frmSpectra
     Private Sub VisualizzaIlluminante(ByVal sIll As String)
 
         OffBMP = New Bitmap(PBSpectra.Width, PBSpectra.Height)
-        OffBMP = get_ReferenceWhiteBMP(OffBMP, sIll, MWL)
+        OffBMP = ReferenceWhiteBMP(OffBMP, sIll, MWL)
 
         ' Drawing through CreateGraphics is lost on the next repaint. PBSpectra_Paint redraws it
         ' from OffBMP.
@@ -175,7 +175,7 @@ Public Class frmSpectra
             Case Else
         End Select
 
-        CMF = get_CMF(sObs)
+        CMF = CMFCC.CMF(sObs)
 
         CMFtemp = 0
         If CMF.MaxXcmf > CMFtemp Then CMFtemp = CMF.MaxXcmf
@@ -190,7 +190,7 @@ Public Class frmSpectra
     Private Sub VisualizzaCMF(ByVal sObs As String)
 
         OffBMP = New Bitmap(PBSpectra.Width, PBSpectra.Height)
-        OffBMP = get_CMFBMP(OffBMP, sObs, False, MWL, 10, MWL)
+        OffBMP = CMFBMP(OffBMP, sObs, False, MWL, 10, MWL)
         OffGraph = PBSpectra.CreateGraphics
         OffGraph.Clear(BGC)
         OffGraph.DrawImage(OffBMP, 0, 0)
@@ -209,8 +209,8 @@ Public Class frmSpectra
         Dim DATATEMP As Single
         Dim Y10() As Single
 
-        CMFtemp = get_CMF(sObs)
-        IlluminantTemp = get_ReferenceWhite(sObs, sIll)
+        CMFtemp = CMFCC.CMF(sObs)
+        IlluminantTemp = ReferenceWhite.ReferenceWhite(sObs, sIll)
 
         Ni = IlluminantTemp.Spectrum.WaveLength.Length
 
@@ -458,7 +458,7 @@ Public Class frmSpectra
     Private Sub VisualizzaFile()
 
         OffBMP = New Bitmap(PBSpectra.Width, PBSpectra.Height)
-        OffBMP = get_ReferenceWhiteBMP(OffBMP, SorgFile, MWL, SorgLI, Color.Silver, SorgLI.MaxValue, MWL)
+        OffBMP = ReferenceWhiteBMP(OffBMP, SorgFile, MWL, SorgLI, Color.Silver, SorgLI.MaxValue, MWL)
 
         OffGraph = PBSpectra.CreateGraphics
         OffGraph.Clear(BGC)

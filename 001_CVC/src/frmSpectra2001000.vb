@@ -141,7 +141,7 @@ Public Class frmSpectra2001000
 
             ' Each call draws onto the same bitmap, so the spectra accumulate. Every colour,
             ' interpolation and label array must be at least as long as SpectraV.
-            OffBmp = BMPGraphics.get_Spectrum200To1000(OffBmp, SpectraV(i), SpectraVColor(i), SpectraVOutColor(i), SpectraVLI(i), SpectraVLIColor(i), HMax, Color.LightGray, Color.Gray, ZEROLINE, Color.LightGray, HGrid, Color.LightGray)
+            OffBmp = BMPGraphics.Spectrum200To1000(OffBmp, SpectraV(i), SpectraVColor(i), SpectraVOutColor(i), SpectraVLI(i), SpectraVLIColor(i), HMax, Color.LightGray, Color.Gray, ZEROLINE, Color.LightGray, HGrid, Color.LightGray)
 
             ' Only indexes 0 to 10 have a legend label. Further spectra are drawn without a name.
             If i = 0 Then

@@ -87,8 +87,8 @@ Public Class frmCIELabstLC
         ' RGBFCT.
         ScrollBarGrigio.Value = 100
         LabelGrigio.Text = CType(ScrollBarGrigio.Value, String)
-        RW = CVC.ReferenceWhite.get_ReferenceWhite(ComboBoxOsservatore.Text, cmbIlluminant.Text)
-        RGBFCT = CVC.ColorSpace.get_RGBFactor(ComboBoxOsservatore.Text, RW.CIEColorSystems.XYZ.X, RW.CIEColorSystems.XYZ.Y, RW.CIEColorSystems.XYZ.Z)
+        RW = CVC.ReferenceWhite.ReferenceWhite(ComboBoxOsservatore.Text, cmbIlluminant.Text)
+        RGBFCT = CVC.ColorSpace.RGBFactor(ComboBoxOsservatore.Text, RW.CIEColorSystems.XYZ.X, RW.CIEColorSystems.XYZ.Y, RW.CIEColorSystems.XYZ.Z)
         ' This replaces any background colour the TextChanged handler set above.
         BackGroundCl = RW.ColorRW
         Me.BackColor = BackGroundCl
@@ -388,8 +388,8 @@ Public Class frmCIELabstLC
             Dim YnPrime As Single
             Dim LabstarPrevious As CVC.ColorSpace.struct_Labstar
 
-            CMFV = CVC.CMFCC.get_CMF(sObs)
-            RWV = CVC.ReferenceWhite.get_ReferenceWhite(sObs, sIll)
+            CMFV = CVC.CMFCC.CMF(sObs)
+            RWV = CVC.ReferenceWhite.ReferenceWhite(sObs, sIll)
             N_NMperRW = RWV.Spectrum.Value.Length
 
             Dim sum1VettJ(N_NMperRW - 1) As Single

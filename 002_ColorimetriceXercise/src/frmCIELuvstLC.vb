@@ -103,8 +103,8 @@ Public Class frmCIELuvstLC
         ' below from RW.ColorRW replaces whatever that handler computed.
         Me.ScrollBarGrigio.Value = 100
         Me.LabelGrigio.Text = Me.ScrollBarGrigio.Value
-        RW = CVC.ReferenceWhite.get_ReferenceWhite(Me.ComboBoxOsservatore.Text, Me.cmbIlluminant.Text)
-        RGBFCT = CVC.ColorSpace.get_RGBFactor(Me.ComboBoxOsservatore.Text, RW.CIEColorSystems.XYZ.X, RW.CIEColorSystems.XYZ.Y, RW.CIEColorSystems.XYZ.Z)
+        RW = CVC.ReferenceWhite.ReferenceWhite(Me.ComboBoxOsservatore.Text, Me.cmbIlluminant.Text)
+        RGBFCT = CVC.ColorSpace.RGBFactor(Me.ComboBoxOsservatore.Text, RW.CIEColorSystems.XYZ.X, RW.CIEColorSystems.XYZ.Y, RW.CIEColorSystems.XYZ.Z)
 
         BackGroundCl = RW.ColorRW
         Me.BackColor = BackGroundCl
@@ -463,9 +463,9 @@ Public Class frmCIELuvstLC
 
                 Dim Xw, Yw, Zw As Single
 
-                CMFCC = CVC.CMFCC.get_CMF(sObs)
+                CMFCC = CVC.CMFCC.CMF(sObs)
 
-                RefWhite = CVC.ReferenceWhite.get_ReferenceWhite(sObs, sIll)
+                RefWhite = CVC.ReferenceWhite.ReferenceWhite(sObs, sIll)
                 NN = RefWhite.Spectrum.Value.Length
                 ' Products of the colour-matching functions and the illuminant spectrum, one per
                 ' wavelength sample.

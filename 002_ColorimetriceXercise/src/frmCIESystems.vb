@@ -45,11 +45,11 @@ Public Class frmCIESystems
     Private Sub CalculateIlluminant()
         sIll = cmbIlluminant.Text
         If sIll = "Handplot" Then
-            RWv = CVC.ReferenceWhite.get_ReferenceWhite(sOss, frmI.CustomReferenceWhiteSpectrum)
+            RWv = CVC.ReferenceWhite.ReferenceWhite(sOss, frmI.CustomReferenceWhiteSpectrum)
             ' Stored in the shared CustomReferenceWhite as well as in RWv.
             CVC.ReferenceWhite.CustomReferenceWhite = RWv
         Else
-            RWv = CVC.ReferenceWhite.get_ReferenceWhite(sOss, sIll)
+            RWv = CVC.ReferenceWhite.ReferenceWhite(sOss, sIll)
         End If
         BiancoIlluminante = RWv.ColorRW
         PBIlluminant.BackColor = BiancoIlluminante
@@ -60,7 +60,7 @@ Public Class frmCIESystems
         Else
             SimW.Visible = False
         End If
-        RGBfct = CVC.ColorSpace.get_RGBFactor(sOss, RWv.CIEColorSystems.XYZ.X, RWv.CIEColorSystems.XYZ.Y, RWv.CIEColorSystems.XYZ.Z)
+        RGBfct = CVC.ColorSpace.RGBFactor(sOss, RWv.CIEColorSystems.XYZ.X, RWv.CIEColorSystems.XYZ.Y, RWv.CIEColorSystems.XYZ.Z)
     End Sub
     '******************************************************
     '******************************************************

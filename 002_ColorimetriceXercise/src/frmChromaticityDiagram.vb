@@ -132,7 +132,7 @@ Public Class frmChromaticityDiagram
     ''' <remarks></remarks>
     Private Sub DrawxyYReference()
 
-        OffBMP = Cvc.BMPGraphics.get_CromaticityDiagramBMP(OffBMP, Centroxy, "CIE '31", Color.Black, FS, sProjection)
+        OffBMP = Cvc.BMPGraphics.CromaticityDiagramBMP(OffBMP, Centroxy, "CIE '31", Color.Black, FS, sProjection)
 
     End Sub
 
@@ -142,7 +142,7 @@ Public Class frmChromaticityDiagram
     ''' <remarks></remarks>
     Private Sub VisualizzaEllMacAdam()
 
-        OffBMP = Cvc.BMPGraphics.get_MacAdamEllipsesOnCDBMP(OffBMP, Centroxy, Color.Red, FS, sProjection)
+        OffBMP = Cvc.BMPGraphics.MacAdamEllipsesOnCDBMP(OffBMP, Centroxy, Color.Red, FS, sProjection)
 
     End Sub
 
@@ -152,7 +152,7 @@ Public Class frmChromaticityDiagram
     ''' <remarks></remarks>
     Private Sub VisualizzaRiferimentoMonitor()
 
-        OffBMP = Cvc.BMPGraphics.get_MonitorGammutOnCDBMP(OffBMP, Centroxy, "CIE '31", Color.Black, FS, sProjection)
+        OffBMP = Cvc.BMPGraphics.MonitorGammutOnCDBMP(OffBMP, Centroxy, "CIE '31", Color.Black, FS, sProjection)
 
     End Sub
 
@@ -162,7 +162,7 @@ Public Class frmChromaticityDiagram
     ''' <remarks></remarks>
     Private Sub VisualizzaRiferimentoLineaPlanck()
 
-        OffBMP = Cvc.BMPGraphics.get_PlanckLineOnCDBMP(OffBMP, Centroxy, Color.Black, FS, sProjection)
+        OffBMP = Cvc.BMPGraphics.PlanckLineOnCDBMP(OffBMP, Centroxy, Color.Black, FS, sProjection)
 
     End Sub
 
@@ -192,13 +192,13 @@ Public Class frmChromaticityDiagram
 
     Private Sub VisualizzaAssi()
 
-        OffBMP = Cvc.BMPGraphics.get_AxisCDBMP(OffBMP, Centroxy, Color.Black, FS)
+        OffBMP = Cvc.BMPGraphics.AxisCDBMP(OffBMP, Centroxy, Color.Black, FS)
 
     End Sub
 
     Private Sub VisualizzaReticolo()
 
-        OffBMP = Cvc.BMPGraphics.get_NetOnCDBMP(OffBMP, Centroxy, Color.Blue, FS, sProjection)
+        OffBMP = Cvc.BMPGraphics.NetOnCDBMP(OffBMP, Centroxy, Color.Blue, FS, sProjection)
 
     End Sub
 

@@ -313,11 +313,11 @@ errorhandler:
 
         Select Case cmbIlluminant.Text
             Case "Handplot"
-                srtr = get_ReferenceWhite(sOss, frmG.CustomReferenceWhiteSpectrum)
+                srtr = CVC.ReferenceWhite.ReferenceWhite(sOss, frmG.CustomReferenceWhiteSpectrum)
                 CustomReferenceWhite = srtr
 
             Case Else
-                srtr = get_ReferenceWhite(sOss, cmbIlluminant.Text)
+                srtr = CVC.ReferenceWhite.ReferenceWhite(sOss, cmbIlluminant.Text)
         End Select
         srt = srtr.Spectrum
 
@@ -347,7 +347,7 @@ errorhandler:
         XYZIllTest.X = X
         XYZIllTest.Y = Y
         XYZIllTest.Z = Z
-        RGBfctTest = get_RGBFactor(sOss, X, Y, Z)
+        RGBfctTest = RGBFactor(sOss, X, Y, Z)
 
         xccyccT = ConvertXYZToxyzcc(X, Y, Z)
 
@@ -387,7 +387,7 @@ errorhandler:
         XYZIllRif.X = X
         XYZIllRif.Y = Y
         XYZIllRif.Z = Z
-        RGBfctRif = get_RGBFactor(sOss, X, Y, Z)
+        RGBfctRif = RGBFactor(sOss, X, Y, Z)
 
     End Sub
 
@@ -659,7 +659,7 @@ errorhandler:
     Private Sub PrendiPatchRifleRender(ByVal nbox As Integer, _
                                         ByVal spn As String)
 
-        Dim srt As struct_RenderSpectrumMP = get_MunsellPatchRenderSpectrum(spn)
+        Dim srt As struct_RenderSpectrumMP = MunsellPatchRenderSpectrum(spn)
 
         WlPatchRenderSp = srt.WaveLength
 
@@ -909,7 +909,7 @@ errorhandler:
                     ByVal sSWTile As String)
         Dim i As Integer
 
-        SWTile = get_SWTile(sOss, sIll, sSWTile)
+        SWTile = CVC.LightSource.SWTile(sOss, sIll, sSWTile)
 
         'calcola il la lunghezza d'onda
         Dim TotWL As Integer = SWTile.Spectrum.WaveLength.Length
@@ -998,7 +998,7 @@ errorhandler:
         ProgressBar1.BringToFront()
         CurrentMPn = 0
         ButtonIndietro.Enabled = False
-        Dim xyzcmf As struct_CMF = get_CMF(sOss)
+        Dim xyzcmf As struct_CMF = CMF(sOss)
         Xcmf = xyzcmf.Xcmf
         Ycmf = xyzcmf.Ycmf
         Zcmf = xyzcmf.Zcmf
@@ -1316,9 +1316,9 @@ errorhandler:
 
         OffBMPBill = New Bitmap(frmG.PBGraphicWidth, frmG.PBGraphicHeight)
 
-        OffBMPBill = get_ReferenceWhiteBMP(OffBMPBill, InterpTest, _
+        OffBMPBill = ReferenceWhiteBMP(OffBMPBill, InterpTest, _
                 InterpTest.MaxValue, Color.Gray)
-        OffBMPBill = get_ReferenceWhiteBMP(OffBMPBill, Nothing, Nothing, _
+        OffBMPBill = ReferenceWhiteBMP(OffBMPBill, Nothing, Nothing, _
                 InterpRef, Color.Silver, InterpRef.MaxValue, Color.Gray)
 
         frmG.DrawCustomReferenceWhite = False

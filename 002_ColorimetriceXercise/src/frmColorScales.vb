@@ -87,9 +87,9 @@ Public Class frmColorScales
         separazioneVerticale = 5
         ' Gamma is read once at load. Later monitor changes are not picked up until the form is
         ' reopened.
-        GammaR = CVC.Monitor.Monitor.Gamma.GammaR
-        GammaG = CVC.Monitor.Monitor.Gamma.GammaG
-        GammaB = CVC.Monitor.Monitor.Gamma.GammaB
+        GammaR = CVC.Monitor.f.Gamma.GammaR
+        GammaG = CVC.Monitor.f.Gamma.GammaG
+        GammaB = CVC.Monitor.f.Gamma.GammaB
         ColoraPicturebox()
         ' Setting Value from code raises no Scroll event, and the label text is already "0", so
         ' TextChanged would not fire. The handler is therefore called directly to paint the

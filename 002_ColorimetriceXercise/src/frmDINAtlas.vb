@@ -104,12 +104,12 @@ Public Class frmDINAtlas
     ''' </summary>
     Private Sub CalcolaBiancoIlluminante()
 
-        DRW = get_ReferenceWhite("CIE '31", "C")
+        DRW = CVC.ReferenceWhite.ReferenceWhite("CIE '31", "C")
         ' The first background is the full illuminant white, which matches the grey slider
         ' starting at 100.
         Me.BackColor = DRW.ColorRW
         ' rgbfct is needed later to turn the scaled grey into monitor RGB.
-        rgbfct = get_RGBFactor("CIE '31", DRW.CIEColorSystems.XYZ.X, DRW.CIEColorSystems.XYZ.Y, DRW.CIEColorSystems.XYZ.Z)
+        rgbfct = RGBFactor("CIE '31", DRW.CIEColorSystems.XYZ.X, DRW.CIEColorSystems.XYZ.Y, DRW.CIEColorSystems.XYZ.Z)
 
 
     End Sub
@@ -125,7 +125,7 @@ Public Class frmDINAtlas
 
         ' 16, 16 match the patch grid, and 33, 22 and 4 repeat Larghezza, Altezza and Gap. Change
         ' them together with those constants.
-        BMPAxis = get_AtlasAxis(BMPAxis, 76, 506, 639, 452, 16, 16, 33, 22, 4, Color.Black, True, Offset)
+        BMPAxis = AtlasAxis(BMPAxis, 76, 506, 639, 452, 16, 16, 33, 22, 4, Color.Black, True, Offset)
 
         g1.DrawImage(BMPAxis, 0, 0)
 
@@ -235,7 +235,7 @@ Public Class frmDINAtlas
             For b = 0 To 15
                 ' l2 starts again at 2 for every l and grows by 0.5 per b, so b = 3 gives 3.5 and
                 ' b = 15 gives 9.5.
-                DP0 = get_DINPatch(ScrollBarDIN.Value, l, l2)
+                DP0 = DINPatch(ScrollBarDIN.Value, l, l2)
                 ' b picks the row (the y position) and l - 1 the column (the x position), which is
                 ' the reverse of the loop names in ImpostaCaselle.
                 DP(b, l - 1).DTSv = DP0.DTS

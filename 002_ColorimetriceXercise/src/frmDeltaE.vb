@@ -39,7 +39,7 @@ Public Class frmDeltaE
     ''' Fist and Fibc hold the spectra as read from file. List and Libc hold them interpolated and
     ''' trimmed to 360–780. All four are kept for the spectra plot.
     ''' </summary>
-    Private Fist, Fibc, List, Libc As CVC.Spectrum.struct_Spectrum
+    Private Fist, Fibc, List, Libc As DORVOVIK.Spectrum.struct_Spectrum
     Private PBDefaultColor As CVC.BMPGraphics.struct_PBColorDefault
 
 #End Region
@@ -306,7 +306,7 @@ Public Class frmDeltaE
 
     Private Sub PrendiStandard()
         '''''''''STANDARD'''''''''
-        Fist = CVC.Spectrum.ReadSpectrumFromFile(sOpenFilePathSt, True)
+        Fist = DORVOVIK.Spectrum.ReadSpectrumFromFile(sOpenFilePathSt, True)
         WlSorgSt = Fist.WaveLength
         SorgSt = Fist.Value
         MaxSorgSt = Fist.MaxValue
@@ -329,11 +329,11 @@ Public Class frmDeltaE
             wavelE = 780
         End If
 
-        List = CVC.Spectrum.GetLagrangeInterpolation(WlSorgSt, SorgSt, wavelS, wavelE)
+        List = DORVOVIK.Spectrum.GetLagrangeInterpolation(WlSorgSt, SorgSt, wavelS, wavelE)
 
 
         'CONTROLLO SUBSAMPLESPECTRUM
-        List = CVC.Spectrum.SubsampleSpectrum(List, 360, 780)
+        List = DORVOVIK.Spectrum.SubsampleSpectrum(List, 360, 780)
 
 
         ' The Abridged option passes True and Non-abridged passes False. Both receive the same
@@ -352,7 +352,7 @@ Public Class frmDeltaE
 
     Private Sub PrendiBatch()
         '''''''''BATCH''''''''''
-        Fibc = CVC.Spectrum.ReadSpectrumFromFile(sOpenFilePathBc, True)
+        Fibc = DORVOVIK.Spectrum.ReadSpectrumFromFile(sOpenFilePathBc, True)
         WlSorgBc = Fibc.WaveLength
         SorgBc = Fibc.Value
         MaxSorgBc = Fibc.MaxValue
@@ -374,11 +374,11 @@ Public Class frmDeltaE
             wavelE = 780
         End If
 
-        Libc = CVC.Spectrum.GetLagrangeInterpolation(WlSorgBc, SorgBc, wavelS, wavelE)
+        Libc = DORVOVIK.Spectrum.GetLagrangeInterpolation(WlSorgBc, SorgBc, wavelS, wavelE)
 
 
         'CONTROLLO SUBSAMPLESPECTRUM
-        Libc = CVC.Spectrum.SubsampleSpectrum(Libc, 360, 780)
+        Libc = DORVOVIK.Spectrum.SubsampleSpectrum(Libc, 360, 780)
 
 
         If RB400700.Checked Then
@@ -699,7 +699,7 @@ Public Class frmDeltaE
 
         Dim frmSpectra2001000 As frmSpectra2001000
 
-        Dim vtSpectFile(1), vtSpectLagrangeFile(1) As CVC.Spectrum.struct_Spectrum
+        Dim vtSpectFile(1), vtSpectLagrangeFile(1) As DORVOVIK.Spectrum.struct_Spectrum
         Dim Legend(1) As String
         Dim maxWL As Single
 

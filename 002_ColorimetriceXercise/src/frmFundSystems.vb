@@ -62,7 +62,7 @@ Public Class frmFundSystems
         'Se l'illuminante è scelto da archivio allora
         If sIll = "Handplot" Then
             'calcola il white reference handplot
-            RWv = ReferenceWhite.get_ReferenceWhite(sOss, frmI.CustomReferenceWhiteSpectrum)
+            RWv = ReferenceWhite.ReferenceWhite(sOss, frmI.CustomReferenceWhiteSpectrum)
             'e lo memorizza come il customreferencewhite per l'uso di archivio
             ReferenceWhite.CustomReferenceWhite = RWv
         Else
@@ -70,7 +70,7 @@ Public Class frmFundSystems
             '(continuerà ad al aspettare il bianco nello standard 1931 della sorgente + 
             'normalizzazione ad Y=100%. Variabili locali)
 
-            RWv = ReferenceWhite.get_ReferenceWhite(sOss, sIll)
+            RWv = ReferenceWhite.ReferenceWhite(sOss, sIll)
         End If
 
         BiancoIlluminante = RWv.ColorRW

@@ -81,7 +81,7 @@ Public Class frmMCMcmf
     Private Sub DisegnaCMF()
         'Display the cmf functions
         '---------------------------------------------------------------------------------
-        Dim CMFob As struct_CMF = get_CMF(sObs)
+        Dim CMFob As struct_CMF = CMF(sObs)
         ' The loop length comes from Xcmf, so Ycmf, Zcmf and WaveLength must be at least as long.
         Dim cmfs As Integer = CMFob.Xcmf.Length
         Dim ii As Integer
@@ -113,7 +113,7 @@ Public Class frmMCMcmf
         lblMaxcmf.Text = CStr(Math.Round(MaxCMF, 4))
         '--------------------------------------------------------------------------
         OffBMPCMF = New Bitmap(PBCMF.Width, PBCMF.Height)
-        OffBMPCMF = get_CMFBMP(OffBMPCMF, sObs, MT, True, MWL, 130.0F, MWL)
+        OffBMPCMF = CMFBMP(OffBMPCMF, sObs, MT, True, MWL, 130.0F, MWL)
         ' Drawing on CreateGraphics does not persist. PBCMF_Paint repaints from OffBMPCMF, so that
         ' bitmap must stay assigned.
         OffGraph = PBCMF.CreateGraphics()

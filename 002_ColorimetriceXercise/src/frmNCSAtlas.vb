@@ -131,6 +131,52 @@ Public Class frmNCSAtlas
         myGraphics.DrawImage(BMPAxis, 0, 0)
     End Sub
 
+    Private Sub ImpostaCaselle()
+        'Inizializza le patches inserendole nella form
+        ReDim DP(20, 20)
+        ReDim DPT(20, 0)
+        Dim i, j, s, c As Integer
+        Dim xc, yc As Single
+        Dim dxtriangle As Single = (Math.Sqrt(3)) / 2 * Lside
+        ' Both NCSGrey and NCSH put the picture for blackness s in row 20 - s / 5, so row r shows
+        ' s = 5 * (20 - r) and column j shows c = 5 * j. Row 0 is only used by the grey column.
+        For i = 0 To 20
+            For j = 0 To 20
+                s = 5 * (20 - i)
+                c = 5 * j
+                ' Barycentric position in the triangle: white at (StartX, StartY), black at
+                ' (StartX, StartY + Lside), full chromaticness at the apex.
+                xc = StartX + c / 100 * dxtriangle
+                yc = StartY + s / 100 * Lside + c / 100 * (Lside / 2)
+                DP(i, j).Pic = New PictureBox
+                DP(i, j).Pic.Name = CStr(i) & "-" & CStr(j)
+                DP(i, j).Pic.Width = Larghezza
+                DP(i, j).Pic.Height = Altezza
+                DP(i, j).Pic.Location = New Point(CInt(xc - Larghezza / 2), CInt(yc - Altezza / 2))
+                DP(i, j).Pic.Visible = False
+                DP(i, j).Pic.BorderStyle = BorderStyle.FixedSingle
+                AddHandler DP(i, j).Pic.Click, AddressOf Patch_Click
+                Me.Controls.Add(DP(i, j).Pic)
+            Next j
+        Next i
+        ' The chroma 2 column: DPT(r, 0) shows s = 5 * (20 - r), c = 2, just right of the greys.
+        c = 2
+        For i = 0 To 20
+            s = 5 * (20 - i)
+            xc = StartX + c / 100 * dxtriangle
+            yc = StartY + s / 100 * Lside + c / 100 * (Lside / 2)
+            DPT(i, 0).Pic = New PictureBox
+            DPT(i, 0).Pic.Name = CStr(i) & "-" & CStr(0)
+            DPT(i, 0).Pic.Width = Larghezza
+            DPT(i, 0).Pic.Height = Altezza
+            DPT(i, 0).Pic.Location = New Point(CInt(xc - Larghezza / 2), CInt(yc - Altezza / 2))
+            DPT(i, 0).Pic.Visible = False
+            DPT(i, 0).Pic.BorderStyle = BorderStyle.FixedSingle
+            AddHandler DPT(i, 0).Pic.Click, AddressOf PatchT_Click
+            Me.Controls.Add(DPT(i, 0).Pic)
+        Next i
+    End Sub
+
     Private Sub NCSGrey()
         Dim TempBsc As CVC.NCS.struct_NCSPatch
         Dim i, k, s, c As Integer

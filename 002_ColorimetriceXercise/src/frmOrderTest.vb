@@ -61,7 +61,7 @@ Public Class frmOrderTest
 
             AddHandler PBIn(NumPB).Pic.Click, AddressOf PatchIn_Click
 
-            struttura = CVC.FarnsworthTest.get_PanelFT(NumPB + 1, 25.0!)
+            struttura = CVC.FarnsworthTest.PanelFT(NumPB + 1, 25.0!)
             PBIn(NumPB).Pic.BackColor = struttura.ColorFT
 
             GroupBox1.Controls.Add(PBIn(NumPB).Pic)
@@ -115,7 +115,7 @@ Public Class frmOrderTest
         Next Indice
 
         For Indice = 1 To 12
-            datiPannello = CVC.FarnsworthTest.get_PanelFT(Disordine(Indice) + 1, 25.0!)
+            datiPannello = CVC.FarnsworthTest.PanelFT(Disordine(Indice) + 1, 25.0!)
 
             PBIn(Indice).Pic.BackColor = datiPannello.ColorFT
         Next Indice
@@ -128,7 +128,7 @@ Public Class frmOrderTest
         Disordine(0) = 0
         UserChoice(0) = 1
         SequenzaPB(0) = 0
-        datiPannello = CVC.FarnsworthTest.get_PanelFT(Disordine(0) + 1, 25.0!)
+        datiPannello = CVC.FarnsworthTest.PanelFT(Disordine(0) + 1, 25.0!)
 
         PBOut(0).Pic.BackColor = datiPannello.ColorFT
 

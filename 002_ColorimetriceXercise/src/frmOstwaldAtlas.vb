@@ -284,6 +284,75 @@ Public Class frmOstwaldAtlas
 
     End Sub
 
+    ''' <summary>
+    ''' Cells follow the rhombus grid drawn by PreparaAssi. OP(r, q) holds PatchColorName(q, r), whose
+    ''' black letter has index r and white letter index r + q + 1, so its centre has black content
+    ''' (r + 0.5) / 8 and colour content (q + 1) / 8. The hue triangle is on the left, the
+    ''' complementary one mirrored on the right, and the greys OPT(g, 0) sit on the shared edge.
+    ''' </summary>
+    Private Sub ImpostaCaselle()
+
+        ReDim OP(6, 6)
+        ReDim OPCompl(6, 6)
+        ReDim OPT(7, 0)
+
+        Dim Right As Single = CSng(Sqrt(3) / 2) * Lside
+        Dim dltVert As Single = Lside / 8
+        Dim xAsse As Single = StartX + Lside
+        Dim r, q, g As Integer
+        Dim xc, yc, dxc As Single
+
+        For r = 0 To 6
+            For q = 0 To 6
+                ' Black content moves down the grey edge, colour content moves out towards the
+                ' apex (and down by half as much).
+                dxc = Right * (q + 1) / 8
+                yc = StartY + dltVert * (r + 0.5!) + (Lside / 2) * (q + 1) / 8
+
+                OP(r, q).Pic = New PictureBox
+                OP(r, q).Pic.Name = CStr(r) & "-" & CStr(q)
+                OP(r, q).Pic.Width = Larghezza
+                OP(r, q).Pic.Height = Altezza
+                xc = xAsse - dxc
+                OP(r, q).Pic.Location = New Point(CInt(xc - Larghezza / 2), CInt(yc - Altezza / 2))
+                OP(r, q).Pic.Visible = False
+                OP(r, q).Pic.BorderStyle = BorderStyle.FixedSingle
+                AddHandler OP(r, q).Pic.Click, AddressOf Patch_Click
+                Me.Controls.Add(OP(r, q).Pic)
+                ' The name label goes just below its patch.
+                lblC(q, r).Location = New Point(CInt(xc - lblC(q, r).Width / 2), CInt(yc + Altezza / 2 + 2))
+
+                OPCompl(r, q).Pic = New PictureBox
+                OPCompl(r, q).Pic.Name = CStr(r) & "-" & CStr(q)
+                OPCompl(r, q).Pic.Width = Larghezza
+                OPCompl(r, q).Pic.Height = Altezza
+                xc = xAsse + dxc
+                OPCompl(r, q).Pic.Location = New Point(CInt(xc - Larghezza / 2), CInt(yc - Altezza / 2))
+                OPCompl(r, q).Pic.Visible = False
+                OPCompl(r, q).Pic.BorderStyle = BorderStyle.FixedSingle
+                AddHandler OPCompl(r, q).Pic.Click, AddressOf PatchCompl_Click
+                Me.Controls.Add(OPCompl(r, q).Pic)
+                lblCCompl(q, r).Location = New Point(CInt(xc - lblCCompl(q, r).Width / 2), CInt(yc + Altezza / 2 + 2))
+            Next q
+        Next r
+
+        ' Grey g (a..p) sits in the g-th band of the shared edge, white at the top.
+        For g = 0 To 7
+            yc = StartY + dltVert * (g + 0.5!)
+            OPT(g, 0).Pic = New PictureBox
+            OPT(g, 0).Pic.Name = CStr(g) & "-" & CStr(0)
+            OPT(g, 0).Pic.Width = Larghezza
+            OPT(g, 0).Pic.Height = Altezza
+            OPT(g, 0).Pic.Location = New Point(CInt(xAsse - Larghezza / 2), CInt(yc - Altezza / 2))
+            OPT(g, 0).Pic.Visible = False
+            OPT(g, 0).Pic.BorderStyle = BorderStyle.FixedSingle
+            AddHandler OPT(g, 0).Pic.Click, AddressOf PatchGrey_Click
+            Me.Controls.Add(OPT(g, 0).Pic)
+            lblG(g).Location = New Point(CInt(xAsse - lblG(g).Width / 2), CInt(yc + Altezza / 2 + 2))
+        Next g
+
+    End Sub
+
     Private Sub OSTW()
 
         Call OSTWGrey()

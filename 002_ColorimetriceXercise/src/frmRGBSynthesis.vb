@@ -13,9 +13,9 @@ Public Class frmRGBSynthesis
     Private Sub frmRGBSynthesis_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         AdjustForm(Me)
         Me.ShowIcon = False
-        GammaR = Monitor.Gamma.GammaR
-        GammaG = Monitor.Gamma.GammaG
-        GammaB = Monitor.Gamma.GammaB
+        GammaR = f.Gamma.GammaR
+        GammaG = f.Gamma.GammaG
+        GammaB = f.Gamma.GammaB
         SBGamma.Value = 22
         Call Colora()
         ' ChangeGamma must follow Colora: it reads rp, gp and bp, and its colour replaces

@@ -115,14 +115,14 @@ Public Class frmTestResult
             CentroXY.Y = PictureBox1.Height * 2 - 240
         End If
         'reading values office of primaries
-        xRed = Monitor.Monitor.Phosphores.xRCIE31
-        yRed = Monitor.Monitor.Phosphores.yRCIE31
-        xGreen = Monitor.Monitor.Phosphores.xGCIE31
-        yGreen = Monitor.Monitor.Phosphores.yGCIE31
-        xBlue = Monitor.Monitor.Phosphores.xBCIE31
-        yBlue = Monitor.Monitor.Phosphores.yBCIE31
-        xWhite = Monitor.Monitor.Phosphores.xWCIE31
-        yWhite = Monitor.Monitor.Phosphores.yWCIE31
+        xRed = Monitor.f.Phosphores.xRCIE31
+        yRed = Monitor.f.Phosphores.yRCIE31
+        xGreen = Monitor.f.Phosphores.xGCIE31
+        yGreen = Monitor.f.Phosphores.yGCIE31
+        xBlue = Monitor.f.Phosphores.xBCIE31
+        yBlue = Monitor.f.Phosphores.yBCIE31
+        xWhite = Monitor.f.Phosphores.xWCIE31
+        yWhite = Monitor.f.Phosphores.yWCIE31
         'disegno luogo spettrale
         Dim iUpper As Integer = CCD.xcc.Length
         ' Starting at the first point makes the I = 0 segment zero-length. CCD.xcc and CCD.ycc

@@ -110,7 +110,7 @@ Public Class SSFR
                 sQuery = "SELECT [CMF SS10 LMS].* FROM [CMF SS10 LMS]"
         End Select
 
-        Dataview = DORVOVIKDatabase.DoSelectQueryDataView(sQuery)
+        Dataview = CVCDatabase.DoSelectQueryDataView(sQuery)
 
         lLength = Dataview.Count
         SpectralSensitivities = New struct_SS(lLength)
