@@ -76,8 +76,8 @@ Public Class frmMainInterface
     Private Sub AddMenu(ByVal sCaption As String, ByVal ParamArray Items() As Object)
         Dim Menu As New ToolStripMenuItem(sCaption)
         For i As Integer = 0 To Items.Length - 1 Step 2
-            Dim Action As Action = CType(Items(i + 1), Action)
-            Menu.DropDownItems.Add(CStr(Items(i)), Nothing, Sub(s, e) Action())
+            Dim Action As [Delegate] = CType(Items(i + 1), [Delegate])
+            Menu.DropDownItems.Add(CStr(Items(i)), Nothing, Sub(s, e) Action.DynamicInvoke())
         Next
         MenuStrip1.Items.Add(Menu)
     End Sub
