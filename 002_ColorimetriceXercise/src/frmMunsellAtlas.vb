@@ -229,7 +229,7 @@ Public Class frmMunsellAtlas
             MP(i - 1, 0).Pic.BackColor = Color.FromArgb(RGB.R, RGB.G, RGB.B)
             MP(i - 1, 0).Pic.Visible = True
             ' The name starts with "/", so ShowPatch prefixes the current hue text.
-            MP(i - 1, 0).sName = "/0/" & j
+            MP(i - 1, 0).sName = "/" & j & "/0"
             MP(i - 1, 0).Pic.Cursor = Cursors.Hand
         Next
     End Sub
