@@ -160,6 +160,7 @@ Public Class frmNCSAtlas
             Next j
         Next i
         ' The chroma 2 column: DPT(r, 0) shows s = 5 * (20 - r), c = 2, just right of the greys.
+        ' Half as wide, so the greys and the c = 5 column it overlaps stay mostly visible.
         c = 2
         For i = 0 To 20
             s = 5 * (20 - i)
@@ -167,9 +168,9 @@ Public Class frmNCSAtlas
             yc = StartY + s / 100 * Lside + c / 100 * (Lside / 2)
             DPT(i, 0).Pic = New PictureBox
             DPT(i, 0).Pic.Name = CStr(i) & "-" & CStr(0)
-            DPT(i, 0).Pic.Width = Larghezza
+            DPT(i, 0).Pic.Width = Larghezza / 2
             DPT(i, 0).Pic.Height = Altezza
-            DPT(i, 0).Pic.Location = New Point(CInt(xc - Larghezza / 2), CInt(yc - Altezza / 2))
+            DPT(i, 0).Pic.Location = New Point(CInt(xc - Larghezza / 4), CInt(yc - Altezza / 2))
             DPT(i, 0).Pic.Visible = False
             DPT(i, 0).Pic.BorderStyle = BorderStyle.FixedSingle
             AddHandler DPT(i, 0).Pic.Click, AddressOf PatchT_Click
@@ -396,7 +397,7 @@ Public Class frmNCSAtlas
             x = x + strpic.Substring(i, 1)
         Next
         X_Axis = x
-        If DP(Y_Axis, X_Axis).Fakedv Then
+        If DP(IIf(X_Axis = 0, Y_Axis, 21 - Y_Axis), X_Axis).Fakedv Then
             Exit Sub
         Else
             If X_Axis = 0 Then
@@ -418,8 +419,7 @@ Public Class frmNCSAtlas
         frm.Showuv = True
         frm.ShowLightSource = True
         frm.InitializefrmColor(ComboBoxOsservatore.Text, DRW, tmpXYZ)
-        ' The value passed is 100 minus the stored s. For example, s = 30 gives 70.
-        frm.WriteNCS(ComboBoxTinta.Text, DP(i, j).Bscv.c, 100 - DP(i, j).Bscv.s)
+        frm.WriteNCS(ComboBoxTinta.Text, DP(i, j).Bscv.s, DP(i, j).Bscv.c)
         frm.Show()
     End Sub
 
@@ -459,7 +459,7 @@ Public Class frmNCSAtlas
         frm.Showuv = True
         frm.ShowLightSource = True
         frm.InitializefrmColor(ComboBoxOsservatore.Text, DRW, tmpXYZ)
-        frm.WriteNCS(ComboBoxTinta.Text, DPT(i, j).Bscv.c, 100 - DPT(i, j).Bscv.s)
+        frm.WriteNCS(ComboBoxTinta.Text, DPT(i, j).Bscv.s, DPT(i, j).Bscv.c)
         frm.Show()
     End Sub
 
