@@ -206,7 +206,7 @@ Public Class KMSMixture
             ' Get the RGB-factor for the used monitor
             '
             Dim tRW As ReferenceWhite.struct_ReferenceWhite = ReferenceWhite.ReferenceWhite(sObserver, sIlluminant)
-            Dim RGBFactor As Single = ColorSpace.RGBFactor("CIE '31", tRW.RGBRW.R, tRW.RGBRW.G, tRW.RGBRW.B)
+            Dim RGBFactor As Single = ColorSpace.RGBFactor(sObserver, tRW.CIEColorSystems.XYZ.X, tRW.CIEColorSystems.XYZ.Y, tRW.CIEColorSystems.XYZ.Z)
 
             ' X,Y,Z to R,G,B
             '
