@@ -26,7 +26,7 @@ Public Class frm4Graph
 
     ''' <summary>
     ''' Must be called before the form is shown, because Load plots straight from PM1 to PM4. Each
-    ''' pigment needs ColorP, and AbsorptionP and ScatteringP with indexes 0 to 14.
+    ''' pigment needs ColorP, and AbsorptionP and ScatteringP with indexes 0 to 15.
     ''' </summary>
     Public Sub Initializefrm4Graph(ByVal PIGM1 As CVC.KMSMixture.struct_Pigment, ByVal PIGM2 As CVC.KMSMixture.struct_Pigment, ByVal PIGM3 As CVC.KMSMixture.struct_Pigment, ByVal PIGM4 As CVC.KMSMixture.struct_Pigment)
         PM1 = PIGM1
@@ -48,9 +48,9 @@ Public Class frm4Graph
         Margine = 10
         Firstpoint.X = 0
         Firstpoint.Y = PBDiffS.Height - Margine
-        ' 15 samples joined by 14 segments span the full width. With width 812, each segment is 58
-        ' px.
-        Between = PBDiffS.Width / 14
+        ' 16 samples (400 to 700 nm) joined by 15 segments span the full width. With width 812,
+        ' each segment is 54 px.
+        Between = PBDiffS.Width / 15
         Diffusione_Max = 120
 
         ' The new bitmap starts fully transparent, and only axes and curves are drawn on it. The
@@ -67,7 +67,7 @@ Public Class frm4Graph
         GPBmp.DrawLine(RetrPen, 2 * CurrentX, 0, 2 * CurrentX, CurrentY)
 
         RetrPen = New Pen(PM1.ColorP, 1)
-        For j = 1 To 14
+        For j = 1 To 15
             Secondpoint.X = Firstpoint.X + Between * (j - 1)
             ' Value to pixel: with height 274, y = 264 - S*120 - 10. S = 0 plots at 254, 10 px
             ' above the x axis, and S above about 2.1 goes off the top.
@@ -77,7 +77,7 @@ Public Class frm4Graph
             GPBmp.DrawLine(RetrPen, Secondpoint, Thirdpoint)
         Next
         RetrPen = New Pen(PM2.ColorP, 1)
-        For j = 1 To 14
+        For j = 1 To 15
             Secondpoint.X = Firstpoint.X + Between * (j - 1)
             Secondpoint.Y = Firstpoint.Y - (PM2.ScatteringP(j - 1) * Diffusione_Max) - Margine
             Thirdpoint.X = Firstpoint.X + Between * j
@@ -85,7 +85,7 @@ Public Class frm4Graph
             GPBmp.DrawLine(RetrPen, Secondpoint, Thirdpoint)
         Next
         RetrPen = New Pen(PM3.ColorP, 1)
-        For j = 1 To 14
+        For j = 1 To 15
             Secondpoint.X = Firstpoint.X + Between * (j - 1)
             Secondpoint.Y = Firstpoint.Y - (PM3.ScatteringP(j - 1) * Diffusione_Max) - Margine
             Thirdpoint.X = Firstpoint.X + Between * j
@@ -93,7 +93,7 @@ Public Class frm4Graph
             GPBmp.DrawLine(RetrPen, Secondpoint, Thirdpoint)
         Next
         RetrPen = New Pen(PM4.ColorP, 1)
-        For j = 1 To 14
+        For j = 1 To 15
             Secondpoint.X = Firstpoint.X + Between * (j - 1)
             Secondpoint.Y = Firstpoint.Y - (PM4.ScatteringP(j - 1) * Diffusione_Max) - Margine
             Thirdpoint.X = Firstpoint.X + Between * j
@@ -122,7 +122,7 @@ Public Class frm4Graph
         Margine = 10
         Firstpoint.X = 0
         Firstpoint.Y = PBAbs.Height - Margine
-        Between = PBAbs.Width / 14
+        Between = PBAbs.Width / 15
         ' 10 px per unit of K. With height 274, K above about 25 goes off the top.
         Absorption_Max = 10
 
@@ -137,7 +137,7 @@ Public Class frm4Graph
         GPBmp.DrawLine(RetrPen, 2 * CurrentX, 0, 2 * CurrentX, CurrentY)
 
         RetrPen = New Pen(PM1.ColorP, 1)
-        For j = 1 To 14
+        For j = 1 To 15
             Secondpoint.X = Firstpoint.X + Between * (j - 1)
             Secondpoint.Y = Firstpoint.Y - (PM1.AbsorptionP(j - 1) * Absorption_Max) - Margine
             Thirdpoint.X = Firstpoint.X + Between * j
@@ -145,7 +145,7 @@ Public Class frm4Graph
             GPBmp.DrawLine(RetrPen, Secondpoint, Thirdpoint)
         Next
         RetrPen = New Pen(PM2.ColorP, 1)
-        For j = 1 To 14
+        For j = 1 To 15
             Secondpoint.X = Firstpoint.X + Between * (j - 1)
             Secondpoint.Y = Firstpoint.Y - (PM2.AbsorptionP(j - 1) * Absorption_Max) - Margine
             Thirdpoint.X = Firstpoint.X + Between * j
@@ -153,7 +153,7 @@ Public Class frm4Graph
             GPBmp.DrawLine(RetrPen, Secondpoint, Thirdpoint)
         Next
         RetrPen = New Pen(PM3.ColorP, 1)
-        For j = 1 To 14
+        For j = 1 To 15
             Secondpoint.X = Firstpoint.X + Between * (j - 1)
             Secondpoint.Y = Firstpoint.Y - (PM3.AbsorptionP(j - 1) * Absorption_Max) - Margine
             Thirdpoint.X = Firstpoint.X + Between * j
@@ -161,7 +161,7 @@ Public Class frm4Graph
             GPBmp.DrawLine(RetrPen, Secondpoint, Thirdpoint)
         Next
         RetrPen = New Pen(PM4.ColorP, 1)
-        For j = 1 To 14
+        For j = 1 To 15
             Secondpoint.X = Firstpoint.X + Between * (j - 1)
             Secondpoint.Y = Firstpoint.Y - (PM4.AbsorptionP(j - 1) * Absorption_Max) - Margine
             Thirdpoint.X = Firstpoint.X + Between * j
