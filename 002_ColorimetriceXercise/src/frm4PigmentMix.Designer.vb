@@ -129,6 +129,7 @@ Partial Class frm4PigmentMix
     Friend WithEvents PBGiallob As System.Windows.Forms.PictureBox
     Friend WithEvents ButtonSaveCD As System.Windows.Forms.Button
     Friend WithEvents ButtonShowGraph As System.Windows.Forms.Button
+    Friend WithEvents ButtonShow2Graph As System.Windows.Forms.Button
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
@@ -242,6 +243,7 @@ Partial Class frm4PigmentMix
         Me.PBGiallob = New System.Windows.Forms.PictureBox()
         Me.ButtonSaveCD = New System.Windows.Forms.Button()
         Me.ButtonShowGraph = New System.Windows.Forms.Button()
+        Me.ButtonShow2Graph = New System.Windows.Forms.Button()
         CType(Me.SimulatoSecondoPigmento, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SimulatoPrimoPigmento, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PBsecondoPigmento, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -465,7 +467,7 @@ Partial Class frm4PigmentMix
         Me.ButtonMiscela.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonMiscela.Location = New System.Drawing.Point(560, 366)
         Me.ButtonMiscela.Name = "ButtonMiscela"
-        Me.ButtonMiscela.Size = New System.Drawing.Size(432, 48)
+        Me.ButtonMiscela.Size = New System.Drawing.Size(212, 48)
         Me.ButtonMiscela.TabIndex = 67
         Me.ButtonMiscela.Text = "Show four pigment characteristics "
         '
@@ -1445,6 +1447,15 @@ Partial Class frm4PigmentMix
         Me.ButtonShowGraph.TabIndex = 100
         Me.ButtonShowGraph.Text = "Show spectral functions"
         '
+        'ButtonShow2Graph
+        '
+        Me.ButtonShow2Graph.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ButtonShow2Graph.Location = New System.Drawing.Point(780, 366)
+        Me.ButtonShow2Graph.Name = "ButtonShow2Graph"
+        Me.ButtonShow2Graph.Size = New System.Drawing.Size(212, 48)
+        Me.ButtonShow2Graph.TabIndex = 101
+        Me.ButtonShow2Graph.Text = "Show first and second pigment mixtures"
+        '
         'frm4PigmentMix
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
@@ -1453,6 +1464,7 @@ Partial Class frm4PigmentMix
         Me.ClientSize = New System.Drawing.Size(1014, 544)
         Me.Controls.Add(Me.ProgressBar1)
         Me.Controls.Add(Me.ButtonShowGraph)
+        Me.Controls.Add(Me.ButtonShow2Graph)
         Me.Controls.Add(Me.ButtonSaveCD)
         Me.Controls.Add(Me.GBcolori)
         Me.Controls.Add(Me.Label31)

@@ -290,4 +290,13 @@ Public Class frm4PigmentMix
         Qui.ShowDialog()
     End Sub
 
+    Private Sub ButtonShow2Graph_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonShow2Graph.Click
+        ' The 11 mixtures of the first two pigments, under the same observer and illuminant as the
+        ' slots: row n holds the first pigment at 10n %, so row 0 is the pure second pigment.
+        Dim Mix As struct_KMSMix2 = GetKMS2PigmentsMixture("CIE '31", "D65", lblPrimoPigmento.Text, lblSecondoPigmento.Text)
+        Dim Qui As New frm2Graph
+        Qui.Initializefrm2Graph(Mix.ColorIM, Array.ConvertAll(Mix.xyzccIM, Function(c) c.xcc), Array.ConvertAll(Mix.xyzccIM, Function(c) c.ycc), Mix.ReflIM, Mix.LogFIM)
+        Qui.ShowDialog()
+    End Sub
+
 End Class
