@@ -2057,6 +2057,9 @@ Public Class ColorSpace
         B2 = B / 255
 
         'Amplify 
+        R2 = (dGainR * R2 + dOffsetR) ^ dGammaR
+        G2 = (dGainG * G2 + dOffsetG) ^ dGammaG
+        B2 = (dGainB * B2 + dOffsetB) ^ dGammaB
         Dim dX As Single
         Dim dY As Single
         Dim dZ As Single

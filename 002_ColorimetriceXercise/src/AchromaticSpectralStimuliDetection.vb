@@ -172,8 +172,8 @@ Public Class AchromaticSpectralStimuliDetection
         txtOD1.Text = ""
         txtCOD1.Text = ""
 
-        Dim MakeCircle As Color = CCRange(myMatch)
         myMatch = ScrollBarMatch.Value
+        Dim MakeCircle As Color = CCRange(myMatch)
         PBMatch.BackColor = MakeCircle
 
         CalculateCircle()
@@ -300,6 +300,7 @@ Public Class AchromaticSpectralStimuliDetection
         Else
             If wld(1) <= WL(KK - 1) Then
                 txtOD1.Text = Math.Round(wld(1), 4)
+                txtCOD1.Text = Math.Round(wld(0), 4)
             Else
                 txtCOD1.Text = Math.Round(wld(0), 4)
             End If
@@ -316,7 +317,7 @@ Public Class AchromaticSpectralStimuliDetection
         OffBMPCircle = CVC.BMPGraphics.DrawPointFromCenterBMP(OffBMPCircle, SourceArea, New PointF(0, 0), PBCircle.Height / 2, CCRange(myMatch), CCRange(myMatch), 1, Nothing)
 
         Grv = PBCircle.CreateGraphics()
-        Grv.Clear(myGrigio)
+        Grv.FillRectangle(New SolidBrush(myGrigio), PBCircle.ClientRectangle)
         Grv.DrawImage(OffBMPCircle, 0, 0)
     End Sub
     Private Sub CalculateArrow()
@@ -330,7 +331,7 @@ Public Class AchromaticSpectralStimuliDetection
         OffBMPArrow = CVC.BMPGraphics.DrawPointFromCenterBMP(OffBMPArrow, SourceArea, New PointF(0, 0), 4, myOppGrigio, myOppGrigio, 2, Nothing)
 
         GrArrow = PBArrow.CreateGraphics()
-        GrArrow.Clear(myGrigio)
+        GrArrow.FillRectangle(New SolidBrush(myGrigio), PBArrow.ClientRectangle)
         GrArrow.DrawImage(OffBMPArrow, 0, 0)
     End Sub
 
