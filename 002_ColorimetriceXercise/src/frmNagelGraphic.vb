@@ -85,8 +85,7 @@ Public Class frmNagelGraphic
         gr.DrawLine(penskala, point1line, point2line)
 
         'calcola & traccia i valori dei match
-        For cicilo = 0 To NumMatches
-            ' A zero G gives Infinity or NaN here, because Single division does not throw.
+        For cicilo = 0 To NumMatches - 1
             rapportoRG = R(cicilo) / G(cicilo)
             rapportoYG = Y(cicilo) / G(cicilo)
             'mette in coord il cerchietto
