@@ -97,8 +97,8 @@ Public Class frmLandoltC
 
         ' Only the direction of the move counts. Each Scroll event shifts all three channels by
         ' exactly one, however far the slider travelled, so the 0 to 100000 range only gives room
-        ' to keep moving. An event whose value equals tmpSup also counts as a step down.
-        If SBColoreSuperiore.Value <= tmpSup Then
+        ' to keep moving. An event whose value equals tmpSup (the end of a scroll) is ignored.
+        If SBColoreSuperiore.Value < tmpSup Then
             tmpSup = SBColoreSuperiore.Value
             ' The step is skipped unless all three channels can move, which keeps the gaps between
             ' channels. For example (128,128,0) can never get darker here.
@@ -108,7 +108,7 @@ Public Class frmLandoltC
                 SBsupB.Value -= 1
                 coloreSuperiore = Color.FromArgb(SBsupR.Value, SBsupG.Value, SBsupB.Value)
             End If
-        Else
+        ElseIf SBColoreSuperiore.Value > tmpSup Then
             tmpSup = SBColoreSuperiore.Value
             ' Likewise no channel may pass 255: (255,200,200) cannot get brighter.
             If SBsupR.Value < 255 And SBsupG.Value < 255 And SBsupB.Value < 255 Then
@@ -124,7 +124,7 @@ Public Class frmLandoltC
     Private Sub SBColoreInferiore_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) _
     Handles SBColoreInferiore.Scroll
 
-        If SBColoreInferiore.Value <= tmpInf Then
+        If SBColoreInferiore.Value < tmpInf Then
             tmpInf = SBColoreInferiore.Value
             ' Same rule as the upper side: all three channels move together or not at all.
             If SBinfR.Value > 0 And SBinfG.Value > 0 And SBinfB.Value > 0 Then
@@ -133,7 +133,7 @@ Public Class frmLandoltC
                 SBinfB.Value -= 1
                 coloreInferiore = Color.FromArgb(SBinfR.Value, SBinfG.Value, SBinfB.Value)
             End If
-        Else
+        ElseIf SBColoreInferiore.Value > tmpInf Then
             tmpInf = SBColoreInferiore.Value
             If SBinfR.Value < 255 And SBinfG.Value < 255 And SBinfB.Value < 255 Then
                 SBinfR.Value += 1
@@ -148,7 +148,7 @@ Public Class frmLandoltC
     Private Sub SBC_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) _
     Handles SBC.Scroll
 
-        If SBC.Value <= tmpC Then
+        If SBC.Value < tmpC Then
             tmpC = SBC.Value
             ' Same rule for the C colour.
             If SBcR.Value > 0 And SBcG.Value > 0 And SBcB.Value > 0 Then
@@ -157,7 +157,7 @@ Public Class frmLandoltC
                 SBcB.Value -= 1
                 coloreC = Color.FromArgb(SBcR.Value, SBcG.Value, SBcB.Value)
             End If
-        Else
+        ElseIf SBC.Value > tmpC Then
             tmpC = SBC.Value
             If SBcR.Value < 255 And SBcG.Value < 255 And SBcB.Value < 255 Then
                 SBcR.Value += 1
