@@ -475,9 +475,10 @@ Perckm:
                     sum3jt = Z1 + (sum3jt - Z1) * L2
 
                     LabstarPrevious = CVC.ColorSpace.ConvertXYZToLabstar(sObs, sum1jt, sum2jtInter, sum3jt, XRRB, YRRB, ZRRB)
-                    ' Contour points use 1 px per unit of a* and b*, offset by half a patch.
-                    xV = CSng(xc + LabstarPrevious.astar + (xLato / 2))
-                    yV = CSng(yc - LabstarPrevious.bstar + (yLato / 2))
+                    ' Contour points use xpasso px per JND units of a* and b*, as the patches do,
+                    ' offset by half a patch.
+                    xV = CSng(xc + LabstarPrevious.astar * xpasso / JND + (xLato / 2))
+                    yV = CSng(yc - LabstarPrevious.bstar * ypasso / JND + (yLato / 2))
 
                     If ix = 0 Then
                         punt0.X = xV

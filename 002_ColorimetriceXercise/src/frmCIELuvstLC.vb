@@ -503,7 +503,8 @@ Public Class frmCIELuvstLC
                         I2 = 420
                         Do While I1 <= I2
                             X = 0 : Y = 0 : Z = 0
-                            For j = I1 - 1 To I2
+                            j = I1 - 1
+                            Do
                                 j = j + 1
                                 ' Past the last index the sum starts again at 0, so a band can
                                 ' wrap round the ends of the spectrum.
@@ -535,21 +536,21 @@ Public Class frmCIELuvstLC
                                     Y1 = Ytilde
                                     Z1 = Ztilde
                                 Else
-                                    Exit For
+                                    Exit Do
                                 End If
 
-                            Next j
+                            Loop
 
-                            m = (Y2 - L1) / (Luvstar22.Lstar - L1)
+                            m = (L - L1) / (Luvstar22.Lstar - L1)
                             Xtilde = X1 + (Xtilde - X1) * m
                             Ytilde = Y1 + (Ytilde - Y1) * m
                             Ztilde = Z1 + (Ztilde - Z1) * m
 
                             Luvstar22 = CVC.ColorSpace.ConvertXYZToLuvstar(sObs, Xtilde, Ytilde, Ztilde, Xw, Yw, Zw)
                             ' The half-patch offset lines the outline up with the axes, which pass
-                            ' through patch centres.
-                            locXPatch = xc + Luvstar22.ustar + (Me.xLato / 2)
-                            locYPatch = yc - Luvstar22.vstar + (Me.yLato / 2)
+                            ' through patch centres; xpasso pixels per JND units, as for the patches.
+                            locXPatch = xc + Luvstar22.ustar * xpasso / JND + (Me.xLato / 2)
+                            locYPatch = yc - Luvstar22.vstar * ypasso / JND + (Me.yLato / 2)
 
                             ' The first boundary point is kept in u and v so the outline can be
                             ' closed back onto it after the loop.
