@@ -5,7 +5,7 @@ Imports System.Drawing.Drawing2D
 Partial Public Class frmCIEGraphics
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmCIEGraphics_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmCIEGraphics_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Monitor.AdjustForm(Me)
 
