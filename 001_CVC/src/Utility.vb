@@ -390,8 +390,8 @@ Public Class Utility
             newfrmColor.ShowXYZ = CBool(ShowXYZ)
 
             Input(Filenumber, ShowLABLUV)
-            If sSpectrumName <> "VOS XYZ" Or _
-                sSpectrumName <> "SS2 XYZ" Or _
+            If sSpectrumName <> "VOS XYZ" And _
+                sSpectrumName <> "SS2 XYZ" And _
                 sSpectrumName <> "SS10 XYZ" Then
                 Input(Filenumber, Showuv)
                 newfrmColor.ShowXYZ = CBool(ShowXYZ)
