@@ -226,13 +226,19 @@ Public Class frmDWlGraphics
             Zcmf(i) = d.Zcmf(i)
         Next
 
-        ' The closing values repeat sample 20 for "VOS" and sample 0 otherwise; this must agree
-        ' with the start index used in CalcolaOndaDominante.
-        If sObs = "VOS" Then
+        ' The closing values repeat the first sample that is not zero-padded (20 for "VOS XYZ", 30
+        ' for the fund observers) and sample 0 otherwise; this must agree with the start index used
+        ' in CalcolaOndaDominante.
+        If sObs = "VOS XYZ" Then
             WL(Npcmf) = WL(20)
             Xcmf(Npcmf) = Xcmf(20)
             Ycmf(Npcmf) = Ycmf(20)
             Zcmf(Npcmf) = Zcmf(20)
+        ElseIf sObs = "SS2 XYZ" Or sObs = "SS10 XYZ" Then
+            WL(Npcmf) = WL(30)
+            Xcmf(Npcmf) = Xcmf(30)
+            Ycmf(Npcmf) = Ycmf(30)
+            Zcmf(Npcmf) = Zcmf(30)
         Else
             WL(Npcmf) = WL(1)
             Xcmf(Npcmf) = Xcmf(0)
@@ -283,12 +289,14 @@ Public Class frmDWlGraphics
             m = (yQ - yN) / (xQ - xN)
             q = yN - xN * m
             Dim limiteinferiore As Integer = 0
-            If sObs = "VOS" Then
+            If sObs = "VOS XYZ" Then
                 limiteinferiore = 20
+            ElseIf sObs = "SS2 XYZ" Or sObs = "SS10 XYZ" Then
+                limiteinferiore = 30
             End If
             ' Segments are scanned in wavelength order, so crossing 0 is met on the earlier
             ' segment and crossing 1 on the later one; the code below relies on that order. For
-            ' "VOS" the scan starts at sample 20, the sample repeated as the closing point.
+            ' "VOS XYZ" (fund: 30) the scan starts at sample 20, the sample repeated as the closing point.
             For i = limiteinferiore To NpDC - 1
                 tot = Xcmf(i) + Ycmf(i) + Zcmf(i)
                 ' A sample whose X+Y+Z is zero keeps the previous x1 and y1, so that segment
