@@ -631,8 +631,8 @@ Public Class BMPGraphics
 
     Public Shared ReadOnly Property CMFBMP(ByVal IBMP As Bitmap, ByVal sObserver As String, ByVal bWlDotted As Boolean, ByVal MainWaveLengthColor As Color, ByVal ZeroLine As Single, ByVal ZeroLineColor As Color) As Bitmap
         Get
-            ' Uses the matrix returned for "CIE '31" as M; only its entries (0..2, 0..2) are read.
-            Return DrawCMF(IBMP, sObserver, Matrix.GetProjectionMatrix("CIE '31"), bWlDotted, MainWaveLengthColor, ZeroLine, ZeroLineColor)
+            ' The identity as M, indexed (0..2, 0..2) as DrawCMF reads it (the projection matrices are 1-based).
+            Return DrawCMF(IBMP, sObserver, New Single(,) {{1, 0, 0}, {0, 1, 0}, {0, 0, 1}}, bWlDotted, MainWaveLengthColor, ZeroLine, ZeroLineColor)
         End Get
     End Property
 
