@@ -90,7 +90,6 @@ Partial Class frmSpectra
         Me.RBWCMF.Size = New System.Drawing.Size(267, 22)
         Me.RBWCMF.TabIndex = 40
         Me.RBWCMF.Text = "Weighted Colour-matching-functions"
-        Me.RBWCMF.Visible = False
         '
         'ComboBoxOsservatore
         '

@@ -410,7 +410,15 @@ Public Class frmSpectra
     End Function
     Private Sub VisualizzaWeightedCMF()
 
+        ' The 10 nm weights as markers and their Lagrange interpolation (WCMFLI) as lines, once
+        ' Data enter has computed them.
         OffBMP = New Bitmap(PBSpectra.Width, PBSpectra.Height)
+        If Not WCMFLI(0).WaveLength Is Nothing Then
+            Dim LICMF As New struct_CMF(0)
+            LICMF.WaveLength = ConvertFSingleToInteger(WCMFLI(0).WaveLength)
+            LICMF.Xcmf = WCMFLI(0).Value : LICMF.Ycmf = WCMFLI(1).Value : LICMF.Zcmf = WCMFLI(2).Value
+            OffBMP = CMFBMP(OffBMP, WCMF, LICMF, MaxWB, MWL, 10, MWL)
+        End If
         OffGraph = PBSpectra.CreateGraphics
         OffGraph.Clear(BGC)
         OffGraph.DrawImage(OffBMP, 0, 0)
