@@ -285,6 +285,16 @@ Public Class ColourWindowJobsTests
         Next
     End Sub
 
+    Private Shared Function RedCurveAboveZero(ByVal Bmp As Bitmap) As Boolean
+        For y = 0 To Bmp.Height - 30
+            For x = 0 To Bmp.Width - 1 Step 2
+                Dim p = Bmp.GetPixel(x, y)
+                If p.A > 0 AndAlso p.R > 200 AndAlso p.G < 60 AndAlso p.B < 60 Then Return True
+            Next
+        Next
+        Return False
+    End Function
+
     <Fact>
     Public Sub SpectralDataWindowShowsAndSavesSpectraAndCMFs()
         StartPath.Main()
@@ -305,6 +315,8 @@ Public Class ColourWindowJobsTests
         CType(C(frm, "RBCMF"), RadioButton).Checked = True
         CType(C(frm, "ComboBoxOsservatore"), ComboBox).SelectedIndex = 0
         Click(frm, "ButtonVisualizza")
+        ' The plot shows xbar (red) too, not only a flat red line on the zero line.
+        Assert.True(RedCurveAboveZero(FieldOf(Of Bitmap)(frm, "OffBMP")))
         Dim sCmf = Path.Combine(sDir, "i5b-cmf.txt")
         ChooseFileWhenShown(Dlg, sCmf)
         Click(frm, "ButtonSaveF")
@@ -316,6 +328,7 @@ Public Class ColourWindowJobsTests
         ' 20 nm every second one (22).
         CType(C(frm, "RBWCMF"), RadioButton).Checked = True
         Click(frm, "ButtonVisualizza")
+        Assert.True(RedCurveAboveZero(FieldOf(Of Bitmap)(frm, "OffBMP")))
         Dim s10 = Path.Combine(sDir, "i5b-w10.txt")
         ChooseFileWhenShown(Dlg, s10)
         Click(frm, "ButtonS10")
