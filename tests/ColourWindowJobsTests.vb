@@ -249,7 +249,11 @@ Public Class ColourWindowJobsTests
         Assert.True(RGBw.Visible)
         Click(Col, "ButtonWTI")
         Dim WTI = StartPath.OpenForm(Of frmWTIndex)()
-        Assert.True(WTI.Visible)
+        ' x = 41.24 / 64.43 = 0.64007, y = 0.32997; D65 white (0.3127, 0.3290):
+        ' W = 21.26 + 800 (0.3127 - 0.64007) + 1700 (0.3290 - 0.32997) = -242.3,
+        ' T = 1000 (0.3127 - 0.64007) - 650 (0.3290 - 0.32997) = -326.7.
+        Assert.InRange(Num(WTI, "lblW"), -242.8, -241.8)
+        Assert.InRange(Num(WTI, "lblTW"), -327.2, -326.2)
         RGBw.Close() : WTI.Close()
 
         Dim sFile = Path.Combine(Path.GetTempPath(), "i5b-cie31.cvc")
