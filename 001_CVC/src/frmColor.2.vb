@@ -12,7 +12,7 @@ Partial Public Class frmColor
     ''' Load runs after InitializefrmColor, so sObs, XYZN, XYZC and rgbfct must already be set; all
     ''' three previews are built from them.
     ''' </summary>
-    Private Sub frmColor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmColor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Monitor.AdjustForm(Me)
 

@@ -1,7 +1,7 @@
 Partial Public Class frmDE
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmDE_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmDE_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Monitor.AdjustForm(Me)
         Me.ShowIcon = False
 
