@@ -284,7 +284,7 @@ Partial Class frmCIESystems
         Me.lblTv.Name = "lblTv"
         Me.lblTv.Size = New System.Drawing.Size(48, 24)
         Me.lblTv.TabIndex = 8
-        Me.lblTv.Text = "cab*"
+        Me.lblTv.Text = "b*"
         Me.lblTv.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lblSv
@@ -296,7 +296,7 @@ Partial Class frmCIESystems
         Me.lblSv.Name = "lblSv"
         Me.lblSv.Size = New System.Drawing.Size(49, 24)
         Me.lblSv.TabIndex = 7
-        Me.lblSv.Text = "hab*"
+        Me.lblSv.Text = "a*"
         Me.lblSv.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'txtTv
