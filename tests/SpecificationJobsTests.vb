@@ -1,0 +1,169 @@
+Imports CVC
+Imports ColorimetriceXercise
+
+''' <summary>
+''' The colour specification jobs: CIE systems, RGB systems, specification from spectra and ΔE.
+''' Hand computations were made in python from the built CVC2015.db (CMF CIE31, ILL_D65 at 1 nm,
+''' 360-780) with the CIE formulas.
+''' </summary>
+Public Class SpecificationJobsTests
+
+    Private Shared Function Ctl(Of T As Control)(ByVal frm As Form, ByVal sName As String) As T
+        Return CType(frm.Controls.Find(sName, True)(0), T)
+    End Function
+
+    Private Shared Function Num(ByVal frm As Form, ByVal sName As String) As Single
+        Return CSng(Ctl(Of Control)(frm, sName).Text)
+    End Function
+
+    ''' <summary>
+    ''' Clicks a button whose handler opens a modal window (ShowDialog or a MessageBox); a timer
+    ''' closes that window, which Close leaves undisposed, and it is returned to be read.
+    ''' </summary>
+    Private Shared Function ClickThroughDialog(ByVal btn As Button) As Form
+        Dim Dlg As Form = Nothing
+        Dim Tmr As New Timer With {.Interval = 100}
+        AddHandler Tmr.Tick, Sub()
+                                 Dlg = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                                 If Dlg Is Nothing Then Return
+                                 Tmr.Stop()
+                                 Dlg.Close()
+                             End Sub
+        Tmr.Start()
+        btn.PerformClick()
+        Tmr.Dispose()
+        Return Dlg
+    End Function
+
+    Private Shared Sub SetValues(ByVal frm As Form, ByVal sBoxes() As String, ByVal sValues() As String)
+        For i = 0 To sBoxes.Length - 1
+            Ctl(Of TextBox)(frm, sBoxes(i)).Text = sValues(i)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub CIESystemsLabUnderD65GivesSwatchAndColourWindow()
+        StartPath.Main()
+        StartPath.ClickMenu("Colour specification", "CIE systems")
+        Dim frm = StartPath.OpenForm(Of frmCIESystems)()
+        ' Load leaves CIE '31, D65 and L*a*b* chosen.
+        SetValues(frm, {"txtPv", "txtSv", "txtTv"}, {"50", "20", "-30"})
+        Ctl(Of Button)(frm, "ButtonDataEnter").PerformClick()
+        ' D65 white 95.047, 100, 108.883; L* 50 -> Y = 18.419; fx = 0.5018 -> X = 21.464; fz = 0.5718
+        ' -> Z = 40.465. sRGB primaries, gamma 2.2: linear 0.2107, 0.1543, 0.4021 -> 126, 109, 169.
+        Dim Swatch = Color.FromArgb(126, 109, 169).ToArgb()
+        Assert.Equal(Swatch, Ctl(Of PictureBox)(frm, "PBColor").BackColor.ToArgb())
+        Dim C = ClickThroughDialog(Ctl(Of Button)(frm, "ButtonOutput"))
+        Assert.InRange(Num(C, "lblXt"), 21.2, 21.6)
+        Assert.InRange(Num(C, "lblYBig"), 18.2, 18.6)
+        Assert.InRange(Num(C, "lblZt"), 40.3, 40.7)
+        ' x = X / (X + Y + Z) = 0.2671, y = 0.2292; u* = 13 L* (u' - u'n) = 4.551, v* = -47.347.
+        Assert.InRange(Num(C, "lblxch"), 0.267, 0.2672)
+        Assert.InRange(Num(C, "lblych"), 0.2291, 0.2293)
+        Assert.InRange(Num(C, "lblustar"), 4.54, 4.56)
+        Assert.InRange(Num(C, "lblvstar"), -47.36, -47.33)
+        ' The colour window's own swatches are painted by its Load.
+        Assert.Equal(Swatch, Ctl(Of PictureBox)(C, "PictureBoxColore1").BackColor.ToArgb())
+        C.Dispose()
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub RGBSystemsDataEnterFillsMonitorListAndOutputOpensColourWindow()
+        StartPath.Main()
+        StartPath.ClickMenu("Colour specification", "RGB systems")
+        Dim frm = StartPath.OpenForm(Of frmRGBSystems)()
+        Assert.Equal("D65", Ctl(Of ComboBox)(frm, "cmbIlluminant").Text)
+        SetValues(frm, {"txtPv", "txtSv", "txtTv"}, {"50", "20", "-30"})
+        Ctl(Of Button)(frm, "ButtonCalcola").PerformClick()
+        ' Same colour as in CIE systems: monitor R, G, B = 126, 109, 169 (sRGB monitor of the DB).
+        Dim LV = Ctl(Of ListView)(frm, "ListViewRGB")
+        Assert.Equal({"R 126", "G 109", "B 169"}, LV.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & " " & i.SubItems(1).Text).ToArray())
+        Assert.Equal(Color.FromArgb(126, 109, 169).ToArgb(), Ctl(Of PictureBox)(frm, "PictureBoxColore").BackColor.ToArgb())
+        Dim C = ClickThroughDialog(Ctl(Of Button)(frm, "ButtonColore"))
+        Assert.InRange(Num(C, "lblXt"), 21.2, 21.6)
+        Assert.InRange(Num(C, "lblYBig"), 18.2, 18.6)
+        Assert.InRange(Num(C, "lblZt"), 40.3, 40.7)
+        C.Dispose()
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ColorSpecificationIntegratesReflectanceAndLightSourceOfTheLists()
+        StartPath.Main()
+        StartPath.ClickMenu("Colour specification", "CIE colour specification from spectra")
+        Dim frm = StartPath.OpenForm(Of frmColorSpecification)()
+        ' Load computes the first light source (Incandescent). By hand: sum over 360-780 nm of
+        ' S(l) xbar, ybar, zbar, scaled to Y = 100 -> 110.4584, 100, 34.6124.
+        Dim C = ClickThroughDialog(Ctl(Of Button)(frm, "ButtonOutput"))
+        Assert.InRange(Num(C, "lblXt"), 110.45, 110.47)
+        Assert.InRange(Num(C, "lblZt"), 34.6, 34.62)
+        C.Dispose()
+        ' Reflectance TCS01 (the list's first) under D65: R (x100, 360-700 every 20 nm, cubic
+        ' Lagrange to 1 nm 360-780) -> sum R S xbar / sum S ybar = 32.9849, 29.7816, 24.5448.
+        Ctl(Of RadioButton)(frm, "RBCorpoOpaco").Checked = True
+        Assert.Equal("D65", Ctl(Of ComboBox)(frm, "cmbIlluminant").Text)
+        Ctl(Of Button)(frm, "ButtonVisualizza").PerformClick()
+        C = ClickThroughDialog(Ctl(Of Button)(frm, "ButtonOutput"))
+        Assert.InRange(Num(C, "lblXt"), 32.975, 32.995)
+        Assert.InRange(Num(C, "lblYBig"), 29.772, 29.792)
+        Assert.InRange(Num(C, "lblZt"), 24.535, 24.555)
+        C.Dispose()
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DeltaEOfLabPairsInTheDEWindow()
+        StartPath.Main()
+        StartPath.ClickMenu("Colour specification", "Colour difference (ΔE)")
+        Dim frm = StartPath.OpenForm(Of frmDeltaE)()
+        Dim Boxes = {"txtPv1", "txtSv1", "txtTv1", "txtPv2", "txtSv2", "txtTv2"}
+        Dim Results = {"lblCIE76", "lblCMC", "lblCIE94", "lblCIEDE00"}
+        SetValues(frm, Boxes, {"50", "0", "0", "50", "10", "0"})
+        Ctl(Of Button)(frm, "ButtonVisualizza").PerformClick()
+        ' ΔE*ab = 10; CMC(1:1): SC = 0.638 for the neutral standard -> 10 / 0.638 = 15.674;
+        ' CIE94: SC = 1 -> 10; CIEDE2000: a' = 1.4998 a -> ΔC' 14.998, SC 1.3375 -> 11.205.
+        Dim D = ClickThroughDialog(Ctl(Of Button)(frm, "ButtonShowDE"))
+        Assert.Equal({10.0, 15.674, 10.0, 11.205}, Results.Select(Function(s) Math.Round(CDbl(Num(D, s)), 3)).ToArray())
+        ' The D65 white shown by the DE window's Load.
+        Assert.Equal(0.3127F, Num(D, "lblxN"))
+        D.Dispose()
+        ' A pair of our own, 50, 20, -30 and 55, 15, -25 (formulas worked in python):
+        ' ΔE*ab 8.6603, CMC 5.6714, CIE94 5.7382, CIEDE2000 5.6366.
+        SetValues(frm, Boxes, {"50", "20", "-30", "55", "15", "-25"})
+        Ctl(Of Button)(frm, "ButtonVisualizza").PerformClick()
+        D = ClickThroughDialog(Ctl(Of Button)(frm, "ButtonShowDE"))
+        Assert.Equal({8.66, 5.671, 5.738, 5.637}, Results.Select(Function(s) Math.Round(CDbl(Num(D, s)), 3)).ToArray())
+        D.Dispose()
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ParametricFactorsAreSavedReadBackAndUsedByDeltaE()
+        StartPath.Main()
+        StartPath.ClickMenu("Colour specification", "Colour difference (ΔE)")
+        Dim frm = StartPath.OpenForm(Of frmDeltaE)()
+        Ctl(Of Button)(frm, "ButtonDESetting").PerformClick()
+        Dim Setting = StartPath.OpenForm(Of frmDESetting)()
+        Ctl(Of TextBox)(Setting, "txtCMCl").Text = "2"
+        Ctl(Of TextBox)(Setting, "txtCIEDE00kL").Text = "2,0"
+        ClickThroughDialog(Ctl(Of Button)(Setting, "cmdSave")).Dispose()
+        Setting.Close()
+        ' Read back from the database by the window the main menu opens.
+        StartPath.ClickMenu("Monitor", "ΔE parametric factors")
+        Setting = StartPath.OpenForm(Of frmDESetting)()
+        Assert.Equal({"2", "2"}, {Ctl(Of TextBox)(Setting, "txtCMCl").Text, Ctl(Of TextBox)(Setting, "txtCIEDE00kL").Text})
+        Setting.Close()
+        ' 50, 20, -30 / 55, 15, -25 with CMC 2:1 -> 4.0416 and CIEDE2000 kL = 2 -> 3.6999 (python).
+        SetValues(frm, {"txtPv1", "txtSv1", "txtTv1", "txtPv2", "txtSv2", "txtTv2"}, {"50", "20", "-30", "55", "15", "-25"})
+        Ctl(Of Button)(frm, "ButtonVisualizza").PerformClick()
+        Dim D = ClickThroughDialog(Ctl(Of Button)(frm, "ButtonShowDE"))
+        Assert.Equal({4.042, 3.7}, {Math.Round(CDbl(Num(D, "lblCMC")), 3), Math.Round(CDbl(Num(D, "lblCIEDE00")), 3)})
+        D.Dispose()
+        ' Closing the ΔE window writes the factors back to 1.
+        frm.Close()
+        Assert.Equal(1.0F, ColorSpace.DESetting.CMCl)
+        Assert.Equal(1.0F, ColorSpace.DESetting.CIEDE00kL)
+    End Sub
+
+End Class
