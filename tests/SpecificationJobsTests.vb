@@ -17,22 +17,40 @@ Public Class SpecificationJobsTests
     End Function
 
     ''' <summary>
-    ''' Clicks a button whose handler opens a modal window (ShowDialog or a MessageBox); a timer
-    ''' closes that window, which Close leaves undisposed, and it is returned to be read.
+    ''' Runs an action that opens a modal window (ShowDialog or a MessageBox); a timer closes that
+    ''' window, which Close leaves undisposed, and it is returned to be read. Given a file, the
+    ''' window is taken for Mono's file dialog: the name is typed and Open clicked.
     ''' </summary>
-    Private Shared Function ClickThroughDialog(ByVal btn As Button) As Form
+    Private Shared Function ThroughDialog(ByVal Act As Action, Optional ByVal sFile As String = Nothing) As Form
         Dim Dlg As Form = Nothing
         Dim Tmr As New Timer With {.Interval = 100}
         AddHandler Tmr.Tick, Sub()
                                  Dlg = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
                                  If Dlg Is Nothing Then Return
                                  Tmr.Stop()
-                                 Dlg.Close()
+                                 If sFile Is Nothing Then Dlg.Close() : Return
+                                 Dlg.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = sFile
+                                 Dlg.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
                              End Sub
         Tmr.Start()
-        btn.PerformClick()
+        Act()
         Tmr.Dispose()
         Return Dlg
+    End Function
+
+    Private Shared Function ClickThroughDialog(ByVal btn As Button) As Form
+        Return ThroughDialog(AddressOf btn.PerformClick)
+    End Function
+
+    ''' <summary>
+    ''' A reflectance file as Spectrum.ReadSpectrumFromFile reads it: the count, then "wavelength ,
+    ''' value" lines, here 380-780 nm every 10 nm, fractions (read as percent), a + b exp(-((l - c) / d)^2).
+    ''' </summary>
+    Private Shared Function ReflectanceFile(ByVal sName As String, ByVal a As Double, ByVal b As Double, ByVal c As Double, ByVal d As Double) As String
+        Dim sPath = IO.Path.Combine(IO.Path.GetTempPath(), "SpecificationJobsTests_" & sName & ".txt")
+        Dim Lines = Enumerable.Range(0, 41).Select(Function(i) String.Format(Globalization.CultureInfo.InvariantCulture, "{0} , {1:0.0000}", 380 + 10 * i, a + b * Math.Exp(-((380 + 10 * i - c) / d) ^ 2)))
+        IO.File.WriteAllLines(sPath, {"41"}.Concat(Lines))
+        Return sPath
     End Function
 
     Private Shared Sub SetValues(ByVal frm As Form, ByVal sBoxes() As String, ByVal sValues() As String)
@@ -136,6 +154,39 @@ Public Class SpecificationJobsTests
         Assert.Equal({8.66, 5.671, 5.738, 5.637}, Results.Select(Function(s) Math.Round(CDbl(Num(D, s)), 3)).ToArray())
         D.Dispose()
         frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SpectraFromTextFilesInColorSpecificationAndDeltaE()
+        StartPath.Main()
+        Dim sStandard = ReflectanceFile("standard", 0.2, 0.5, 470, 50)
+        Dim sBatch = ReflectanceFile("batch", 0.25, 0.45, 490, 60)
+        ' Cubic Lagrange to 1 nm 360-780 (extrapolated below 380) under D65, by hand (python):
+        ' standard 26.9027, 28.9613, 64.3634 -> L*a*b* 60.747, -2.519, -35.527;
+        ' batch 32.9510, 42.1635, 60.0446 -> 70.984, -23.681, -14.038.
+        StartPath.ClickMenu("Colour specification", "CIE colour specification from spectra")
+        Dim frm = StartPath.OpenForm(Of frmColorSpecification)()
+        Ctl(Of RadioButton)(frm, "RBCorpoOpaco").Checked = True
+        Dim Cmb = Ctl(Of ComboBox)(frm, "ComboBoxCorpoOpaco")
+        ThroughDialog(Sub() Cmb.SelectedItem = "From File ...", sStandard)
+        Ctl(Of Button)(frm, "ButtonVisualizza").PerformClick()
+        Dim C = ClickThroughDialog(Ctl(Of Button)(frm, "ButtonOutput"))
+        Assert.Equal({26.903, 28.961, 64.363}, {"lblXt", "lblYBig", "lblZt"}.Select(Function(s) Math.Round(CDbl(Num(C, s)), 3)).ToArray())
+        C.Dispose()
+        frm.Close()
+        ' The same two spectra as standard and batch of the ΔE window: ΔE*ab 31.850, CMC 23.494,
+        ' CIE94 21.751, CIEDE2000 18.977.
+        StartPath.ClickMenu("Colour specification", "Colour difference (ΔE)")
+        Dim frmD = StartPath.OpenForm(Of frmDeltaE)()
+        Ctl(Of RadioButton)(frmD, "RBFF").Checked = True
+        ThroughDialog(AddressOf Ctl(Of Button)(frmD, "ButtonFile").PerformClick, sStandard)
+        ThroughDialog(AddressOf Ctl(Of Button)(frmD, "ButtonFile").PerformClick, sBatch)
+        Ctl(Of Button)(frmD, "ButtonVisualizza").PerformClick()
+        Dim D = ClickThroughDialog(Ctl(Of Button)(frmD, "ButtonShowDE"))
+        Assert.Equal({31.85, 23.49, 21.75, 18.98}, {"lblCIE76", "lblCMC", "lblCIE94", "lblCIEDE00"}.Select(Function(s) Math.Round(CDbl(Num(D, s)), 2)).ToArray())
+        D.Dispose()
+        frmD.Close()
+        IO.File.Delete(sStandard) : IO.File.Delete(sBatch)
     End Sub
 
     <Fact>
