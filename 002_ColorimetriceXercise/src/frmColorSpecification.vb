@@ -983,7 +983,7 @@ ErrorHandler:
 
             ' Observers in this list get LMS output; all others get Lab/Luv and uv.
             Select Case sOss
-                Case "VOS XYZ", "Stockman-Sharpe", "fund CIE 2°", "Stockman-Sharpe 10°", "fund CIE 10°"
+                Case "VOS XYZ", "SS2 XYZ", "SS10 XYZ"
                     frm.ShowLMS = True
 
                 Case Else
@@ -1001,7 +1001,7 @@ ErrorHandler:
             frm.ShowLightSource = True
 
             Select Case sOss
-                Case "VOS XYZ", "Stockman-Sharpe", "fund CIE 2°", "Stockman-Sharpe 10°", "fund CIE 10°"
+                Case "VOS XYZ", "SS2 XYZ", "SS10 XYZ"
                     frm.ShowLMS = True
 
                 Case Else
