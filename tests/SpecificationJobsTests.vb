@@ -131,6 +131,22 @@ Public Class SpecificationJobsTests
     End Sub
 
     <Fact>
+    Public Sub ColorSpecificationGivesLMSForAFundamentalObserver()
+        StartPath.Main()
+        StartPath.ClickMenu("Colour specification", "CIE colour specification from spectra")
+        Dim frm = StartPath.OpenForm(Of frmColorSpecification)()
+        Ctl(Of ComboBox)(frm, "ComboBoxOsservatore").SelectedItem = "fund CIE 2°"
+        Ctl(Of RadioButton)(frm, "RBCorpoOpaco").Checked = True
+        Ctl(Of Button)(frm, "ButtonVisualizza").PerformClick()
+        Dim C = ClickThroughDialog(Ctl(Of Button)(frm, "ButtonOutput"))
+        ' The cone excitations are shown, and for these observers L + M = Y (ColorSpace).
+        Assert.True(Num(C, "lblL") > 1)
+        Assert.InRange(Num(C, "lblL") + Num(C, "lblM") - Num(C, "lblYBig"), -0.01, 0.01)
+        C.Dispose()
+        frm.Close()
+    End Sub
+
+    <Fact>
     Public Sub DeltaEOfLabPairsInTheDEWindow()
         StartPath.Main()
         StartPath.ClickMenu("Colour specification", "Colour difference (ΔE)")
