@@ -15,6 +15,7 @@ Public Class frmGammaTest
     Private Sub frmGammaTest_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Monitor.AdjustForm(Me)
         Me.ShowIcon = False
+        AddHandler ButtonOK.Click, AddressOf frmClose
         Dim H As Integer = PBRosso1.Height
         Even = True
         VR = Monitor.f.CurrentSettings.VerticalRefresh
