@@ -215,7 +215,7 @@ Public Class frmGammaEvaluation
                 ListViewRisultati.Items.Clear()
                 Dim item As ListViewItem
                 item = New ListViewItem
-                item.Text = "Rosso"
+                item.Text = "Red"
                 item.ForeColor = Color.Red
                 item.SubItems.Add(Gamma(0))
                 item.SubItems.Add(Gain(0))
@@ -224,7 +224,7 @@ Public Class frmGammaEvaluation
                 ListViewRisultati.Items.Add(item)
                 item = New ListViewItem
 
-                item.Text = "Verde"
+                item.Text = "Green"
                 item.ForeColor = Color.Green
                 item.SubItems.Add(Gamma(1))
                 item.SubItems.Add(Gain(1))
@@ -232,7 +232,7 @@ Public Class frmGammaEvaluation
                 ListViewRisultati.Items.Add(item)
 
                 item = New ListViewItem
-                item.Text = "Blu"
+                item.Text = "Blue"
                 item.ForeColor = Color.Blue
                 item.SubItems.Add(Gamma(2))
                 item.SubItems.Add(Gain(2))
@@ -240,7 +240,7 @@ Public Class frmGammaEvaluation
                 ListViewRisultati.Items.Add(item)
 
                 item = New ListViewItem
-                item.Text = "Bianco"
+                item.Text = "White"
                 item.SubItems.Add(Gamma(3))
                 item.SubItems.Add(Gain(3))
                 item.SubItems.Add(Offset(3))
@@ -378,7 +378,7 @@ Public Class frmGammaEvaluation
         ' unpainted.
         OffBmpMezza = New Bitmap(PBMezza.Width, PBMezza.Height)
         OffBmpMezza = Global.CVC.BMPGraphics.GammaLines(OffBmpMezza, Color.Black, Even)
-        ' Draws straight to the screen; PBMezza_Paint redraws only the bitmap when the control is
+        ' Draws straight to the screen; PBMezza_Paint redraws BGC and the bitmap when the control is
         ' invalidated.
         OffGraphMezza = PBMezza.CreateGraphics
         OffGraphMezza.Clear(BGC)
@@ -390,7 +390,7 @@ Public Class frmGammaEvaluation
         ByVal e As System.Windows.Forms.PaintEventArgs) Handles PBMezza.Paint
         If OffBmpMezza Is Nothing Then Exit Sub
         Dim graphM As Graphics = e.Graphics
-
+        graphM.Clear(BGC)
         graphM.DrawImage(OffBmpMezza, 0, 0)
     End Sub
 
