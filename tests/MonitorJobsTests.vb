@@ -174,6 +174,13 @@ Public Class MonitorJobsTests
                 Assert.Equal("Custom 1", CVC.Monitor.f.Type)
                 Assert.Equal(0.68F, CVC.Monitor.f.Phosphores.xRCIE31)
                 Assert.Equal(0.31F, CVC.Monitor.f.Phosphores.yRCIE31)
+                StartPath.ClickMenu("Monitor", "Monitor set-up")
+                Setup = StartPath.OpenForm(Of CVC.frmSetupMonitor)()
+                Assert.Equal("Custom 1", Find(Of ComboBox)(Setup, "ComboMonitor").Text)
+                Assert.Equal("0.68", Find(Of TextBox)(Setup, "txtxRCIE31").Text)
+                Assert.Equal("0.31", Find(Of TextBox)(Setup, "txtyRCIE31").Text)
+                Assert.Equal("0.64", Find(Of TextBox)(Setup, "txtxRCIE64").Text)
+                Find(Of Button)(Setup, "cmdCancel").PerformClick()
                 ' XYZ->RGB for R (0.68, 0.31), G (0.3, 0.6), B (0.15, 0.06), D65 white (0.3127,
                 ' 0.329), by hand: row R keeps sRGB's 3.2410 -1.5374 -0.4986 (it depends only on G,
                 ' B and white); row G -0.78880 1.72968 0.01840; row B 0.08283 -0.21536 1.04369.
