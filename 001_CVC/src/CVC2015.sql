@@ -40,7 +40,8 @@
 --                     F2, F7, F11: CIE FL 1 nm tables (CIE dataset 10.25039/CIE.DS.54hy6srn), 380-780 nm,
 --                     0-padded 360-379 nm. EE: equal energy, constant 100.
 --   [DAYLIGHT], [DAYLIGHT300]  CIE daylight components S0, S1, S2 (CIE 015; CIE dataset
---                     10.25039/CIE.DS.w7zunnny), 300-830 nm 5 nm, 107 rows each (same rows).
+--                     10.25039/CIE.DS.w7zunnny), 5 nm: [DAYLIGHT300] 300-830 nm (107 rows); [DAYLIGHT] the same
+--                     rows for 360-780 nm only (85 rows), the range its interpolation starts from.
 --   [ISD_LIST], [ISD50] [ISD55] [ISD65] [ISD75]  CIE D50, D55, D65, D75 relative SPDs, 300-830 nm 5 nm
 --                     (107 rows). D65 official table; D50/D55/D75 CIE 015 5 nm tables 300-780 nm, 0-padded
 --                     785-830 nm.
@@ -9556,18 +9557,6 @@ INSERT INTO [ILL_EE] VALUES
 (421,780,100);
 CREATE TABLE [DAYLIGHT] ([ID] INTEGER, [WaveLength] INTEGER, [S0] REAL, [S1] REAL, [S2] REAL);
 INSERT INTO [DAYLIGHT] VALUES
-(1,300,0.04,0.02,0),
-(2,305,3.02,2.26,1),
-(3,310,6,4.5,2),
-(4,315,17.8,13.45,3),
-(5,320,29.6,22.4,4),
-(6,325,42.45,32.2,6.25),
-(7,330,55.3,42,8.5),
-(8,335,56.3,41.3,8.15),
-(9,340,57.3,40.6,7.8),
-(10,345,59.55,41.1,7.25),
-(11,350,61.8,41.6,6.7),
-(12,355,61.65,39.8,6),
 (13,360,61.5,38,5.3),
 (14,365,65.15,40.2,5.7),
 (15,370,68.8,42.4,6.1),
@@ -9652,17 +9641,7 @@ INSERT INTO [DAYLIGHT] VALUES
 (94,765,58.15,-9.5,6.3),
 (95,770,68.6,-11.2,7.4),
 (96,775,66.8,-10.8,7.1),
-(97,780,65,-10.4,6.8),
-(98,785,65.5,-10.5,6.9),
-(99,790,66,-10.6,7),
-(100,795,63.5,-10.15,6.7),
-(101,800,61,-9.7,6.4),
-(102,805,57.15,-9,5.95),
-(103,810,53.3,-8.3,5.5),
-(104,815,56.1,-8.8,5.8),
-(105,820,58.9,-9.3,6.1),
-(106,825,60.4,-9.55,6.3),
-(107,830,61.9,-9.8,6.5);
+(97,780,65,-10.4,6.8);
 CREATE TABLE [DAYLIGHT300] ([ID] INTEGER, [WaveLength] INTEGER, [S0] REAL, [S1] REAL, [S2] REAL);
 INSERT INTO [DAYLIGHT300] VALUES
 (1,300,0.04,0.02,0),
