@@ -505,7 +505,7 @@ errorhandler:
         For i = 0 To 420
             a = 360 + i
             uu(i) = a
-            n = (359 + i) / 1000    'lunghezza d'onda
+            n = (360 + i) / 1000    'lunghezza d'onda
             cc2 = (Math.Exp(1 / (n * zenit))) - 1 'calcolo planckiano
             D = (1 / (n ^ 5)) / cc2
 
@@ -599,9 +599,8 @@ errorhandler:
                 End If
             End If
         Loop
-        ' CInt rounds to the nearest value itself, so adding 0.5 first moves most results up one
-        ' kelvin. For example, 6503.2 becomes 6503.7, then 6504.
-        TC = CInt(TC + 0.5)
+        ' Rounded half up to whole kelvin, as the Fortran INT(TC + 0.5) did: 6503.2 gives 6503.
+        TC = Int(TC + 0.5)
         'definizione limite superiore 
 
         If TC > 25000 Then
@@ -782,9 +781,9 @@ errorhandler:
         ' order 0..13 so the averages at 7 and 13 cover exactly the first 8 and all 14.
         Ra = Ra + Ri
 
-        ' For example, a sum of 652 over 8 samples gives 81.5 + 0.5 = 82.
-        If nbox = 7 Then CRI = CInt(Ra / (7 + 1) + 0.5)
-        If nbox = 13 Then CRIall = CInt(Ra / (13 + 1) + 0.5)
+        ' Rounded half up: a sum of 652 over 8 samples gives 81.5 -> 82, and 64.2 gives 64.
+        If nbox = 7 Then CRI = Int(Ra / (7 + 1) + 0.5)
+        If nbox = 13 Then CRIall = Int(Ra / (13 + 1) + 0.5)
 
         'calcolo deltaRip colonna con adattamento cromatico
         Dim rd As Single = dr / dt
@@ -812,8 +811,8 @@ errorhandler:
 
         Rap = Rap + Rip
 
-        If nbox = 7 Then CRIp = CInt(Rap / (7 + 1) + 0.5)
-        If nbox = 13 Then CRIpall = CInt(Rap / (13 + 1) + 0.5)
+        If nbox = 7 Then CRIp = Int(Rap / (7 + 1) + 0.5)
+        If nbox = 13 Then CRIpall = Int(Rap / (13 + 1) + 0.5)
 
         listitem = New ListViewItem
         listitem.Text = spn
