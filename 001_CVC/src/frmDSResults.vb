@@ -184,9 +184,10 @@ Public Class frmDSResults
 
             ab(cB) = 0
             ' Indices 0–32 are 300–460 nm on the Sn grid, and SampleQ must share that grid. ab(cB)
-            ' is the excitation that scales the fluorescent term of BetaT.
+            ' is the excitation that scales the fluorescent term of BetaT, an integral over 5 nm
+            ' steps like every other sum here.
             For iL = 0 To 32
-                ab(cB) = ab(cB) + Sn.Value(iL) * SampleQ(cB).Value(iL)
+                ab(cB) = ab(cB) + Sn.Value(iL) * SampleQ(cB).Value(iL) * 5
             Next
         Next cB
 
