@@ -86,6 +86,9 @@ Public Class frmBlackbodyDaylight
             ButtonSaveDL.Visible = True
             CalcoloSpettroDaylight()
         End If
+        ' Under Mono the CreateGraphics drawing made here is lost, so the box is also repainted
+        ' from OffBmpIll by its Paint handler.
+        PBSpectra.Invalidate()
     End Sub
     Private Sub CalcolaBlackBody()
         Dim LMIN As Integer
@@ -147,7 +150,8 @@ Public Class frmBlackbodyDaylight
         ' A new bitmap is made for each black body computation. VisualizzaDaylight then draws onto
         ' this same bitmap.
         OffBmpIll = New Bitmap(PBSpectra.Width, PBSpectra.Height)
-        OffBmpIll = BMPGraphics.Spectrum200To1000(OffBmpIll, Nothing, Color.White, Color.White, CBBLI, Color.Red, Color.LightGray, Color.Gray, ZEROLINE, MWL)
+        ' Drawn on the MaxH scale of the label, the reference lines and the daylight curve.
+        OffBmpIll = BMPGraphics.Spectrum200To1000(OffBmpIll, Nothing, Color.White, Color.White, CBBLI, Color.Red, MaxH, Color.LightGray, Color.Gray, ZEROLINE, MWL)
         offg = Graphics.FromImage(OffBmpIll)
         MaxWLength = 1000
         MaxH = 300.0F 'valore corrispondente all'altezza massima (Pixel).
