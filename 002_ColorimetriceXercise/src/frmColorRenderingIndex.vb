@@ -1192,6 +1192,9 @@ errorhandler:
 
         'disegna riflessione corrente
         offgraph.DrawImage(PatchMPBMP(CurrentMPn), 0, 0)
+        ' Under Mono a CreateGraphics drawing made during a long handler (Data enter) is lost, so
+        ' the picture box is also repainted from the kept bitmap by PBGR_Paint.
+        PBGR.Invalidate()
 
         'crea il colore
         Dim MyColor As Color
