@@ -334,6 +334,16 @@ Public Class LightJobsTests
         Assert.Equal(2.41, Bb.Value(480) / 100, 2)
         Assert.Equal(0.147, Bb.Value(100) / 100, 3)
         Assert.False(C(Of Button)(frm, "ButtonSaveDL").Visible)     ' no daylight below 4000 K
+        ' The plot's top is 300 (lblMaxIll), 800 nm across: the red curve passes where the 560 nm
+        ' and value-100 reference lines cross, and reaches 241 at 780 nm.
+        Dim Plot As Bitmap = Field(frm, "OffBmpIll")
+        Dim W = Plot.Width, H = Plot.Height
+        Dim Red = Function(x As Double, v As Double) Enumerable.Range(-3, 7).Any(Function(d) Enumerable.Range(-3, 7).Any(Function(d2)
+                                                                                                                      Dim p = Plot.GetPixel(CInt(x) + d, CInt(H - v * (H - 10) / 300 - 10) + d2)
+                                                                                                                      Return p.R > 150 AndAlso p.G < 80
+                                                                                                                  End Function))
+        Assert.True(Red(W - 440 * W / 800, 100))
+        Assert.True(Red(W - 220 * W / 800 - 2, 241.1))
 
         TcBox.Value = 6504
         C(Of Button)(frm, "ButtonVisualizza").PerformClick()
