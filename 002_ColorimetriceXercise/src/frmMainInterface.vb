@@ -13,12 +13,9 @@ Public Class frmMainInterface
         Me.Text = "Colorimetric eXercise"
         Me.ClientSize = New Size(900, 560)
         Me.StartPosition = FormStartPosition.CenterScreen
-        ' Blank placeholders, except images 21 and 22: frmColorRenderingIndex's back and forward
-        ' arrows, drawn here.
+        ' Blank placeholders; images 21 and 22 are frmColorRenderingIndex's back and forward arrows.
         For i As Integer = 0 To 22
-            Dim Img As New Bitmap(16, 16)
-            If i >= 21 Then Graphics.FromImage(Img).FillPolygon(Brushes.Black, If(i = 21, {New Point(12, 2), New Point(12, 14), New Point(4, 8)}, {New Point(4, 2), New Point(4, 14), New Point(12, 8)}))
-            ImageList1.Images.Add(Img)
+            ImageList1.Images.Add(New Bitmap(16, 16))
         Next
         OpenFileDialog1.Filter = "CVC files (*.cvc)|*.cvc"
 
