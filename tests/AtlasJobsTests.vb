@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports ColorimetriceXercise
 
 ''' <summary>
@@ -7,23 +6,6 @@ Imports ColorimetriceXercise
 ''' </summary>
 Public Class AtlasJobsTests
 
-    Private Shared Function Find(Of T As Control)(ByVal frm As Form, ByVal sName As String) As T
-        Return CType(frm.Controls.Find(sName, True).Single(), T)
-    End Function
-
-    ''' <summary>
-    ''' Clicks a patch as the mouse would: raises its Click event, then returns the colour window
-    ''' the click opened (Nothing if none).
-    ''' </summary>
-    Private Shared Function ClickPatch(ByVal frm As Form, ByVal sName As String) As CVC.frmColor
-        Dim n As Integer = Application.OpenForms.OfType(Of CVC.frmColor).Count()
-        Dim Pic As PictureBox = Find(Of PictureBox)(frm, sName)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Pic, New Object() {EventArgs.Empty})
-        Application.DoEvents()
-        If Application.OpenForms.OfType(Of CVC.frmColor).Count() = n Then Return Nothing
-        Return Application.OpenForms.OfType(Of CVC.frmColor).Last()
-    End Function
-
     ''' <summary>
     ''' The hue-circle picture as shown; True if column x holds colour C between rows y0 and y1.
     ''' </summary>
@@ -31,10 +13,6 @@ Public Class AtlasJobsTests
         Dim Bmp As New Bitmap(Angle.Width, Angle.Height)
         Angle.DrawToBitmap(Bmp, New Rectangle(0, 0, Angle.Width, Angle.Height))
         Return Enumerable.Range(y0, y1 - y0 + 1).Any(Function(y) Bmp.GetPixel(x, y).ToArgb() = C.ToArgb())
-    End Function
-
-    Private Shared Function Num(ByVal frm As Form, ByVal sName As String) As Double
-        Return CDbl(Find(Of TextBox)(frm, sName).Text)
     End Function
 
     <Fact>

@@ -9,70 +9,22 @@ Imports CVC
 ''' </summary>
 Public Class ColourWindowJobsTests
 
-    Private Shared Function C(ByVal frm As Form, ByVal sName As String) As Control
-        Return frm.Controls.Find(sName, True)(0)
-    End Function
-
-    Private Shared Sub SetText(ByVal frm As Form, ByVal ParamArray NamesAndValues() As String)
-        For i = 0 To NamesAndValues.Length - 1 Step 2
-            C(frm, NamesAndValues(i)).Text = NamesAndValues(i + 1)
-        Next
-    End Sub
-
     Private Shared Sub Click(ByVal frm As Form, ByVal sButton As String)
-        CType(C(frm, sButton), Button).PerformClick()
+        Find(Of Button)(frm, sButton).PerformClick()
         Application.DoEvents()
     End Sub
-
-    Private Shared Function Num(ByVal frm As Form, ByVal sName As String) As Double
-        Return Double.Parse(C(frm, sName).Text.TrimEnd("°"c), Globalization.CultureInfo.InvariantCulture)
-    End Function
-
-    ''' <summary>
-    ''' Runs Act on the first window matching Match once it is shown, then closes that window, so a
-    ''' modal window (ShowDialog, MessageBox, file dialog) opened by the next call returns.
-    ''' Act should only read values; asserting happens after the modal call returns.
-    ''' </summary>
-    Private Shared Sub WhenShown(ByVal Match As Func(Of Form, Boolean), Optional ByVal Act As Action(Of Form) = Nothing)
-        Dim Tm As New Timer With {.Interval = 100}
-        AddHandler Tm.Tick, Sub()
-                                Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Visible AndAlso Match(x))
-                                If f Is Nothing Then Return
-                                Tm.Stop()
-                                Try
-                                    If Act IsNot Nothing Then Act(f)
-                                Catch
-                                End Try
-                                f.Close()
-                            End Sub
-        Tm.Start()
-    End Sub
-
-    Private Shared Function IsType(Of T As Form)() As Func(Of Form, Boolean)
-        Return Function(f) TypeOf f Is T
-    End Function
-
-    Private Shared Function IsMessageBox() As Func(Of Form, Boolean)
-        Return Function(f) f.GetType().Name = "MessageBoxForm"
-    End Function
 
     ''' <summary>
     ''' Picks sPath in the file dialog Dialog (as a user would, FileOk is raised) once the dialog
     ''' opened by the next call is shown, then closes the dialog.
     ''' </summary>
     Private Shared Sub ChooseFileWhenShown(ByVal Dialog As FileDialog, ByVal sPath As String)
-        WhenShown(Function(f) f.GetType().Namespace = "System.Windows.Forms" AndAlso f.GetType().Name <> "MessageBoxForm",
+        WhenShown(Function(f) f.GetType().Namespace = "System.Windows.Forms" AndAlso Not IsMessageBox(f),
                   Sub(f)
                       Dialog.FileName = sPath
                       GetType(FileDialog).GetMethod("OnFileOk", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Dialog, {New ComponentModel.CancelEventArgs()})
                   End Sub)
     End Sub
-
-    Private Shared Function FieldOf(Of T)(ByVal Owner As Object, ByVal sName As String) As T
-        Dim tp As Type = If(TypeOf Owner Is Type, CType(Owner, Type), Owner.GetType())
-        Dim fi = tp.GetField(sName, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.Static)
-        Return CType(fi.GetValue(If(TypeOf Owner Is Type, Nothing, Owner)), T)
-    End Function
 
     ''' <summary>
     ''' Opens the dominant wavelength job, types neutral and sample, clicks "Compute and show" and
@@ -81,14 +33,14 @@ Public Class ColourWindowJobsTests
     Private Shared Function DominantWavelength(ByVal iObserver As Integer, ByVal xn As String, ByVal yn As String, ByVal x As String, ByVal y As String) As Dictionary(Of String, String)
         StartPath.ClickMenu("Colour specification", "Dominant wavelength and purity")
         Dim frm = StartPath.OpenForm(Of frmDominantWavelength)()
-        CType(C(frm, "ComboBoxOsservatore"), ComboBox).SelectedIndex = iObserver
-        SetText(frm, "txtxN", xn, "txtyN", yn, "txtxC", x, "txtyC", y)
+        Find(Of ComboBox)(frm, "ComboBoxOsservatore").SelectedIndex = iObserver
+        SetText(frm, {"txtxN", "txtyN", "txtxC", "txtyC"}, {xn, yn, x, y})
         Dim R As New Dictionary(Of String, String)
-        WhenShown(IsType(Of frmDWlGraphics)(), Sub(g)
-                                                   For Each s In {"txtOD1", "txtCOD1", "txtPE1", "txtPC1", "txtxOD1", "txtyOD1"}
-                                                       R(s) = C(g, s).Text
-                                                   Next
-                                               End Sub)
+        WhenShown(Of frmDWlGraphics)(Sub(g)
+                                         For Each s In {"txtOD1", "txtCOD1", "txtPE1", "txtPC1", "txtxOD1", "txtyOD1"}
+                                             R(s) = Find(Of Control)(g, s).Text
+                                         Next
+                                     End Sub)
         Click(frm, "ButtonCalcola")
         frm.Close()
         Return R
@@ -140,27 +92,27 @@ Public Class ColourWindowJobsTests
         Dim Values As New Dictionary(Of String, String)
         Dim ReadColour As Action(Of Form) = Sub(g)
                                                  For Each s In {"lblXt", "lblYBig", "lblZt", "lblL", "lblM", "lblS"}
-                                                     Values(s) = C(g, s).Text
+                                                     Values(s) = Find(Of Control)(g, s).Text
                                                  Next
                                              End Sub
         ' VOS, X'Y'Z' 30, 50, 20 -> Smith-Pokorny: L = 0.15516*30 + 0.54308*50 - 0.03287*20 = 31.1514,
         ' M = -0.15516*30 + 0.45692*50 + 0.03287*20 = 18.8486, S = 0.01608*20 = 0.3216.
-        CType(C(frm, "cmbObserver"), ComboBox).SelectedIndex = 0
-        SetText(frm, "txtPv", "30", "txtSv", "50", "txtTv", "20")
+        Find(Of ComboBox)(frm, "cmbObserver").SelectedIndex = 0
+        SetText(frm, {"txtPv", "txtSv", "txtTv"}, {"30", "50", "20"})
         Click(frm, "ButtonDataEnter")
-        WhenShown(IsType(Of frmColor)(), ReadColour)
+        WhenShown(Of frmColor)(ReadColour)
         Click(frm, "ButtonOutput")
         Assert.Equal(31.1514, CDbl(Values("lblL")), 3)
         Assert.Equal(18.8486, CDbl(Values("lblM")), 3)
         Assert.Equal(0.3216, CDbl(Values("lblS")), 3)
         ' Input LMS for fund 2° and 10°: LMS -> XYZ -> LMS must give the typed values back.
         For Each iObs In {1, 2}
-            CType(C(frm, "cmbObserver"), ComboBox).SelectedIndex = iObs
-            CType(C(frm, "RBLMS"), RadioButton).Checked = True
-            SetText(frm, "txtPv", "40", "txtSv", "35", "txtTv", "20")
+            Find(Of ComboBox)(frm, "cmbObserver").SelectedIndex = iObs
+            Find(Of RadioButton)(frm, "RBLMS").Checked = True
+            SetText(frm, {"txtPv", "txtSv", "txtTv"}, {"40", "35", "20"})
             Click(frm, "ButtonDataEnter")
             Values.Clear()
-            WhenShown(IsType(Of frmColor)(), ReadColour)
+            WhenShown(Of frmColor)(ReadColour)
             Click(frm, "ButtonOutput")
             Assert.Equal(40, CDbl(Values("lblL")), 2)
             Assert.Equal(35, CDbl(Values("lblM")), 2)
@@ -174,8 +126,8 @@ Public Class ColourWindowJobsTests
         StartPath.Main()
         StartPath.ClickMenu("Colour specification", "Transformation matrix (new primaries)")
         Dim frm = StartPath.OpenForm(Of frmMatrix)()
-        CType(C(frm, "ComboBoxOsservatore"), ComboBox).SelectedIndex = 0
-        SetText(frm, "txtAx", "0.64", "txtAy", "0.33", "txtBx", "0.30", "txtBy", "0.60", "txtCx", "0.15", "txtCy", "0.06", "txtxW", "0.3127", "txtyW", "0.3290")
+        Find(Of ComboBox)(frm, "ComboBoxOsservatore").SelectedIndex = 0
+        SetText(frm, {"txtAx", "txtAy", "txtBx", "txtBy", "txtCx", "txtCy", "txtxW", "txtyW"}, {"0.64", "0.33", "0.30", "0.60", "0.15", "0.06", "0.3127", "0.3290"})
         Click(frm, "ButtonCalcola")
         ' The sRGB (IEC 61966-2-1) XYZ -> RGB matrix.
         Dim Expected = {3.241, -1.537, -0.499, -0.969, 1.876, 0.042, 0.056, -0.204, 1.057}
@@ -183,7 +135,7 @@ Public Class ColourWindowJobsTests
         For i = 0 To 8
             Assert.Equal(Expected(i), Num(frm, Names(i)), 2)
         Next
-        Dim Lum = C(frm, "lblEquation").Text.Split({"*A+", "*B+", "*C"}, StringSplitOptions.RemoveEmptyEntries).Select(Function(s) Double.Parse(s, Globalization.CultureInfo.InvariantCulture)).ToArray()
+        Dim Lum = Find(Of Control)(frm, "lblEquation").Text.Split({"*A+", "*B+", "*C"}, StringSplitOptions.RemoveEmptyEntries).Select(Function(s) Double.Parse(s, Globalization.CultureInfo.InvariantCulture)).ToArray()
         Assert.Equal(0.2126, Lum(0), 3)
         Assert.Equal(0.7152, Lum(1), 3)
         Assert.Equal(0.0722, Lum(2), 3)
@@ -217,7 +169,7 @@ Public Class ColourWindowJobsTests
     ''' does and returns the reopened window.
     ''' </summary>
     Private Shared Function SaveAndReopen(ByVal Col As frmColor, ByVal sFile As String) As frmColor
-        WhenShown(IsMessageBox())
+        WhenShown(AddressOf IsMessageBox)
         Col.SaveCVCFile(sFile)
         Utility.OpenCVCFile(sFile)
         Dim Reopened = StartPath.OpenForm(Of frmColor)()
@@ -238,10 +190,10 @@ Public Class ColourWindowJobsTests
         Assert.Equal(53.2, LabShown, 0)
         ' The graph window's and the colour window's Load hook their back buttons.
         Dim GraphClosedByBack As Boolean
-        WhenShown(IsType(Of frmCIEGraphics)(), Sub(g)
-                                                   AddHandler g.FormClosing, Sub() GraphClosedByBack = True
-                                                   CType(C(g, "ButtonOK"), Button).PerformClick()
-                                               End Sub)
+        WhenShown(Of frmCIEGraphics)(Sub(g)
+                                         AddHandler g.FormClosing, Sub() GraphClosedByBack = True
+                                         Find(Of Button)(g, "ButtonOK").PerformClick()
+                                     End Sub)
         Click(Col, "ButtonDiagrammi")
         Assert.True(GraphClosedByBack)
         Click(Col, "ButtonMRGB")
@@ -259,7 +211,7 @@ Public Class ColourWindowJobsTests
         Dim sFile = Path.Combine(Path.GetTempPath(), "i5b-cie31.cvc")
         Dim Reopened = SaveAndReopen(Col, sFile)
         For Each s In {"lblXt", "lblYBig", "lblZt", "lblLstar", "lblastar", "lblbstar", "lbluap", "lblvap"}
-            Assert.Equal(C(Col, s).Text, C(Reopened, s).Text)
+            Assert.Equal(Find(Of Control)(Col, s).Text, Find(Of Control)(Reopened, s).Text)
         Next
         Reopened.Close()
         Click(Col, "ButtonOK")
@@ -281,9 +233,9 @@ Public Class ColourWindowJobsTests
             Dim sFile = Path.Combine(Path.GetTempPath(), "i5b-lms.cvc")
             Dim Reopened = SaveAndReopen(Col, sFile)
             For Each s In {"lblXt", "lblYBig", "lblZt", "lblL", "lblM", "lblS"}
-                Assert.Equal(C(Col, s).Text, C(Reopened, s).Text)
+                Assert.Equal(Find(Of Control)(Col, s).Text, Find(Of Control)(Reopened, s).Text)
             Next
-            Assert.True(C(Reopened, "PLMS").Visible)
+            Assert.True(Find(Of Control)(Reopened, "PLMS").Visible)
             Reopened.Close() : Col.Close()
             File.Delete(sFile)
         Next
@@ -304,10 +256,10 @@ Public Class ColourWindowJobsTests
         StartPath.Main()
         StartPath.ClickMenu("Light", "Spectral data and weighted CMF")
         Dim frm = StartPath.OpenForm(Of frmSpectra)()
-        Dim Dlg = FieldOf(Of SaveFileDialog)(frm, "_SaveFileDialog1")
+        Dim Dlg = Field(Of SaveFileDialog)(frm, "_SaveFileDialog1")
         Dim sDir = Path.GetTempPath()
         ' Illuminant D65, saved at 1 nm: 421 values, 100 at 560 nm (normalisation point).
-        CType(C(frm, "cmbIlluminant"), ComboBox).Text = "D65"
+        Find(Of ComboBox)(frm, "cmbIlluminant").Text = "D65"
         Click(frm, "ButtonVisualizza")
         Dim sIll = Path.Combine(sDir, "i5b-d65.txt")
         ChooseFileWhenShown(Dlg, sIll)
@@ -316,11 +268,11 @@ Public Class ColourWindowJobsTests
         Assert.Equal("421", Lines(0).Trim())
         Assert.Equal(100, Double.Parse(Lines(201).Split(","c)(1), Globalization.CultureInfo.InvariantCulture), 1)
         ' CIE '31 CMFs at 1 nm: 471 rows; ybar(555) = 1.
-        CType(C(frm, "RBCMF"), RadioButton).Checked = True
-        CType(C(frm, "ComboBoxOsservatore"), ComboBox).SelectedIndex = 0
+        Find(Of RadioButton)(frm, "RBCMF").Checked = True
+        Find(Of ComboBox)(frm, "ComboBoxOsservatore").SelectedIndex = 0
         Click(frm, "ButtonVisualizza")
         ' The plot shows xbar (red) too, not only a flat red line on the zero line.
-        Assert.True(RedCurveAboveZero(FieldOf(Of Bitmap)(frm, "OffBMP")))
+        Assert.True(RedCurveAboveZero(Field(Of Bitmap)(frm, "OffBMP")))
         Dim sCmf = Path.Combine(sDir, "i5b-cmf.txt")
         ChooseFileWhenShown(Dlg, sCmf)
         Click(frm, "ButtonSaveF")
@@ -330,9 +282,9 @@ Public Class ColourWindowJobsTests
         ' Weighted CMF, CIE '31 under D65: the weighted ybar sums to 100 (Y of the white), and
         ' the weighted xbar and zbar to the white's X = 95.04 and Z = 108.88; 10 nm gives 43 rows,
         ' 20 nm every second one (22).
-        CType(C(frm, "RBWCMF"), RadioButton).Checked = True
+        Find(Of RadioButton)(frm, "RBWCMF").Checked = True
         Click(frm, "ButtonVisualizza")
-        Assert.True(RedCurveAboveZero(FieldOf(Of Bitmap)(frm, "OffBMP")))
+        Assert.True(RedCurveAboveZero(Field(Of Bitmap)(frm, "OffBMP")))
         Dim s10 = Path.Combine(sDir, "i5b-w10.txt")
         ChooseFileWhenShown(Dlg, s10)
         Click(frm, "ButtonS10")
@@ -349,8 +301,8 @@ Public Class ColourWindowJobsTests
         ' "wavelength , value" lines), 400-700 nm at 10 nm, peak 0.8 at 550 nm -> 80 %.
         Dim sSpec = Path.Combine(sDir, "i5b-spectrum.txt")
         File.WriteAllLines(sSpec, {"31"}.Concat(Enumerable.Range(0, 31).Select(Function(i) (400 + 10 * i) & " , " & (0.8 - Math.Abs(i - 15) * 0.04).ToString(Globalization.CultureInfo.InvariantCulture))).ToArray())
-        CType(C(frm, "RBFile"), RadioButton).Checked = True
-        ChooseFileWhenShown(FieldOf(Of OpenFileDialog)(GetType(CVCCommonRoutines), "_OpenFileDiag"), sSpec)
+        Find(Of RadioButton)(frm, "RBFile").Checked = True
+        ChooseFileWhenShown(Field(Of OpenFileDialog)(GetType(CVCCommonRoutines), "_OpenFileDiag"), sSpec)
         Click(frm, "ButtonOpenF")
         Click(frm, "ButtonVisualizza")
         Assert.Equal(80, Num(frm, "lblMaxSpectra"), 0)

@@ -1,5 +1,4 @@
 Imports ColorimetriceXercise
-Imports System.Reflection
 Imports DORVOVIK
 
 ''' <summary>
@@ -10,63 +9,6 @@ Imports DORVOVIK
 Public Class LightJobsTests
 
     Private Shared ReadOnly Dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "LightJobsTests")
-
-    Private Shared Function C(Of T As Control)(ByVal frm As Control, ByVal sName As String) As T
-        Return CType(frm.Controls.Find(sName, True)(0), T)
-    End Function
-
-    Private Shared Function Field(ByVal o As Object, ByVal sName As String) As Object
-        Return o.GetType().GetField(sName, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)
-    End Function
-
-    Private Shared Function AllControls(ByVal c0 As Control) As List(Of Control)
-        Dim All As New List(Of Control)
-        Dim Q As New Queue(Of Control)({c0})
-        While Q.Count > 0
-            Dim c1 = Q.Dequeue()
-            All.Add(c1)
-            For Each ch As Control In c1.Controls
-                Q.Enqueue(ch)
-            Next
-        End While
-        Return All
-    End Function
-
-    ''' <summary>
-    ''' Runs act on the next window of type T once it is shown (a ShowDialog the next click opens),
-    ''' then closes it. act only reads; the asserts come after the click returns.
-    ''' </summary>
-    Private Shared Sub WhenShown(Of T As Form)(ByVal act As Action(Of T))
-        Dim Tm As New Timer With {.Interval = 200}
-        AddHandler Tm.Tick, Sub()
-                                Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                                If f Is Nothing Then Exit Sub
-                                Tm.Stop() : Tm.Dispose()
-                                Try
-                                    act(f)
-                                Catch
-                                End Try
-                                f.Close()
-                            End Sub
-        Tm.Start()
-    End Sub
-
-    ''' <summary>
-    ''' Answers the next Open/Save file dialog (Mono's DialogForm) with sPath, as a user would:
-    ''' types the name and presses Open or Save.
-    ''' </summary>
-    Private Shared Sub AnswerFileDialog(ByVal sPath As String)
-        Dim Tm As New Timer With {.Interval = 200}
-        AddHandler Tm.Tick, Sub()
-                                Dim Dlg = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = "DialogForm" AndAlso x.Visible)
-                                If Dlg Is Nothing Then Exit Sub
-                                Tm.Stop() : Tm.Dispose()
-                                Dim All = AllControls(Dlg)
-                                All.OfType(Of ComboBox).Where(Function(x) x.GetType() Is GetType(ComboBox)).Last().Text = sPath
-                                All.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Save" OrElse b.Text.Replace("&", "") = "Open").PerformClick()
-                            End Sub
-        Tm.Start()
-    End Sub
 
     ''' <summary>
     ''' Writes a spectrum in the text format ReadSpectrumFromFile reads (count, then "wl , value"),
@@ -96,13 +38,13 @@ Public Class LightJobsTests
         StartPath.ClickMenu("Colour specification", "Chromaticity diagrams")
         Dim frm = StartPath.OpenForm(Of frmChromaticityDiagram)()
         For Each s In {"CB1", "CB2", "CB3", "CB4"}
-            C(Of CheckBox)(frm, s).Checked = True
+            Find(Of CheckBox)(frm, s).Checked = True
         Next
-        C(Of TextBox)(frm, "txtPv").Text = "0.3127" : C(Of TextBox)(frm, "txtSv").Text = "0.3290"
+        Find(Of TextBox)(frm, "txtPv").Text = "0.3127" : Find(Of TextBox)(frm, "txtSv").Text = "0.3290"
         Dim Pictures As New List(Of String)
         For Each i In {1, 2, 3, 4, 5, 6, 7, 9, 10, 11}     ' RB8 (Neugebauer) is hidden
-            C(Of RadioButton)(frm, "RB" & i).Checked = True
-            C(Of Button)(frm, "ButtonVisualizza").PerformClick()
+            Find(Of RadioButton)(frm, "RB" & i).Checked = True
+            Find(Of Button)(frm, "ButtonVisualizza").PerformClick()
             Dim Bmp As Bitmap = Field(frm, "OffBMP")
             Dim Drawn = 0
             For x = 0 To Bmp.Width - 1 Step 2
@@ -139,20 +81,20 @@ Public Class LightJobsTests
         Dim sPng = IO.Path.Combine(Dir, "diagram.png")
         IO.Directory.CreateDirectory(Dir) : IO.File.Delete(sPng)
         AnswerFileDialog(sPng)
-        C(Of Button)(frm, "ButtonSave").PerformClick()
+        Find(Of Button)(frm, "ButtonSave").PerformClick()
         Using Img = Image.FromFile(sPng)
-            Assert.Equal(C(Of PictureBox)(frm, "PBGrafico").Width, Img.Width)
+            Assert.Equal(Find(Of PictureBox)(frm, "PBGrafico").Width, Img.Width)
         End Using
         frm.Close()
     End Sub
 
     Private Shared Function Ra8(ByVal frm As Form) As String
         ' Row 14 is Ra8; column 2 is "With adaptation" (von Kries, as CIE 13.3).
-        Return C(Of ListView)(frm, "LVCRI").Items(14).SubItems(2).Text
+        Return Find(Of ListView)(frm, "LVCRI").Items(14).SubItems(2).Text
     End Function
 
     Private Shared Function Tc(ByVal frm As Form) As Integer
-        Return CInt(C(Of Label)(frm, "lblTC").Text.Replace(" K", ""))
+        Return CInt(Find(Of Label)(frm, "lblTC").Text.Replace(" K", ""))
     End Function
 
     <Fact>
@@ -160,18 +102,18 @@ Public Class LightJobsTests
         StartPath.Main()
         StartPath.ClickMenu("Light", "Colour rendering index")
         Dim frm = StartPath.OpenForm(Of frmColorRenderingIndex)()
-        Dim Cmb = C(Of ComboBox)(frm, "cmbIlluminant")
+        Dim Cmb = Find(Of ComboBox)(frm, "cmbIlluminant")
         ' CIE 13.3 values: F2 4230 K, Ra 64; F7 6500 K, Ra 90; F11 4000 K, Ra 83; A 2856 K, Ra 100.
         For Each Ill In {({"F2", "4230", "64"}), ({"F7", "6500", "90"}), ({"F11", "4000", "83"}), ({"A", "2856", "100"})}
             Cmb.SelectedItem = Ill(0)
-            C(Of Button)(frm, "ButtonCalcola").PerformClick()
+            Find(Of Button)(frm, "ButtonCalcola").PerformClick()
             Assert.InRange(Tc(frm), CInt(Ill(1)) - 10, CInt(Ill(1)) + 10)
             Assert.Equal(Ill(2), Ra8(frm))
         Next
-        Assert.Equal("Planckian", C(Of Label)(frm, "lblIllRif").Text)
+        Assert.Equal("Planckian", Find(Of Label)(frm, "lblIllRif").Text)
 
         ' ◄ / ► step through the 14 samples; each sample's reflectance curve is drawn.
-        Dim Fwd = C(Of Button)(frm, "ButtonAvanti"), Back = C(Of Button)(frm, "ButtonIndietro")
+        Dim Fwd = Find(Of Button)(frm, "ButtonAvanti"), Back = Find(Of Button)(frm, "ButtonIndietro")
         Assert.NotEqual(0, CType(Fwd.Image, Bitmap).GetPixel(8, 8).A)
         Dim Curves As Bitmap() = Field(frm, "PatchMPBMP")
         For i = 1 To 13
@@ -186,19 +128,19 @@ Public Class LightJobsTests
             ' Two full-height grid lines plus a curve across the width.
             Assert.True(Lit > 2 * Curves(i).Height + Curves(i).Width / 2, "sample " & i)
         Next
-        Assert.Equal("5 GY/4/4", C(Of GroupBox)(frm, "GBR").Text)
+        Assert.Equal("5 GY/4/4", Find(Of GroupBox)(frm, "GBR").Text)
         Assert.False(Fwd.Enabled)
         Back.PerformClick()
-        Assert.Equal("5 YR/8/4", C(Of GroupBox)(frm, "GBR").Text)
+        Assert.Equal("5 YR/8/4", Find(Of GroupBox)(frm, "GBR").Text)
 
         ' Test colour, reference colour and both illuminants open (modal windows).
         Dim Shown As New List(Of String)
         WhenShown(Of CVC.frmColor)(Sub(f) Shown.Add("test"))
-        C(Of Button)(frm, "ButtonColoreTest").PerformClick()
+        Find(Of Button)(frm, "ButtonColoreTest").PerformClick()
         WhenShown(Of CVC.frmColor)(Sub(f) Shown.Add("reference"))
-        C(Of Button)(frm, "ButtonColoreRif").PerformClick()
+        Find(Of Button)(frm, "ButtonColoreRif").PerformClick()
         WhenShown(Of CVC.frmIlluminantSpectra)(Sub(f) Shown.Add("illuminants"))
-        C(Of Button)(frm, "ButtonShowIllSpectra").PerformClick()
+        Find(Of Button)(frm, "ButtonShowIllSpectra").PerformClick()
         Assert.Equal({"test", "reference", "illuminants"}, Shown)
         frm.Close()
     End Sub
@@ -219,34 +161,34 @@ Public Class LightJobsTests
 
         StartPath.ClickMenu("Light", "Colour rendering index")
         Dim frm = StartPath.OpenForm(Of frmColorRenderingIndex)()
-        Dim Cmb = C(Of ComboBox)(frm, "cmbIlluminant")
+        Dim Cmb = Find(Of ComboBox)(frm, "cmbIlluminant")
         AnswerFileDialog(sF7)
         Cmb.SelectedItem = "From File ..."
-        C(Of Button)(frm, "ButtonCalcola").PerformClick()
+        Find(Of Button)(frm, "ButtonCalcola").PerformClick()
         Assert.InRange(Tc(frm), 6490, 6510)
         Assert.Equal("90", Ra8(frm))
 
         ' F2 reflected from the white tile: the tile's slight colour moves Tc (4224 -> 4244 K),
         ' Ra stays 64.
-        C(Of RadioButton)(frm, "RBReflectedLight").Checked = True
+        Find(Of RadioButton)(frm, "RBReflectedLight").Checked = True
         Cmb.SelectedItem = "F2"
-        C(Of Button)(frm, "ButtonCalcola").PerformClick()
-        Assert.Equal("ColorChecker White 9.5", C(Of ComboBox)(frm, "ComboBoxSWTile").Text)
+        Find(Of Button)(frm, "ButtonCalcola").PerformClick()
+        Assert.Equal("ColorChecker White 9.5", Find(Of ComboBox)(frm, "ComboBoxSWTile").Text)
         Assert.InRange(Tc(frm), 4235, 4255)
         Assert.Equal("64", Ra8(frm))
 
-        C(Of RadioButton)(frm, "RBDirectLight").Checked = True
+        Find(Of RadioButton)(frm, "RBDirectLight").Checked = True
         AnswerFileDialog(sBb)
         Cmb.SelectedItem = "From File ..."
-        C(Of Button)(frm, "ButtonCalcola").PerformClick()
-        Assert.Equal("Tc lower than 800 K", C(Of Label)(frm, "lblWarningTC").Text)
-        Assert.False(C(Of Panel)(frm, "PBValori").Visible)
+        Find(Of Button)(frm, "ButtonCalcola").PerformClick()
+        Assert.Equal("Tc lower than 800 K", Find(Of Label)(frm, "lblWarningTC").Text)
+        Assert.False(Find(Of Panel)(frm, "PBValori").Visible)
         AnswerFileDialog(sBbh)
         Cmb.SelectedItem = "Handplot"      ' so that choosing "From File ..." again opens the dialog
         Cmb.SelectedItem = "From File ..."
-        C(Of Button)(frm, "ButtonCalcola").PerformClick()
-        Assert.Equal("Tc greater than 25000 K", C(Of Label)(frm, "lblWarningTC").Text)
-        Assert.False(C(Of Panel)(frm, "PBValori").Visible)
+        Find(Of Button)(frm, "ButtonCalcola").PerformClick()
+        Assert.Equal("Tc greater than 25000 K", Find(Of Label)(frm, "lblWarningTC").Text)
+        Assert.False(Find(Of Panel)(frm, "PBValori").Visible)
         frm.Close()
     End Sub
 
@@ -260,16 +202,16 @@ Public Class LightJobsTests
         ' 52.4, 37.1, 10.5 %. F11, 5B 7/8: X 96.967, Y 117.694, Z 122.474 -> x 0.28762, y 0.34910;
         ' shares 31.7, 34.9, 33.4 %.
         For Each Case1 In {({"A", "5 R/7/8", "0.53753", "0.38251", "52", "37", "11"}), ({"F11", "5 B/7/8", "0.28762", "0.3491", "32", "35", "33"})}
-            C(Of ComboBox)(frm, "cmbIlluminant").SelectedItem = Case1(0)
-            C(Of ComboBox)(frm, "ComboBoxRiflessione").SelectedItem = Case1(1)
-            Assert.Equal(CDbl(Case1(2)), CDbl(C(Of Label)(frm, "lblxch").Text), 4)
-            Assert.Equal(CDbl(Case1(3)), CDbl(C(Of Label)(frm, "lblych").Text), 4)
-            Assert.Equal(Case1(4), C(Of Label)(frm, "lblAL").Text)
-            Assert.Equal(Case1(5), C(Of Label)(frm, "lblAM").Text)
-            Assert.Equal(Case1(6), C(Of Label)(frm, "lblAS").Text)
+            Find(Of ComboBox)(frm, "cmbIlluminant").SelectedItem = Case1(0)
+            Find(Of ComboBox)(frm, "ComboBoxRiflessione").SelectedItem = Case1(1)
+            Assert.Equal(CDbl(Case1(2)), CDbl(Find(Of Label)(frm, "lblxch").Text), 4)
+            Assert.Equal(CDbl(Case1(3)), CDbl(Find(Of Label)(frm, "lblych").Text), 4)
+            Assert.Equal(Case1(4), Find(Of Label)(frm, "lblAL").Text)
+            Assert.Equal(Case1(5), Find(Of Label)(frm, "lblAM").Text)
+            Assert.Equal(Case1(6), Find(Of Label)(frm, "lblAS").Text)
         Next
         ' The swatch of the blue sample under F11 is bluish-green: blue and green above red.
-        Dim Sw = C(Of PictureBox)(frm, "PictureBoxColore").BackColor
+        Dim Sw = Find(Of PictureBox)(frm, "PictureBoxColore").BackColor
         Assert.True(Sw.B > Sw.R AndAlso Sw.G > Sw.R)
         frm.Close()
     End Sub
@@ -290,22 +232,22 @@ Public Class LightJobsTests
         Dim Spectra As New List(Of String)
         For Each Run In {({"D65", sD65}), ({"D65", sF7}), ({"D50", sF7})}
             AnswerFileDialog(Run(1))
-            C(Of Button)(frm, "ButtonReset").PerformClick()
-            C(Of Button)(frm, "ButtonFile").PerformClick()
-            C(Of ComboBox)(frm, "cmbIlluminant").SelectedItem = Run(0)
-            C(Of Button)(frm, "ButtonCalcola").PerformClick()
+            Find(Of Button)(frm, "ButtonReset").PerformClick()
+            Find(Of Button)(frm, "ButtonFile").PerformClick()
+            Find(Of ComboBox)(frm, "cmbIlluminant").SelectedItem = Run(0)
+            Find(Of Button)(frm, "ButtonCalcola").PerformClick()
             WhenShown(Of CVC.frmSpectra2001000)(Sub(f) Spectra.Add(f.Text))
-            C(Of Button)(frm, "ButtonShowSpectra").PerformClick()
+            Find(Of Button)(frm, "ButtonShowSpectra").PerformClick()
             Dim Key = Run(0) & " " & IO.Path.GetFileName(Run(1))
             WhenShown(Of CVC.frmDSResults)(Sub(r)
-                                              Dim Vis = C(Of ListView)(r, "LVVisReg").Items(5), Uv = C(Of ListView)(r, "LVUVReg").Items(3)
-                                              Results(Key) = {Vis.SubItems(2).Text, C(Of TextBox)(r, "txtVisRegGrade").Text, Uv.SubItems(2).Text, C(Of TextBox)(r, "txtUVRegGrade").Text, C(Of TextBox)(r, "txtuvDist").Text}
+                                              Dim Vis = Find(Of ListView)(r, "LVVisReg").Items(5), Uv = Find(Of ListView)(r, "LVUVReg").Items(3)
+                                              Results(Key) = {Vis.SubItems(2).Text, Find(Of TextBox)(r, "txtVisRegGrade").Text, Uv.SubItems(2).Text, Find(Of TextBox)(r, "txtUVRegGrade").Text, Find(Of TextBox)(r, "txtuvDist").Text}
                                               For Each b In {"ButtonShowNonFlR", "ButtonShowUVRRFBeta", "ButtonShowUVFRFQ", "ButtonShowUVRFEF", "ButtonShowUVTRFBeta"}
                                                   WhenShown(Of CVC.frmSpectra2001000)(Sub(f) Spectra.Add(b))
-                                                  C(Of Button)(r, b).PerformClick()
+                                                  Find(Of Button)(r, b).PerformClick()
                                               Next
                                           End Sub)
-            C(Of Button)(frm, "ButtonOutput").PerformClick()
+            Find(Of Button)(frm, "ButtonOutput").PerformClick()
         Next
         ' D65 against itself: the CIE 51 metamers match exactly and the fluorescent samples'
         ' total radiance factors equal the T8_D65 table, so both indices are 0 (grade A).
@@ -323,9 +265,9 @@ Public Class LightJobsTests
         StartPath.Main()
         StartPath.ClickMenu("Light", "Black body and daylight spectra")
         Dim frm = StartPath.OpenForm(Of CVC.frmBlackbodyDaylight)()
-        Dim TcBox = C(Of NumericUpDown)(frm, "txtTC")
+        Dim TcBox = Find(Of NumericUpDown)(frm, "txtTC")
         TcBox.Value = 2856
-        C(Of Button)(frm, "ButtonVisualizza").PerformClick()
+        Find(Of Button)(frm, "ButtonVisualizza").PerformClick()
         Dim Bb As Spectrum.struct_Spectrum = Field(frm, "CBBLI")
         ' 300-780 nm at 1 nm; Planck at 2856 K relative to 560 nm: 780 nm 2.411 (illuminant A
         ' 2.417), 400 nm 0.147 (A 0.147).
@@ -333,7 +275,7 @@ Public Class LightJobsTests
         Assert.Equal(100, Bb.Value(260), 3)
         Assert.Equal(2.41, Bb.Value(480) / 100, 2)
         Assert.Equal(0.147, Bb.Value(100) / 100, 3)
-        Assert.False(C(Of Button)(frm, "ButtonSaveDL").Visible)     ' no daylight below 4000 K
+        Assert.False(Find(Of Button)(frm, "ButtonSaveDL").Visible)     ' no daylight below 4000 K
         ' The plot's top is 300 (lblMaxIll), 800 nm across: the red curve passes where the 560 nm
         ' and value-100 reference lines cross, and reaches 241 at 780 nm.
         Dim Plot As Bitmap = Field(frm, "OffBmpIll")
@@ -346,7 +288,7 @@ Public Class LightJobsTests
         Assert.True(Red(W - 220 * W / 800 - 2, 241.1))
 
         TcBox.Value = 6504
-        C(Of Button)(frm, "ButtonVisualizza").PerformClick()
+        Find(Of Button)(frm, "ButtonVisualizza").PerformClick()
         Dim Dl As Spectrum.struct_Spectrum = Field(frm, "CDLLI")
         Dim D65 = CVC.DaylightSimulator.IllSD("CIE '64", "D65").Spectrum
         For w = 300 To 775 Step 5
@@ -356,9 +298,9 @@ Public Class LightJobsTests
         Dim sBb = IO.Path.Combine(Dir, "bb.txt"), sDl = IO.Path.Combine(Dir, "dl.txt")
         IO.Directory.CreateDirectory(Dir) : IO.File.Delete(sBb) : IO.File.Delete(sDl)
         AnswerFileDialog(sBb)
-        C(Of Button)(frm, "ButtonSaveBB").PerformClick()
+        Find(Of Button)(frm, "ButtonSaveBB").PerformClick()
         AnswerFileDialog(sDl)
-        C(Of Button)(frm, "ButtonSaveDL").PerformClick()
+        Find(Of Button)(frm, "ButtonSaveDL").PerformClick()
         For Each Saved In {({sBb, Field(frm, "CBBLI")}), ({sDl, Field(frm, "CDLLI")})}
             Dim Back = Spectrum.ReadSpectrumFromFile(Saved(0), False)
             Dim Orig As Spectrum.struct_Spectrum = Saved(1)
@@ -369,7 +311,7 @@ Public Class LightJobsTests
 
         ' Out of range: a typed 30000 K is brought back to the box's maximum, 25000 K.
         TcBox.Text = "30000"
-        C(Of Button)(frm, "ButtonVisualizza").PerformClick()
+        Find(Of Button)(frm, "ButtonVisualizza").PerformClick()
         Assert.Equal(25000D, TcBox.Value)
         frm.Close()
     End Sub

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports ColorimetriceXercise
 
 ''' <summary>
@@ -6,45 +5,6 @@ Imports ColorimetriceXercise
 ''' and the About window (L8), each opened from the main menu.
 ''' </summary>
 Public Class MonitorJobsTests
-
-    Private Shared Function Find(Of T As Control)(ByVal Parent As Control, ByVal sName As String) As T
-        Return CType(Parent.Controls.Find(sName, True).Single(), T)
-    End Function
-
-    ''' <summary>
-    ''' Raises a control's protected event method as the mouse would, e.g. OnClick or OnScroll.
-    ''' </summary>
-    Private Shared Sub Raise(ByVal Target As Control, ByVal sMethod As String, ByVal Args As EventArgs)
-        Target.GetType().GetMethod(sMethod, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, New Type() {Args.GetType()}, Nothing).Invoke(Target, New Object() {Args})
-        Application.DoEvents()
-    End Sub
-
-    Private Shared Sub ScrollTo(ByVal Bar As ScrollBar, ByVal iValue As Integer)
-        Bar.Value = iValue
-        Raise(Bar, "OnScroll", New ScrollEventArgs(ScrollEventType.ThumbPosition, iValue))
-    End Sub
-
-    ''' <summary>
-    ''' Runs an action that shows a modal window (ShowDialog or a message box); a timer hands the
-    ''' first new window whose type name is sType to OnShown and then closes it if still open.
-    ''' </summary>
-    Private Shared Sub Answer(ByVal sType As String, ByVal Action As Action, Optional ByVal OnShown As Action(Of Form) = Nothing)
-        Dim Before = Application.OpenForms.Cast(Of Form).ToList()
-        Dim Seen As Boolean = False
-        Dim Tmr As New Timer With {.Interval = 100}
-        AddHandler Tmr.Tick, Sub()
-                                 Dim Dlg = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = sType AndAlso Not Before.Contains(f))
-                                 If Dlg Is Nothing OrElse Not Dlg.Visible Then Exit Sub
-                                 Tmr.Stop()
-                                 Seen = True
-                                 If OnShown IsNot Nothing Then OnShown(Dlg)
-                                 If Not Dlg.IsDisposed AndAlso Dlg.Visible Then Dlg.Close()
-                             End Sub
-        Tmr.Start()
-        Action()
-        Tmr.Stop()
-        Assert.True(Seen, sType & " was not shown")
-    End Sub
 
     Private Shared Function PixelAt(ByVal Pic As Control, ByVal x As Integer, ByVal y As Integer) As Color
         Dim Bmp As New Bitmap(Pic.Width, Pic.Height)
@@ -140,15 +100,15 @@ Public Class MonitorJobsTests
         ' G: 255 (CInt(r')/255)^(g/G). v = 125, G = 2.2: r' = 184.4 -> 184. G = 0.9: 255 (184/255)^
         ' 2.444 = 114.9 -> 115. B v = 64: b' = 255 (64/255)^(1/2.2) = 136.0 -> 136, G = 0.9: 255
         ' (136/255)^2.444 = 54.9 -> 55; G = 255 stays 255.
-        ScrollTo(Find(Of HScrollBar)(Synth, "SBcR"), 125)
+        Scroll(Find(Of HScrollBar)(Synth, "SBcR"), 125, ScrollEventType.ThumbPosition)
         Dim Swatch = Find(Of PictureBox)(Synth, "PBColor")
         Assert.Equal("125", Find(Of Label)(Synth, "lblRC").Text)
         Assert.Equal(Color.FromArgb(184, 0, 0).ToArgb(), Swatch.BackColor.ToArgb())
-        ScrollTo(Find(Of HScrollBar)(Synth, "SBGamma"), 9)
+        Scroll(Find(Of HScrollBar)(Synth, "SBGamma"), 9, ScrollEventType.ThumbPosition)
         Assert.Equal("0.9", Find(Of Label)(Synth, "lblGamma").Text)
         Assert.Equal(Color.FromArgb(115, 0, 0).ToArgb(), Swatch.BackColor.ToArgb())
-        ScrollTo(Find(Of HScrollBar)(Synth, "SBcG"), 255)
-        ScrollTo(Find(Of HScrollBar)(Synth, "SBcB"), 64)
+        Scroll(Find(Of HScrollBar)(Synth, "SBcG"), 255, ScrollEventType.ThumbPosition)
+        Scroll(Find(Of HScrollBar)(Synth, "SBcB"), 64, ScrollEventType.ThumbPosition)
         Assert.Equal(Color.FromArgb(115, 255, 55).ToArgb(), Swatch.BackColor.ToArgb())
         Synth.Close()
     End Sub
@@ -165,7 +125,7 @@ Public Class MonitorJobsTests
                 Assert.Equal("Custom 1", Find(Of TextBox)(Setup, "txtModel").Text)
                 Find(Of TextBox)(Setup, "txtxRCIE31").Text = "0.68"
                 Find(Of TextBox)(Setup, "txtyRCIE31").Text = "0.31"
-                Answer("MessageBoxForm", Sub() Find(Of Button)(Setup, "cmdSave").PerformClick())
+                WithModal(Sub() Find(Of Button)(Setup, "cmdSave").PerformClick(), AddressOf IsMessageBox)
                 Find(Of Button)(Setup, "cmdOK").PerformClick()
                 Application.DoEvents()
 
@@ -233,11 +193,11 @@ Public Class MonitorJobsTests
                               Find(Of RadioButton)(Eval, sRadio).Checked = True
                               Application.DoEvents()
                               For Each L In Levels
-                                  ScrollTo(Bar, L)
+                                  Scroll(Bar, L, ScrollEventType.ThumbPosition)
                                   Find(Of Button)(Eval, "ButtonProssimoPasso").PerformClick()
                               Next
-                              Answer("frmGammaGraphic", Sub() Find(Of Button)(Eval, "ButtonGamma").PerformClick(),
-                                     Sub(g) Graphs.Add(Find(Of Control)(g, "LabelGamma").Text))
+                              WithModal(Of DORVOVIK.frmGammaGraphic)(Sub() Find(Of Button)(Eval, "ButtonGamma").PerformClick(),
+                                                  Sub(g) Graphs.Add(Find(Of Control)(g, "LabelGamma").Text))
                           End Sub
                 Fit("RBRosso", {186, 136, 99, 72})
                 Fit("RBVerde", {180, 128, 90, 64})
@@ -253,17 +213,17 @@ Public Class MonitorJobsTests
 
                 ' The general test shows each channel's patches at 255 (1/2)^(1/gamma): green
                 ' 180, and its back button closes it.
-                Answer("frmGammaTest", Sub() Find(Of Button)(Eval, "ButtonShowTest").PerformClick(),
-                       Sub(t)
-                           Assert.Equal("2.00", Find(Of Label)(t, "LabelGammaVerde").Text)
-                           Assert.Equal(180, Find(Of PictureBox)(t, "PBVerde2").BackColor.G)
-                           Dim bClosing As Boolean = False
-                           AddHandler t.FormClosing, Sub() bClosing = True
-                           Find(Of Button)(t, "ButtonOK").PerformClick()
-                           Assert.True(bClosing)
-                       End Sub)
+                WithModal(Of CVC.frmGammaTest)(Sub() Find(Of Button)(Eval, "ButtonShowTest").PerformClick(),
+                               Sub(t)
+                                   Assert.Equal("2.00", Find(Of Label)(t, "LabelGammaVerde").Text)
+                                   Assert.Equal(180, Find(Of PictureBox)(t, "PBVerde2").BackColor.G)
+                                   Dim bClosing As Boolean = False
+                                   AddHandler t.FormClosing, Sub() bClosing = True
+                                   Find(Of Button)(t, "ButtonOK").PerformClick()
+                                   Assert.True(bClosing)
+                               End Sub)
 
-                Answer("MessageBoxForm", Sub() Find(Of Button)(Eval, "ButtonGammaCalcolato").PerformClick())
+                WithModal(Sub() Find(Of Button)(Eval, "ButtonGammaCalcolato").PerformClick(), AddressOf IsMessageBox)
                 Eval.Close()
                 StartPath.Main().LoadCVC()
                 Assert.Equal(2.2F, CVC.Monitor.f.Gamma.GammaR)

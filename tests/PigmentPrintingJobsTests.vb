@@ -202,14 +202,6 @@ Public Class PigmentPrintingJobsTests
 
 #Region "Helpers"
 
-    Private Shared Function Find(Of T As Control)(ByVal Parent As Control, ByVal Name As String) As T
-        Return CType(Parent.Controls.Find(Name, True).Single(), T)
-    End Function
-
-    Private Shared Function Field(ByVal Owner As Object, ByVal Name As String) As Object
-        Return Owner.GetType().GetField(Name, System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).GetValue(Owner)
-    End Function
-
     ''' <summary>
     ''' Checks the slot radio button, then the pigment, for the first, second ... slot.
     ''' </summary>
@@ -229,17 +221,6 @@ Public Class PigmentPrintingJobsTests
         Find(Of Button)(SPP, "ButtonMiscela").PerformClick()
     End Sub
 
-    ''' <summary>
-    ''' Clicks a patch as the user does and returns the colour window it opened.
-    ''' </summary>
-    Private Shared Function ClickPatch(ByVal Owner As Form, ByVal Name As String) As CVC.frmColor
-        Dim Before = Application.OpenForms.OfType(Of CVC.frmColor).Count
-        GetType(Control).GetMethod("OnClick", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(Find(Of PictureBox)(Owner, Name), {EventArgs.Empty})
-        Application.DoEvents()
-        Assert.Equal(Before + 1, Application.OpenForms.OfType(Of CVC.frmColor).Count)
-        Return Application.OpenForms.OfType(Of CVC.frmColor).Last()
-    End Function
-
     Private Shared Function HasPixelNear(ByVal Bmp As Bitmap, ByVal X As Double, ByVal Y As Double, ByVal C As Color) As Boolean
         For dx = -1 To 1
             For dy = -1 To 1
@@ -250,49 +231,18 @@ Public Class PigmentPrintingJobsTests
     End Function
 
     ''' <summary>
-    ''' Runs Open, which shows a window with ShowDialog, and from a timer inside that modal loop
-    ''' hands the window to Drive and closes it. A failure inside Drive is thrown afterwards.
-    ''' </summary>
-    Private Shared Sub WithModal(Of T As Form)(ByVal Open As Action, ByVal Drive As Action(Of T))
-        Dim Failure As Exception = Nothing
-        Dim Tmr As New Timer With {.Interval = 50}
-        AddHandler Tmr.Tick, Sub()
-                                 Dim Dlg = Application.OpenForms.OfType(Of T).FirstOrDefault()
-                                 If Dlg Is Nothing Then Return
-                                 Tmr.Stop()
-                                 Try
-                                     Drive(Dlg)
-                                 Catch ex As Exception
-                                     Failure = ex
-                                 Finally
-                                     Dlg.Close()
-                                 End Try
-                             End Sub
-        Tmr.Start()
-        Open()
-        Tmr.Dispose()
-        If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
-    End Sub
-
-    ''' <summary>
     ''' A timer that closes the message boxes shown while it lives.
     ''' </summary>
     Private Shared Function CloseMessageBoxes() As Timer
         Dim Tmr As New Timer With {.Interval = 50}
         AddHandler Tmr.Tick, Sub()
-                                 For Each Box In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name.Contains("MessageBox")).ToList()
+                                 For Each Box In Application.OpenForms.Cast(Of Form).Where(AddressOf IsMessageBox).ToList()
                                      Box.Close()
                                  Next
                              End Sub
         Tmr.Start()
         Return Tmr
     End Function
-
-    Private Shared Sub CloseAll(Of T As Form)()
-        For Each F In Application.OpenForms.OfType(Of T).ToList()
-            F.Close()
-        Next
-    End Sub
 
     Private Shared Function UserCyan1() As Double
         Return CDbl(CVC.CVCDatabase.DoSelectQuery("SELECT Cyan1 FROM [User Inks] WHERE Attuale = 1").Tables(0).Rows(0)(0))

@@ -7,39 +7,6 @@ Imports ColorimetriceXercise
 ''' </summary>
 Public Class PlaneAtlasJobsTests
 
-    Private Shared Function Ctl(Of T As Control)(ByVal frm As Control, ByVal sName As String) As T
-        Return frm.Controls.Find(sName, True).OfType(Of T).First()
-    End Function
-
-    ''' <summary>
-    ''' Clicks a patch as the mouse would (PictureBox has no PerformClick) and returns the colour
-    ''' window it opened.
-    ''' </summary>
-    Private Shared Function ClickPatch(ByVal Pic As PictureBox) As CVC.frmColor
-        Dim Before = Application.OpenForms.OfType(Of CVC.frmColor).ToList()
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Pic, New Object() {EventArgs.Empty})
-        Application.DoEvents()
-        Return Application.OpenForms.OfType(Of CVC.frmColor).Except(Before).SingleOrDefault()
-    End Function
-
-    ''' <summary>
-    ''' Moves a scroll bar as the user does: the forms read the new value in their Scroll handler.
-    ''' </summary>
-    Private Shared Sub Scroll(ByVal Bar As ScrollBar, ByVal Value As Integer)
-        Bar.Value = Value
-        GetType(ScrollBar).GetMethod("OnScroll", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Bar, New Object() {New ScrollEventArgs(ScrollEventType.EndScroll, Value)})
-    End Sub
-
-    Private Shared Function Num(ByVal frm As Form, ByVal sLabel As String) As Double
-        Return CDbl(Ctl(Of Control)(frm, sLabel).Text.Replace("°", ""))
-    End Function
-
-    Private Shared Sub CloseAll(Of T As Form)()
-        For Each f In Application.OpenForms.OfType(Of T).ToList()
-            f.Close()
-        Next
-    End Sub
-
     ''' <summary>
     ''' Picks a patch by name; the Ostwald form gives the same names to its two triangles and the
     ''' greys, so the leftmost one (the hue triangle) is taken.
@@ -63,12 +30,12 @@ Public Class PlaneAtlasJobsTests
             Assert.Equal(40.9149, Num(c, "lblYBig"), 3)
             Assert.Equal(0.396, Num(c, "lblxch"), 3)
             Assert.Equal(0.4073, Num(c, "lblych"), 3)
-            Assert.Equal("2", Ctl(Of Control)(c, "lblDunkelstufe").Text)
-            Assert.Equal("1", Ctl(Of Control)(c, "lblFarbton").Text)
-            Assert.Equal("3", Ctl(Of Control)(c, "lblSaettigung").Text)
+            Assert.Equal("2", Find(Of Control)(c, "lblDunkelstufe").Text)
+            Assert.Equal("1", Find(Of Control)(c, "lblFarbton").Text)
+            Assert.Equal("3", Find(Of Control)(c, "lblSaettigung").Text)
 
-            Scroll(Ctl(Of ScrollBar)(frm, "ScrollBarDIN"), 13)
-            Ctl(Of Button)(frm, "ButtonCalcola").PerformClick()
+            Scroll(Find(Of ScrollBar)(frm, "ScrollBarDIN"), 13)
+            Find(Of Button)(frm, "ButtonCalcola").PerformClick()
             Assert.True(Patch(frm, "0-11").Visible)
             Assert.False(Patch(frm, "0-12").Visible)
             ' D = 5 is row 6, S = 6 column 5 (x 0.19357, y 0.18913, Y0 36.366):
@@ -76,8 +43,8 @@ Public Class PlaneAtlasJobsTests
             c = ClickPatch(Patch(frm, "6-5"))
             Assert.Equal(4.8764, Num(c, "lblYBig"), 3)
             Assert.Equal(0.1936, Num(c, "lblxch"), 3)
-            Assert.Equal("5", Ctl(Of Control)(c, "lblDunkelstufe").Text)
-            Assert.Equal("13", Ctl(Of Control)(c, "lblFarbton").Text)
+            Assert.Equal("5", Find(Of Control)(c, "lblDunkelstufe").Text)
+            Assert.Equal("13", Find(Of Control)(c, "lblFarbton").Text)
             ' A page outside the table's columns is an empty outline: clicking a faked patch (S =
             ' 8 lies outside the monitor gamut) opens nothing.
             Assert.Null(ClickPatch(Patch(frm, "6-7")))
@@ -96,15 +63,15 @@ Public Class PlaneAtlasJobsTests
             ' 28 + 28 patches of the two triangles and the 8 greys (faked ones show as outlines).
             Dim Pics = frm.Controls.OfType(Of PictureBox).ToList()
             Assert.Equal(64, Pics.Where(Function(p) p.Visible).Count())
-            Scroll(Ctl(Of ScrollBar)(frm, "ScrollBarOSTW"), 8)
-            Assert.Equal("8|20", Ctl(Of Label)(frm, "LabelOSTW").Text)
-            Ctl(Of Button)(frm, "ButtonCalcola").PerformClick()
+            Scroll(Find(Of ScrollBar)(frm, "ScrollBarOSTW"), 8)
+            Assert.Equal("8|20", Find(Of Label)(frm, "LabelOSTW").Text)
+            Find(Of Button)(frm, "ButtonCalcola").PerformClick()
             Assert.Equal(64, Pics.Where(Function(p) p.Visible).Count())
 
             ' "ge" is PatchColorName(0, 2), shown by OP(2, 0); its name label sits centred just
             ' below it, as in the rhombus of white c... and black e... drawn by PreparaAssi.
             Dim ge = Patch(frm, "2-0")
-            Dim lbl = Ctl(Of Label)(frm, "lblC02")
+            Dim lbl = Find(Of Label)(frm, "lblC02")
             Assert.Equal("ge", lbl.Text)
             Assert.InRange(lbl.Left + lbl.Width / 2 - (ge.Left + ge.Width / 2), -1, 1)
             Assert.InRange(lbl.Top - ge.Bottom, 0, 4)
@@ -113,10 +80,10 @@ Public Class PlaneAtlasJobsTests
             Assert.Equal(30.1044, Num(c, "lblXt"), 3)
             Assert.Equal(27.1689, Num(c, "lblYBig"), 3)
             Assert.Equal(28.6407, Num(c, "lblZt"), 3)
-            Assert.Equal("8", Ctl(Of Control)(c, "lblHue").Text)
-            Assert.Equal("ge", Ctl(Of Control)(c, "lblPatchName").Text)
+            Assert.Equal("8", Find(Of Control)(c, "lblHue").Text)
+            Assert.Equal("ge", Find(Of Control)(c, "lblPatchName").Text)
             ' The colour window's own Load wires its back arrow, which closes it.
-            Ctl(Of Button)(c, "ButtonOK").PerformClick()
+            Find(Of Button)(c, "ButtonOK").PerformClick()
             Assert.True(c.IsDisposed)
         Finally
             CloseAll(Of CVC.frmColor)()
@@ -131,15 +98,15 @@ Public Class PlaneAtlasJobsTests
         StartPath.Main()
         StartPath.ClickMenu("Colour atlases", sItem)
         Dim Choice = StartPath.OpenForm(Of frmCIELabLuvChoice)()
-        Ctl(Of ComboBox)(Choice, "ComboBoxPlane").SelectedIndex = iPlane
-        Ctl(Of Button)(Choice, "ButtonShow").PerformClick()
+        Find(Of ComboBox)(Choice, "ComboBoxPlane").SelectedIndex = iPlane
+        Find(Of Button)(Choice, "ButtonShow").PerformClick()
         Return StartPath.OpenForm(Of T)()
     End Function
 
     Private Shared Sub SetPlane(ByVal frm As Form, ByVal sObs As String, ByVal sIll As String, ByVal bSeparated As Boolean)
-        Ctl(Of ComboBox)(frm, "ComboBoxOsservatore").SelectedItem = sObs
-        Ctl(Of ComboBox)(frm, "cmbIlluminant").SelectedItem = sIll
-        Ctl(Of RadioButton)(frm, If(bSeparated, "RBSeparati", "RBContatto")).Checked = True
+        Find(Of ComboBox)(frm, "ComboBoxOsservatore").SelectedItem = sObs
+        Find(Of ComboBox)(frm, "cmbIlluminant").SelectedItem = sIll
+        Find(Of RadioButton)(frm, If(bSeparated, "RBSeparati", "RBContatto")).Checked = True
     End Sub
 
     ''' <summary>
@@ -149,8 +116,8 @@ Public Class PlaneAtlasJobsTests
     Private Shared Sub RunPlanes(Of THAC As Form, TLC As Form)(ByVal sItem As String, ByVal s1 As String, ByVal s2 As String)
         Dim hac = OpenPlane(Of THAC)(sItem, 0)
         Try
-            Scroll(Ctl(Of ScrollBar)(hac, "ScrollBarAng"), 40)
-            Ctl(Of Button)(hac, "ButtonCalcola").PerformClick()
+            Scroll(Find(Of ScrollBar)(hac, "ScrollBarAng"), 40)
+            Find(Of Button)(hac, "ButtonCalcola").PerformClick()
             ' Row 11 is L* = (11 − 1)·5 = 50, column 45 chroma (45 − 40)·10 = 50:
             ' 50·cos 40° = 38.3022, 50·sin 40° = 32.1394.
             Dim c = ClickPatch(Patch(hac, "11-45"))
@@ -158,7 +125,7 @@ Public Class PlaneAtlasJobsTests
             Assert.Equal(38.3022, Num(c, s1), 2)
             Assert.Equal(32.1394, Num(c, s2), 2)
             SetPlane(hac, "CIE '64", "A", True)
-            Ctl(Of Button)(hac, "ButtonCalcola").PerformClick()
+            Find(Of Button)(hac, "ButtonCalcola").PerformClick()
             Assert.Equal(18, Patch(hac, "11-42").Width)
             ' Column 42 is chroma 20: 15.3209, 12.8558.
             c = ClickPatch(Patch(hac, "11-42"))
@@ -173,17 +140,17 @@ Public Class PlaneAtlasJobsTests
         Dim lc = OpenPlane(Of TLC)(sItem, 1)
         Try
             SetPlane(lc, "CIE '64", "A", True)
-            Ctl(Of ScrollBar)(lc, "ScrollBarL").Value = 50
-            Ctl(Of RadioButton)(lc, "RBW2").Checked = True
-            Ctl(Of Button)(lc, "ButtonCalcola").PerformClick()
+            Find(Of ScrollBar)(lc, "ScrollBarL").Value = 50
+            Find(Of RadioButton)(lc, "RBW2").Checked = True
+            Find(Of Button)(lc, "ButtonCalcola").PerformClick()
             ' Patch (26, 21) is grid column 27, row 22: (27 − 25)·10 = 20, (22 − 25)·10 = −30.
             Dim c = ClickPatch(Patch(lc, "26-21"))
             Assert.Equal(50, Num(c, "lblLstar"), 2)
             Assert.Equal(20, Num(c, s1), 2)
             Assert.Equal(-30, Num(c, s2), 2)
             SetPlane(lc, "CIE '31", "D65", False)
-            Ctl(Of RadioButton)(lc, "RBW3").Checked = True
-            Ctl(Of Button)(lc, "ButtonCalcola").PerformClick()
+            Find(Of RadioButton)(lc, "RBW3").Checked = True
+            Find(Of Button)(lc, "ButtonCalcola").PerformClick()
             c = ClickPatch(Patch(lc, "26-21"))
             Assert.Equal(20, Num(c, s1), 2)
             Assert.Equal(-30, Num(c, s2), 2)
@@ -212,8 +179,8 @@ Public Class PlaneAtlasJobsTests
         For Each sItem In {"CIELAB planes", "CIELUV planes"}
             Dim lc As Form = If(sItem = "CIELAB planes", CType(OpenPlane(Of frmCIELabstLC)(sItem, 1), Form), OpenPlane(Of frmCIELuvstLC)(sItem, 1))
             Try
-                Ctl(Of ScrollBar)(lc, "ScrollBarL").Value = 50
-                Ctl(Of Button)(lc, "ButtonCalcola").PerformClick()
+                Find(Of ScrollBar)(lc, "ScrollBarL").Value = 50
+                Find(Of Button)(lc, "ButtonCalcola").PerformClick()
                 Dim Shown = lc.Controls.OfType(Of PictureBox).Where(Function(p) p.Visible AndAlso p.Name.Contains("-")).ToList()
                 Assert.NotEmpty(Shown)
                 Dim BMP As Bitmap = lc.GetType().GetField("BMPAxisMAL", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(lc)

@@ -8,38 +8,12 @@ Imports ColorimetriceXercise
 ''' </summary>
 Public Class SpecificationJobsTests
 
-    Private Shared Function Ctl(Of T As Control)(ByVal frm As Form, ByVal sName As String) As T
-        Return CType(frm.Controls.Find(sName, True)(0), T)
-    End Function
-
-    Private Shared Function Num(ByVal frm As Form, ByVal sName As String) As Single
-        Return CSng(Ctl(Of Control)(frm, sName).Text)
-    End Function
-
     ''' <summary>
-    ''' Runs an action that opens a modal window (ShowDialog or a MessageBox); a timer closes that
-    ''' window, which Close leaves undisposed, and it is returned to be read. Given a file, the
-    ''' window is taken for Mono's file dialog: the name is typed and Open clicked.
+    ''' Clicks btn, which opens a modal window (ShowDialog or a MessageBox); the window is closed,
+    ''' which leaves it undisposed, and returned to be read.
     ''' </summary>
-    Private Shared Function ThroughDialog(ByVal Act As Action, Optional ByVal sFile As String = Nothing) As Form
-        Dim Dlg As Form = Nothing
-        Dim Tmr As New Timer With {.Interval = 100}
-        AddHandler Tmr.Tick, Sub()
-                                 Dlg = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
-                                 If Dlg Is Nothing Then Return
-                                 Tmr.Stop()
-                                 If sFile Is Nothing Then Dlg.Close() : Return
-                                 Dlg.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = sFile
-                                 Dlg.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
-                             End Sub
-        Tmr.Start()
-        Act()
-        Tmr.Dispose()
-        Return Dlg
-    End Function
-
     Private Shared Function ClickThroughDialog(ByVal btn As Button) As Form
-        Return ThroughDialog(AddressOf btn.PerformClick)
+        Return WithModal(AddressOf btn.PerformClick, Function(f) f.Modal)
     End Function
 
     ''' <summary>
@@ -53,25 +27,19 @@ Public Class SpecificationJobsTests
         Return sPath
     End Function
 
-    Private Shared Sub SetValues(ByVal frm As Form, ByVal sBoxes() As String, ByVal sValues() As String)
-        For i = 0 To sBoxes.Length - 1
-            Ctl(Of TextBox)(frm, sBoxes(i)).Text = sValues(i)
-        Next
-    End Sub
-
     <Fact>
     Public Sub CIESystemsLabUnderD65GivesSwatchAndColourWindow()
         StartPath.Main()
         StartPath.ClickMenu("Colour specification", "CIE systems")
         Dim frm = StartPath.OpenForm(Of frmCIESystems)()
         ' Load leaves CIE '31, D65 and L*a*b* chosen.
-        SetValues(frm, {"txtPv", "txtSv", "txtTv"}, {"50", "20", "-30"})
-        Ctl(Of Button)(frm, "ButtonDataEnter").PerformClick()
+        SetText(frm, {"txtPv", "txtSv", "txtTv"}, {"50", "20", "-30"})
+        Find(Of Button)(frm, "ButtonDataEnter").PerformClick()
         ' D65 white 95.047, 100, 108.883; L* 50 -> Y = 18.419; fx = 0.5018 -> X = 21.464; fz = 0.5718
         ' -> Z = 40.465. sRGB primaries, gamma 2.2: linear 0.2107, 0.1543, 0.4021 -> 126, 109, 169.
         Dim Swatch = Color.FromArgb(126, 109, 169).ToArgb()
-        Assert.Equal(Swatch, Ctl(Of PictureBox)(frm, "PBColor").BackColor.ToArgb())
-        Dim C = ClickThroughDialog(Ctl(Of Button)(frm, "ButtonOutput"))
+        Assert.Equal(Swatch, Find(Of PictureBox)(frm, "PBColor").BackColor.ToArgb())
+        Dim C = ClickThroughDialog(Find(Of Button)(frm, "ButtonOutput"))
         Assert.InRange(Num(C, "lblXt"), 21.2, 21.6)
         Assert.InRange(Num(C, "lblYBig"), 18.2, 18.6)
         Assert.InRange(Num(C, "lblZt"), 40.3, 40.7)
@@ -81,7 +49,7 @@ Public Class SpecificationJobsTests
         Assert.InRange(Num(C, "lblustar"), 4.54, 4.56)
         Assert.InRange(Num(C, "lblvstar"), -47.36, -47.33)
         ' The colour window's own swatches are painted by its Load.
-        Assert.Equal(Swatch, Ctl(Of PictureBox)(C, "PictureBoxColore1").BackColor.ToArgb())
+        Assert.Equal(Swatch, Find(Of PictureBox)(C, "PictureBoxColore1").BackColor.ToArgb())
         C.Dispose()
         frm.Close()
     End Sub
@@ -91,14 +59,14 @@ Public Class SpecificationJobsTests
         StartPath.Main()
         StartPath.ClickMenu("Colour specification", "RGB systems")
         Dim frm = StartPath.OpenForm(Of frmRGBSystems)()
-        Assert.Equal("D65", Ctl(Of ComboBox)(frm, "cmbIlluminant").Text)
-        SetValues(frm, {"txtPv", "txtSv", "txtTv"}, {"50", "20", "-30"})
-        Ctl(Of Button)(frm, "ButtonCalcola").PerformClick()
+        Assert.Equal("D65", Find(Of ComboBox)(frm, "cmbIlluminant").Text)
+        SetText(frm, {"txtPv", "txtSv", "txtTv"}, {"50", "20", "-30"})
+        Find(Of Button)(frm, "ButtonCalcola").PerformClick()
         ' Same colour as in CIE systems: monitor R, G, B = 126, 109, 169 (sRGB monitor of the DB).
-        Dim LV = Ctl(Of ListView)(frm, "ListViewRGB")
+        Dim LV = Find(Of ListView)(frm, "ListViewRGB")
         Assert.Equal({"R 126", "G 109", "B 169"}, LV.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & " " & i.SubItems(1).Text).ToArray())
-        Assert.Equal(Color.FromArgb(126, 109, 169).ToArgb(), Ctl(Of PictureBox)(frm, "PictureBoxColore").BackColor.ToArgb())
-        Dim C = ClickThroughDialog(Ctl(Of Button)(frm, "ButtonColore"))
+        Assert.Equal(Color.FromArgb(126, 109, 169).ToArgb(), Find(Of PictureBox)(frm, "PictureBoxColore").BackColor.ToArgb())
+        Dim C = ClickThroughDialog(Find(Of Button)(frm, "ButtonColore"))
         Assert.InRange(Num(C, "lblXt"), 21.2, 21.6)
         Assert.InRange(Num(C, "lblYBig"), 18.2, 18.6)
         Assert.InRange(Num(C, "lblZt"), 40.3, 40.7)
@@ -113,16 +81,16 @@ Public Class SpecificationJobsTests
         Dim frm = StartPath.OpenForm(Of frmColorSpecification)()
         ' Load computes the first light source (Incandescent). By hand: sum over 360-780 nm of
         ' S(l) xbar, ybar, zbar, scaled to Y = 100 -> 110.4584, 100, 34.6124.
-        Dim C = ClickThroughDialog(Ctl(Of Button)(frm, "ButtonOutput"))
+        Dim C = ClickThroughDialog(Find(Of Button)(frm, "ButtonOutput"))
         Assert.InRange(Num(C, "lblXt"), 110.45, 110.47)
         Assert.InRange(Num(C, "lblZt"), 34.6, 34.62)
         C.Dispose()
         ' Reflectance TCS01 (the list's first) under D65: R (x100, 360-700 every 20 nm, cubic
         ' Lagrange to 1 nm 360-780) -> sum R S xbar / sum S ybar = 32.9849, 29.7816, 24.5448.
-        Ctl(Of RadioButton)(frm, "RBCorpoOpaco").Checked = True
-        Assert.Equal("D65", Ctl(Of ComboBox)(frm, "cmbIlluminant").Text)
-        Ctl(Of Button)(frm, "ButtonVisualizza").PerformClick()
-        C = ClickThroughDialog(Ctl(Of Button)(frm, "ButtonOutput"))
+        Find(Of RadioButton)(frm, "RBCorpoOpaco").Checked = True
+        Assert.Equal("D65", Find(Of ComboBox)(frm, "cmbIlluminant").Text)
+        Find(Of Button)(frm, "ButtonVisualizza").PerformClick()
+        C = ClickThroughDialog(Find(Of Button)(frm, "ButtonOutput"))
         Assert.InRange(Num(C, "lblXt"), 32.975, 32.995)
         Assert.InRange(Num(C, "lblYBig"), 29.772, 29.792)
         Assert.InRange(Num(C, "lblZt"), 24.535, 24.555)
@@ -135,10 +103,10 @@ Public Class SpecificationJobsTests
         StartPath.Main()
         StartPath.ClickMenu("Colour specification", "CIE colour specification from spectra")
         Dim frm = StartPath.OpenForm(Of frmColorSpecification)()
-        Ctl(Of ComboBox)(frm, "ComboBoxOsservatore").SelectedItem = "fund CIE 2°"
-        Ctl(Of RadioButton)(frm, "RBCorpoOpaco").Checked = True
-        Ctl(Of Button)(frm, "ButtonVisualizza").PerformClick()
-        Dim C = ClickThroughDialog(Ctl(Of Button)(frm, "ButtonOutput"))
+        Find(Of ComboBox)(frm, "ComboBoxOsservatore").SelectedItem = "fund CIE 2°"
+        Find(Of RadioButton)(frm, "RBCorpoOpaco").Checked = True
+        Find(Of Button)(frm, "ButtonVisualizza").PerformClick()
+        Dim C = ClickThroughDialog(Find(Of Button)(frm, "ButtonOutput"))
         ' The cone excitations are shown, and for these observers L + M = Y (ColorSpace).
         Assert.True(Num(C, "lblL") > 1)
         Assert.InRange(Num(C, "lblL") + Num(C, "lblM") - Num(C, "lblYBig"), -0.01, 0.01)
@@ -153,20 +121,20 @@ Public Class SpecificationJobsTests
         Dim frm = StartPath.OpenForm(Of frmDeltaE)()
         Dim Boxes = {"txtPv1", "txtSv1", "txtTv1", "txtPv2", "txtSv2", "txtTv2"}
         Dim Results = {"lblCIE76", "lblCMC", "lblCIE94", "lblCIEDE00"}
-        SetValues(frm, Boxes, {"50", "0", "0", "50", "10", "0"})
-        Ctl(Of Button)(frm, "ButtonVisualizza").PerformClick()
+        SetText(frm, Boxes, {"50", "0", "0", "50", "10", "0"})
+        Find(Of Button)(frm, "ButtonVisualizza").PerformClick()
         ' ΔE*ab = 10; CMC(1:1): SC = 0.638 for the neutral standard -> 10 / 0.638 = 15.674;
         ' CIE94: SC = 1 -> 10; CIEDE2000: a' = 1.4998 a -> ΔC' 14.998, SC 1.3375 -> 11.205.
-        Dim D = ClickThroughDialog(Ctl(Of Button)(frm, "ButtonShowDE"))
+        Dim D = ClickThroughDialog(Find(Of Button)(frm, "ButtonShowDE"))
         Assert.Equal({10.0, 15.674, 10.0, 11.205}, Results.Select(Function(s) Math.Round(CDbl(Num(D, s)), 3)).ToArray())
         ' The D65 white shown by the DE window's Load.
-        Assert.Equal(0.3127F, Num(D, "lblxN"))
+        Assert.Equal(0.3127F, CSng(Num(D, "lblxN")))
         D.Dispose()
         ' A pair of our own, 50, 20, -30 and 55, 15, -25 (formulas worked in python):
         ' ΔE*ab 8.6603, CMC 5.6714, CIE94 5.7382, CIEDE2000 5.6366.
-        SetValues(frm, Boxes, {"50", "20", "-30", "55", "15", "-25"})
-        Ctl(Of Button)(frm, "ButtonVisualizza").PerformClick()
-        D = ClickThroughDialog(Ctl(Of Button)(frm, "ButtonShowDE"))
+        SetText(frm, Boxes, {"50", "20", "-30", "55", "15", "-25"})
+        Find(Of Button)(frm, "ButtonVisualizza").PerformClick()
+        D = ClickThroughDialog(Find(Of Button)(frm, "ButtonShowDE"))
         Assert.Equal({8.66, 5.671, 5.738, 5.637}, Results.Select(Function(s) Math.Round(CDbl(Num(D, s)), 3)).ToArray())
         D.Dispose()
         frm.Close()
@@ -182,11 +150,12 @@ Public Class SpecificationJobsTests
         ' batch 32.9510, 42.1635, 60.0446 -> 70.984, -23.681, -14.038.
         StartPath.ClickMenu("Colour specification", "CIE colour specification from spectra")
         Dim frm = StartPath.OpenForm(Of frmColorSpecification)()
-        Ctl(Of RadioButton)(frm, "RBCorpoOpaco").Checked = True
-        Dim Cmb = Ctl(Of ComboBox)(frm, "ComboBoxCorpoOpaco")
-        ThroughDialog(Sub() Cmb.SelectedItem = "From File ...", sStandard)
-        Ctl(Of Button)(frm, "ButtonVisualizza").PerformClick()
-        Dim C = ClickThroughDialog(Ctl(Of Button)(frm, "ButtonOutput"))
+        Find(Of RadioButton)(frm, "RBCorpoOpaco").Checked = True
+        Dim Cmb = Find(Of ComboBox)(frm, "ComboBoxCorpoOpaco")
+        AnswerFileDialog(sStandard)
+        Cmb.SelectedItem = "From File ..."
+        Find(Of Button)(frm, "ButtonVisualizza").PerformClick()
+        Dim C = ClickThroughDialog(Find(Of Button)(frm, "ButtonOutput"))
         Assert.Equal({26.903, 28.961, 64.363}, {"lblXt", "lblYBig", "lblZt"}.Select(Function(s) Math.Round(CDbl(Num(C, s)), 3)).ToArray())
         C.Dispose()
         frm.Close()
@@ -194,11 +163,13 @@ Public Class SpecificationJobsTests
         ' CIE94 21.751, CIEDE2000 18.977.
         StartPath.ClickMenu("Colour specification", "Colour difference (ΔE)")
         Dim frmD = StartPath.OpenForm(Of frmDeltaE)()
-        Ctl(Of RadioButton)(frmD, "RBFF").Checked = True
-        ThroughDialog(AddressOf Ctl(Of Button)(frmD, "ButtonFile").PerformClick, sStandard)
-        ThroughDialog(AddressOf Ctl(Of Button)(frmD, "ButtonFile").PerformClick, sBatch)
-        Ctl(Of Button)(frmD, "ButtonVisualizza").PerformClick()
-        Dim D = ClickThroughDialog(Ctl(Of Button)(frmD, "ButtonShowDE"))
+        Find(Of RadioButton)(frmD, "RBFF").Checked = True
+        AnswerFileDialog(sStandard)
+        Find(Of Button)(frmD, "ButtonFile").PerformClick()
+        AnswerFileDialog(sBatch)
+        Find(Of Button)(frmD, "ButtonFile").PerformClick()
+        Find(Of Button)(frmD, "ButtonVisualizza").PerformClick()
+        Dim D = ClickThroughDialog(Find(Of Button)(frmD, "ButtonShowDE"))
         Assert.Equal({31.85, 23.49, 21.75, 18.98}, {"lblCIE76", "lblCMC", "lblCIE94", "lblCIEDE00"}.Select(Function(s) Math.Round(CDbl(Num(D, s)), 2)).ToArray())
         D.Dispose()
         frmD.Close()
@@ -210,21 +181,21 @@ Public Class SpecificationJobsTests
         StartPath.Main()
         StartPath.ClickMenu("Colour specification", "Colour difference (ΔE)")
         Dim frm = StartPath.OpenForm(Of frmDeltaE)()
-        Ctl(Of Button)(frm, "ButtonDESetting").PerformClick()
+        Find(Of Button)(frm, "ButtonDESetting").PerformClick()
         Dim Setting = StartPath.OpenForm(Of frmDESetting)()
-        Ctl(Of TextBox)(Setting, "txtCMCl").Text = "2"
-        Ctl(Of TextBox)(Setting, "txtCIEDE00kL").Text = "2,0"
-        ClickThroughDialog(Ctl(Of Button)(Setting, "cmdSave")).Dispose()
+        Find(Of TextBox)(Setting, "txtCMCl").Text = "2"
+        Find(Of TextBox)(Setting, "txtCIEDE00kL").Text = "2,0"
+        ClickThroughDialog(Find(Of Button)(Setting, "cmdSave")).Dispose()
         Setting.Close()
         ' Read back from the database by the window the main menu opens.
         StartPath.ClickMenu("Monitor", "ΔE parametric factors")
         Setting = StartPath.OpenForm(Of frmDESetting)()
-        Assert.Equal({"2", "2"}, {Ctl(Of TextBox)(Setting, "txtCMCl").Text, Ctl(Of TextBox)(Setting, "txtCIEDE00kL").Text})
+        Assert.Equal({"2", "2"}, {Find(Of TextBox)(Setting, "txtCMCl").Text, Find(Of TextBox)(Setting, "txtCIEDE00kL").Text})
         Setting.Close()
         ' 50, 20, -30 / 55, 15, -25 with CMC 2:1 -> 4.0416 and CIEDE2000 kL = 2 -> 3.6999 (python).
-        SetValues(frm, {"txtPv1", "txtSv1", "txtTv1", "txtPv2", "txtSv2", "txtTv2"}, {"50", "20", "-30", "55", "15", "-25"})
-        Ctl(Of Button)(frm, "ButtonVisualizza").PerformClick()
-        Dim D = ClickThroughDialog(Ctl(Of Button)(frm, "ButtonShowDE"))
+        SetText(frm, {"txtPv1", "txtSv1", "txtTv1", "txtPv2", "txtSv2", "txtTv2"}, {"50", "20", "-30", "55", "15", "-25"})
+        Find(Of Button)(frm, "ButtonVisualizza").PerformClick()
+        Dim D = ClickThroughDialog(Find(Of Button)(frm, "ButtonShowDE"))
         Assert.Equal({4.042, 3.7}, {Math.Round(CDbl(Num(D, "lblCMC")), 3), Math.Round(CDbl(Num(D, "lblCIEDE00")), 3)})
         D.Dispose()
         ' Closing the ΔE window writes the factors back to 1.

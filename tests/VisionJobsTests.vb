@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports ColorimetriceXercise
 
 ''' <summary>
@@ -6,24 +5,14 @@ Imports ColorimetriceXercise
 ''' </summary>
 Public Class VisionJobsTests
 
-    Private Shared Function Ctl(Of T As Control)(ByVal frm As Control, ByVal sName As String) As T
-        Return CType(frm.Controls.Find(sName, True)(0), T)
-    End Function
-
-    Private Shared Function Field(Of T)(ByVal frm As Object, ByVal sName As String) As T
-        Return CType(frm.GetType().GetField(sName, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm), T)
-    End Function
-
     ''' <summary>
     ''' Moves a scroll bar as a drag does: Scroll (ThumbPosition) while Value still holds the old
     ''' position, then the new Value and Scroll (EndScroll).
     ''' </summary>
     Private Shared Sub Drag(ByVal frm As Form, ByVal sName As String, ByVal iValue As Integer)
-        Dim sb = Ctl(Of ScrollBar)(frm, sName)
-        Dim OnScroll = GetType(ScrollBar).GetMethod("OnScroll", BindingFlags.NonPublic Or BindingFlags.Instance)
-        OnScroll.Invoke(sb, {New ScrollEventArgs(ScrollEventType.ThumbPosition, sb.Value, iValue)})
-        sb.Value = iValue
-        OnScroll.Invoke(sb, {New ScrollEventArgs(ScrollEventType.EndScroll, iValue)})
+        Dim sb = Find(Of ScrollBar)(frm, sName)
+        Raise(sb, "OnScroll", New ScrollEventArgs(ScrollEventType.ThumbPosition, sb.Value, iValue))
+        Scroll(sb, iValue)
     End Sub
 
     <Fact>
@@ -35,38 +24,32 @@ Public Class VisionJobsTests
         ' xy (0.6177, 0.3477). The line from D65 (0.3127, 0.3290) through it meets the 1 nm CIE 1931
         ' locus at 605.457 nm beyond the sample and at 490.793 nm on the other side.
         Drag(frm, "ScrollBarMatch", 464)
-        Assert.Equal(Color.FromArgb(208, 47, 0).ToArgb(), Ctl(Of PictureBox)(frm, "PBMatch").BackColor.ToArgb())
-        Assert.Equal("605.4571", Ctl(Of TextBox)(frm, "txtOD1").Text)
-        Assert.Equal("490.7932", Ctl(Of TextBox)(frm, "txtCOD1").Text)
-        Ctl(Of Button)(frm, "ButtonSetMatch").PerformClick()
+        Assert.Equal(Color.FromArgb(208, 47, 0).ToArgb(), Find(Of PictureBox)(frm, "PBMatch").BackColor.ToArgb())
+        Assert.Equal("605.4571", Find(Of TextBox)(frm, "txtOD1").Text)
+        Assert.Equal("490.7932", Find(Of TextBox)(frm, "txtCOD1").Text)
+        Find(Of Button)(frm, "ButtonSetMatch").PerformClick()
         ' Hue 114 is (0, 114, 141): xy (0.2074, 0.2668), 484.138 nm and 583.830 nm.
         Drag(frm, "ScrollBarMatch", 114)
-        Assert.Equal("484.1383", Ctl(Of TextBox)(frm, "txtOD1").Text)
-        Assert.Equal("583.8303", Ctl(Of TextBox)(frm, "txtCOD1").Text)
-        Ctl(Of Button)(frm, "ButtonSetMatch").PerformClick()
+        Assert.Equal("484.1383", Find(Of TextBox)(frm, "txtOD1").Text)
+        Assert.Equal("583.8303", Find(Of TextBox)(frm, "txtCOD1").Text)
+        Find(Of Button)(frm, "ButtonSetMatch").PerformClick()
 
         ' Show opens the diagram with ShowDialog; a timer reads and closes it.
         Dim Shown As New List(Of String)
         Dim GreenMarks As New List(Of Integer)
-        Dim Closer As New Timer With {.Interval = 200}
-        AddHandler Closer.Tick, Sub()
-                                    Dim dlg = Application.OpenForms.OfType(Of CVC.frmDWlGraphics)().FirstOrDefault()
-                                    If dlg Is Nothing Then Exit Sub
-                                    Closer.Stop()
-                                    For Each s In {"txtOD1", "txtCOD1", "txtOD2", "txtCOD2"}
-                                        Shown.Add(Ctl(Of TextBox)(dlg, s).Text)
-                                    Next
-                                    ' Each dominant point is a green dot at (50 + 570 x, 490 - 570 y).
-                                    Dim bmp = Field(Of Bitmap)(dlg, "OffBMP")
-                                    For Each n In {"1", "2"}
-                                        Dim x = CSng(Ctl(Of TextBox)(dlg, "txtxOD" & n).Text)
-                                        Dim y = CSng(Ctl(Of TextBox)(dlg, "txtyOD" & n).Text)
-                                        GreenMarks.Add(bmp.GetPixel(CInt(50 + 570 * x), CInt(490 - 570 * y)).ToArgb())
-                                    Next
-                                    dlg.Close()
-                                End Sub
-        Closer.Start()
-        Ctl(Of Button)(frm, "ButtonShow").PerformClick()
+        WhenShown(Of CVC.frmDWlGraphics)(Sub(dlg)
+                                             For Each s In {"txtOD1", "txtCOD1", "txtOD2", "txtCOD2"}
+                                                 Shown.Add(Find(Of TextBox)(dlg, s).Text)
+                                             Next
+                                             ' Each dominant point is a green dot at (50 + 570 x, 490 - 570 y).
+                                             Dim bmp = Field(Of Bitmap)(dlg, "OffBMP")
+                                             For Each n In {"1", "2"}
+                                                 Dim x = CSng(Find(Of TextBox)(dlg, "txtxOD" & n).Text)
+                                                 Dim y = CSng(Find(Of TextBox)(dlg, "txtyOD" & n).Text)
+                                                 GreenMarks.Add(bmp.GetPixel(CInt(50 + 570 * x), CInt(490 - 570 * y)).ToArgb())
+                                             Next
+                                         End Sub)
+        Find(Of Button)(frm, "ButtonShow").PerformClick()
         Assert.Equal({"605.4571", "490.7932", "484.1383", "583.8303"}, Shown)
         Assert.Equal({Color.Green.ToArgb(), Color.Green.ToArgb()}, GreenMarks)
         frm.Close()
@@ -77,22 +60,22 @@ Public Class VisionJobsTests
         StartPath.Main()
         StartPath.ClickMenu("Vision", "After image")
         Dim frm = StartPath.OpenForm(Of AfterImage)()
-        Dim White = Ctl(Of PictureBox)(frm, "PBAI")
+        Dim White = Find(Of PictureBox)(frm, "PBAI")
         Assert.False(White.Visible)
-        Ctl(Of Button)(frm, "ButtonShow").PerformClick()
+        Find(Of Button)(frm, "ButtonShow").PerformClick()
         Assert.True(White.Visible)
         Assert.Equal(Color.White.ToArgb(), White.BackColor.ToArgb())
         For Each s In {"PBUL", "PBUR", "PBLL", "PBRR"}
-            Dim Square = Ctl(Of PictureBox)(frm, s)
+            Dim Square = Find(Of PictureBox)(frm, s)
             Assert.True(White.Bounds.Contains(Square.Bounds))
             Assert.True(frm.Controls.GetChildIndex(White) < frm.Controls.GetChildIndex(Square))
         Next
-        Ctl(Of Button)(frm, "ButtonReset").PerformClick()
+        Find(Of Button)(frm, "ButtonReset").PerformClick()
         Assert.False(White.Visible)
         ' Background 100: grey (100, 100, 100) and text in the opposite grey 155.
         Drag(frm, "ScrollBarGrigio", 100)
         Assert.Equal(Color.FromArgb(100, 100, 100).ToArgb(), frm.BackColor.ToArgb())
-        Assert.Equal(Color.FromArgb(155, 155, 155).ToArgb(), Ctl(Of Label)(frm, "LabelBG").ForeColor.ToArgb())
+        Assert.Equal(Color.FromArgb(155, 155, 155).ToArgb(), Find(Of Label)(frm, "LabelBG").ForeColor.ToArgb())
         frm.Close()
     End Sub
 
@@ -106,9 +89,9 @@ Public Class VisionJobsTests
         For Each m In Matches
             Drag(frm, "SBYellow", m(0))
             Drag(frm, "SBRedGreen", m(1))
-            Ctl(Of Button)(frm, "ButtonProssimoPasso").PerformClick()
+            Find(Of Button)(frm, "ButtonProssimoPasso").PerformClick()
         Next
-        Ctl(Of Button)(frm, "ButtonNagel").PerformClick()
+        Find(Of Button)(frm, "ButtonNagel").PerformClick()
         Dim Plot = StartPath.OpenForm(Of frmNagelGraphic)()
         Dim bmp = Field(Of Bitmap)(Plot, "OffBMPNagel")
         ' One ratio unit is a tenth of the plot; the grid lines are at R/G = 1 and Y/G = 1.
@@ -148,23 +131,23 @@ Public Class VisionJobsTests
         Dim Hue = {({1, 0, 0}), ({1, 1, 0}), ({0, 1, 0}), ({0, 1, 1}), ({0, 0, 1}), ({1, 0, 1}), ({1, 1, 1})}
         For i = 0 To 6
             For k = 0 To 8
-                Dim Tile = Ctl(Of PictureBox)(frm, "PictureBox" & (9 * i + k + 1))
+                Dim Tile = Find(Of PictureBox)(frm, "PictureBox" & (9 * i + k + 1))
                 Dim t = Tone(k)
                 Assert.Equal(Color.FromArgb(Hue(i)(0) * t, Hue(i)(1) * t, Hue(i)(2) * t).ToArgb(), Tile.BackColor.ToArgb())
                 Assert.Equal(New Size(65, 65), Tile.Size)
             Next
         Next
-        Dim Corner = Ctl(Of PictureBox)(frm, "PictureBox63")
+        Dim Corner = Find(Of PictureBox)(frm, "PictureBox63")
         ' Next from the start: no gap, then a horizontal gap of 10 only.
-        Ctl(Of Button)(frm, "ButtonNext").PerformClick()
+        Find(Of Button)(frm, "ButtonNext").PerformClick()
         Assert.Equal(New Size(70, 70), Corner.Size)
-        Ctl(Of Button)(frm, "ButtonNext").PerformClick()
+        Find(Of Button)(frm, "ButtonNext").PerformClick()
         Assert.Equal(New Size(60, 70), Corner.Size)
         Drag(frm, "HScrollBar2", 20)
         Assert.Equal(New Size(60, 50), Corner.Size)
-        Ctl(Of Button)(frm, "ButtonReset").PerformClick()
+        Find(Of Button)(frm, "ButtonReset").PerformClick()
         Assert.Equal(New Size(65, 65), Corner.Size)
-        Assert.Equal(5, Ctl(Of HScrollBar)(frm, "HScrollBar2").Value)
+        Assert.Equal(5, Find(Of HScrollBar)(frm, "HScrollBar2").Value)
         Drag(frm, "ScrollBarGrigio", 200)
         Assert.Equal(Color.FromArgb(200, 200, 200).ToArgb(), frm.BackColor.ToArgb())
         frm.Close()
@@ -182,9 +165,9 @@ Public Class VisionJobsTests
         Drag(frm, "SBColoreInferiore", 1)
         Drag(frm, "SBColoreInferiore", 2)
         Drag(frm, "SBC", 1)
-        Assert.Equal({"187", "127", "127"}, {Ctl(Of Label)(frm, "lblRU").Text, Ctl(Of Label)(frm, "lblGU").Text, Ctl(Of Label)(frm, "lblBU").Text})
-        Assert.Equal("2", Ctl(Of Label)(frm, "lblRL").Text)
-        Assert.Equal("65", Ctl(Of Label)(frm, "lblRC").Text)
+        Assert.Equal({"187", "127", "127"}, {Find(Of Label)(frm, "lblRU").Text, Find(Of Label)(frm, "lblGU").Text, Find(Of Label)(frm, "lblBU").Text})
+        Assert.Equal("2", Find(Of Label)(frm, "lblRL").Text)
+        Assert.Equal("65", Find(Of Label)(frm, "lblRC").Text)
         Dim bmp = Field(Of Bitmap)(frm, "OffBMP")
         ' Upper half, lower half, and the ring 185 px above the centre (radii 130 to 240).
         Dim hr = CInt(bmp.Height / 2)
