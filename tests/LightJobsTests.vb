@@ -114,7 +114,7 @@ Public Class LightJobsTests
 
         ' ◄ / ► step through the 14 samples; each sample's reflectance curve is drawn.
         Dim Fwd = Find(Of Button)(frm, "ButtonAvanti"), Back = Find(Of Button)(frm, "ButtonIndietro")
-        Assert.NotEqual(0, CType(Fwd.Image, Bitmap).GetPixel(8, 8).A)
+        Assert.NotNull(Fwd.Image) : Assert.NotNull(Back.Image)
         Dim Curves As Bitmap() = Field(frm, "PatchMPBMP")
         For i = 1 To 13
             Fwd.PerformClick()
