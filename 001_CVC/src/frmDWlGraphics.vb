@@ -208,6 +208,16 @@ Public Class frmDWlGraphics
         de.DrawImage(OffBMP, 0, 0)
     End Sub
 
+    ''' <summary>
+    ''' The first CMF sample that is not zero-padded: 20 (380 nm) for "VOS XYZ", 30 (390 nm) for the
+    ''' fund observers, 0 otherwise.
+    ''' </summary>
+    Private Function PrimoCampione() As Integer
+        If sObs = "VOS XYZ" Then Return 20
+        If sObs = "SS2 XYZ" Or sObs = "SS10 XYZ" Then Return 30
+        Return 0
+    End Function
+
     Private Sub PrendiCMFeDiagCrom()
         Dim d As CMFCC.struct_CMF = CMFCC.CMF(sObs)
         Npcmf = d.WaveLength.Length
@@ -229,16 +239,12 @@ Public Class frmDWlGraphics
         ' The closing values repeat the first sample that is not zero-padded (20 for "VOS XYZ", 30
         ' for the fund observers) and sample 0 otherwise; this must agree with the start index used
         ' in CalcolaOndaDominante.
-        If sObs = "VOS XYZ" Then
-            WL(Npcmf) = WL(20)
-            Xcmf(Npcmf) = Xcmf(20)
-            Ycmf(Npcmf) = Ycmf(20)
-            Zcmf(Npcmf) = Zcmf(20)
-        ElseIf sObs = "SS2 XYZ" Or sObs = "SS10 XYZ" Then
-            WL(Npcmf) = WL(30)
-            Xcmf(Npcmf) = Xcmf(30)
-            Ycmf(Npcmf) = Ycmf(30)
-            Zcmf(Npcmf) = Zcmf(30)
+        Dim k As Integer = PrimoCampione()
+        If k > 0 Then
+            WL(Npcmf) = WL(k)
+            Xcmf(Npcmf) = Xcmf(k)
+            Ycmf(Npcmf) = Ycmf(k)
+            Zcmf(Npcmf) = Zcmf(k)
         Else
             WL(Npcmf) = WL(1)
             Xcmf(Npcmf) = Xcmf(0)
@@ -288,15 +294,10 @@ Public Class frmDWlGraphics
         If xQ - xN <> 0 Then
             m = (yQ - yN) / (xQ - xN)
             q = yN - xN * m
-            Dim limiteinferiore As Integer = 0
-            If sObs = "VOS XYZ" Then
-                limiteinferiore = 20
-            ElseIf sObs = "SS2 XYZ" Or sObs = "SS10 XYZ" Then
-                limiteinferiore = 30
-            End If
+            Dim limiteinferiore As Integer = PrimoCampione()
             ' Segments are scanned in wavelength order, so crossing 0 is met on the earlier
             ' segment and crossing 1 on the later one; the code below relies on that order. For
-            ' "VOS XYZ" (fund: 30) the scan starts at sample 20, the sample repeated as the closing point.
+            ' zero-padded observers the scan starts at PrimoCampione, the sample repeated as the closing point.
             For i = limiteinferiore To NpDC - 1
                 tot = Xcmf(i) + Ycmf(i) + Zcmf(i)
                 ' A sample whose X+Y+Z is zero keeps the previous x1 and y1, so that segment
