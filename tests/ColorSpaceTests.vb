@@ -12,4 +12,25 @@ Public Class ColorSpaceTests
         Assert.InRange(Lab.bstar, 67.17, 67.27)
     End Sub
 
+    <Fact>
+    Public Sub CIEDE2000TakesTheShortHueArc()
+        ' Sharma, Wu and Dalal (2005), pairs 17 and 1: hues 0° and 186.3° (more than 180° apart)
+        ' give 31.9030; hues 271.9° and 270° give 2.0425.
+        Assert.InRange(DE00(50, 2.5, 0, 56, -27, -3), 31.9, 31.906)
+        Assert.InRange(DE00(50, 2.6772, -79.7751, 50, 0, -82.7485), 2.04, 2.045)
+    End Sub
+
+    Private Function DE00(L1 As Single, a1 As Single, b1 As Single, L2 As Single, a2 As Single, b2 As Single) As Single
+        Dim h1 = ColorSpace.ConvertLabstarToLHabCabstar(L1, a1, b1)
+        Dim h2 = ColorSpace.ConvertLabstarToLHabCabstar(L2, a2, b2)
+        Return ColorSpace.ConvertLabHabCabstarToDE(L1, a1, b1, h1.Hab, h1.Cabstar, L2, a2, b2, h2.Hab, h2.Cabstar, 1, 1, 1, 1, 1, 1, 1, 1).CIEDE00
+    End Function
+
+    <Fact>
+    Public Sub CIELUVHueAngleOnTheAxes()
+        Assert.Equal(90.0F, ColorSpace.ConvertLuvstarToLHuvCuvstar(75, 0, 40).Huv)
+        Assert.Equal(270.0F, ColorSpace.ConvertLuvstarToLHuvCuvstar(75, 0, -40).Huv)
+        Assert.Equal(180.0F, ColorSpace.ConvertLuvstarToLHuvCuvstar(75, -20, 0).Huv)
+    End Sub
+
 End Class

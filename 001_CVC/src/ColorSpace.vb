@@ -941,8 +941,11 @@ Public Class ColorSpace
         ' Atan covers −90° to 90°, and these tests move the angle into its quadrant. Example: u* =
         ' −1, v* = −1 gives 45 + 180 = 225°.
         If u > 0 And v > 0 Then Huv = Huvprime
+        If u = 0 And v > 0 Then Huv = 90
         If u < 0 And v > 0 Then Huv = Huvprime + 180
+        If u < 0 And v = 0 Then Huv = 180
         If u < 0 And v < 0 Then Huv = Huvprime + 180
+        If u = 0 And v < 0 Then Huv = 270
         If u > 0 And v < 0 Then Huv = Huvprime + 360
 
         Dim LHuvCuvstar As New struct_LHuvCuvstar
@@ -1220,10 +1223,12 @@ Public Class ColorSpace
         Dim LPrimeBar As Single = (L2Prime + L1Prime) / 2
         Dim CPrimeBar As Single = (C2Prime + C1Prime) / 2
         Dim hPrimeBar As Single
-        ' When the two hues are 180° or more apart, 360 is taken off before averaging, so the mean
-        ' lies on the short arc. Example: h1 = 350, h2 = 10 gives (350 − 360 + 10)/2 = 0.
-        If Math.Abs(h2Prime - h1Prime) < 180 Then
+        ' When the two hues are more than 180° apart, 360 is added (sum below 360) or taken off
+        ' before averaging, so the mean lies on the short arc. Example: h1 = 350, h2 = 10 gives 0.
+        If Math.Abs(h2Prime - h1Prime) <= 180 Then
             hPrimeBar = (h2Prime + h1Prime) / 2
+        ElseIf h1Prime + h2Prime < 360 Then
+            hPrimeBar = (h1Prime + 360 + h2Prime) / 2
         Else
             hPrimeBar = (h1Prime - 360 + h2Prime) / 2
         End If
@@ -1245,6 +1250,8 @@ Public Class ColorSpace
         Dim RT As Single = -Math.Sin(2 * DeltaTheta * ToRad) * RC
 
         Dim deltaHueAngle As Single = h1Prime - h2Prime
+        If deltaHueAngle > 180 Then deltaHueAngle = deltaHueAngle - 360
+        If deltaHueAngle < -180 Then deltaHueAngle = deltaHueAngle + 360
         Dim deltaLPrime As Single = L1Prime - L2Prime
         Dim deltaCPrime As Single = C1Prime - C2Prime
         ' ΔH' is the hue difference scaled by chroma. If either C' is 0, ΔH' is 0 whatever the hue
@@ -1388,8 +1395,10 @@ Public Class ColorSpace
         Dim LPrimeBar As Single = (L2Prime + L1Prime) / 2
         Dim CPrimeBar As Single = (C2Prime + C1Prime) / 2
         Dim hPrimeBar As Single
-        If Math.Abs(h2Prime - h1Prime) < 180 Then
+        If Math.Abs(h2Prime - h1Prime) <= 180 Then
             hPrimeBar = (h2Prime + h1Prime) / 2
+        ElseIf h1Prime + h2Prime < 360 Then
+            hPrimeBar = (h1Prime + 360 + h2Prime) / 2
         Else
             hPrimeBar = (h1Prime - 360 + h2Prime) / 2
         End If
@@ -1409,6 +1418,8 @@ Public Class ColorSpace
         Dim RT As Single = -Math.Sin(2 * DeltaTheta * ToRad) * RC
 
         Dim deltaHueAngle As Single = h1Prime - h2Prime
+        If deltaHueAngle > 180 Then deltaHueAngle = deltaHueAngle - 360
+        If deltaHueAngle < -180 Then deltaHueAngle = deltaHueAngle + 360
         Dim deltaLPrime As Single = L1Prime - L2Prime
         Dim deltaCPrime As Single = C1Prime - C2Prime
         Dim deltaHPrime As Single = 2 * Math.Sqrt(C2Prime * C1Prime) * Math.Sin(deltaHueAngle / 2 * ToRad)

@@ -152,11 +152,12 @@ Public Class frmSpectra
         OffBMP = New Bitmap(PBSpectra.Width, PBSpectra.Height)
         OffBMP = ReferenceWhiteBMP(OffBMP, sIll, MWL)
 
-        ' Drawing through CreateGraphics is lost on the next repaint. PBSpectra_Paint redraws it
-        ' from OffBMP.
+        ' Drawing through CreateGraphics is lost on the next repaint (under Mono at once), so the
+        ' box is also invalidated and PBSpectra_Paint redraws it from OffBMP.
         OffGraph = PBSpectra.CreateGraphics
         OffGraph.Clear(BGC)
         OffGraph.DrawImage(OffBMP, 0, 0)
+        PBSpectra.Invalidate()
 
     End Sub
     Private Sub CalcolaCMF(ByVal sObs As String)
@@ -194,6 +195,7 @@ Public Class frmSpectra
         OffGraph = PBSpectra.CreateGraphics
         OffGraph.Clear(BGC)
         OffGraph.DrawImage(OffBMP, 0, 0)
+        PBSpectra.Invalidate()
 
     End Sub
     Private Sub CalcolaWeightedCMF(ByVal sObs As String, ByVal sIll As String)
@@ -422,6 +424,7 @@ Public Class frmSpectra
         OffGraph = PBSpectra.CreateGraphics
         OffGraph.Clear(BGC)
         OffGraph.DrawImage(OffBMP, 0, 0)
+        PBSpectra.Invalidate()
 
     End Sub
     Private Sub SaveWCMF(ByVal sSaveFilePath As String)
@@ -435,8 +438,8 @@ Public Class frmSpectra
 
         With WCMF
             ListLen = .Xcmf.Length
-            ' The first line is the array length (43), whatever SSTEP is.
-            PrintLine(2, Trim(ListLen))
+            ' The first line is the number of rows written: 43 for SSTEP 1, 22 for SSTEP 2.
+            PrintLine(2, Trim((ListLen - 1) \ SSTEP + 1))
 
             ' SSTEP 1 writes every 10 nm sample and SSTEP 2 writes every second one, at 20 nm
             ' spacing.
@@ -471,6 +474,7 @@ Public Class frmSpectra
         OffGraph = PBSpectra.CreateGraphics
         OffGraph.Clear(BGC)
         OffGraph.DrawImage(OffBMP, 0, 0)
+        PBSpectra.Invalidate()
 
     End Sub
 

@@ -817,10 +817,8 @@ errorhandler:
         listitem = New ListViewItem
         listitem.Text = spn
 
-        'nota un po strano ricavato da programma fortran originale
-
-        listitem.SubItems.Add("" & Math.Ceiling(Ri))
-        listitem.SubItems.Add("" & Math.Ceiling(Rip))
+        listitem.SubItems.Add("" & Int(Ri + 0.5))
+        listitem.SubItems.Add("" & Int(Rip + 0.5))
         LVCRI.Items.Add(listitem)
 
     End Sub

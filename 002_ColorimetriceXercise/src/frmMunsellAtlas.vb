@@ -199,7 +199,7 @@ Public Class frmMunsellAtlas
     ''' </summary>
     Private Sub CalcolaScalaGrigi()
         'value labels gray scale
-        Dim V As Single, XYZ As Integer
+        Dim V As Single, XYZ As Single
         Dim i As Integer
         Dim j As Integer
         For i = 1 To 11
@@ -214,16 +214,15 @@ Public Class frmMunsellAtlas
             If i = 9 Then V = 0.591 : j = 8
             If i = 10 Then V = 0.786 : j = 9
             If i = 11 Then V = 1.0 : j = 10
-            ' XYZ is an Integer, so V*100 is rounded to the nearest whole number, e.g. 0.06555
-            ' becomes 7 and 0.0121 becomes 1.
+            ' XYZ keeps the table's precision, e.g. 0.06555 gives Y 6.555 and 0.0121 gives 1.21.
             XYZ = V * 100
-            Dim RGB As struct_RGB
-            RGB = ConvertXYZToRGBMonitor("CIE '31", MRW.CIEColorSystems.XYZ.X, MRW.CIEColorSystems.XYZ.Y, MRW.CIEColorSystems.XYZ.Z, XYZ)
-            MP(i - 1, 0).Fakedv = RGB.Faked
             Dim xyz1 As struct_XYZ
             xyz1.X = (MRW.CIEColorSystems.XYZ.X / 100) * XYZ
             xyz1.Y = (MRW.CIEColorSystems.XYZ.Y / 100) * XYZ
             xyz1.Z = (MRW.CIEColorSystems.XYZ.Z / 100) * XYZ
+            Dim RGB As struct_RGB
+            RGB = ConvertXYZToRGBMonitor("CIE '31", MRW.CIEColorSystems.XYZ.X, MRW.CIEColorSystems.XYZ.Y, MRW.CIEColorSystems.XYZ.Z, xyz1.X, xyz1.Y, xyz1.Z)
+            MP(i - 1, 0).Fakedv = RGB.Faked
             MP(i - 1, 0).XYZv = xyz1
             MP(i - 1, 0).Pic.BorderStyle = BorderStyle.None
             MP(i - 1, 0).Pic.BackColor = Color.FromArgb(RGB.R, RGB.G, RGB.B)

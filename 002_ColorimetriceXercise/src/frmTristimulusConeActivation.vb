@@ -252,7 +252,7 @@ Public Class frmTristimulusConeActivation
         sA(5) = 20.99 : sC(5) = 98.1 : sD75(5) = 112.8 : sF2(5) = 4.19 : sF7(5) = 7.71 : sF11(5) = 2.46
         sG1(5) = 0.0 : sG2(5) = 15.39 : sG3(5) = 3.67 : sG6(5) = 125.56 : sG7(5) = 102.57
 
-        sA(6) = 22.79 : sC(6) = 105.8 : sD75(6) = 107.94 : sF2(6) = 4.62 : sF7(6) = 8.41 : sF11(6) = 3.38
+        sA(6) = 22.79 : sC(6) = 105.8 : sD75(6) = 107.94 : sF2(6) = 4.62 : sF7(6) = 8.41 : sF11(6) = 3.33
         sG1(6) = 0.1 : sG2(6) = 16.95 : sG3(6) = 4.29 : sG6(6) = 116.39 : sG7(6) = 101.94
 
         sA(7) = 24.67 : sC(7) = 112.4 : sD75(7) = 103.09 : sF2(7) = 5.06 : sF7(7) = 9.15 : sF11(7) = 4.49
@@ -387,7 +387,7 @@ Public Class frmTristimulusConeActivation
         sA(50) = 161.52 : sC(50) = 87.99 : sD75(50) = 76.61 : sF2(50) = 5.43 : sF7(50) = 10.04 : sF11(50) = 2.34
         sG1(50) = 0.6 : sG2(50) = 115.0 : sG3(50) = 2.76 : sG6(50) = 49.83 : sG7(50) = 99.18
 
-        sA(51) = 165.03 : sC(51) = 88.2 : sD75(51) = 74.8 : sF2(51) = 6.68 : sF7(51) = 10.02 : sF11(51) = 3.58
+        sA(51) = 165.03 : sC(51) = 88.2 : sD75(51) = 74.8 : sF2(51) = 4.68 : sF7(51) = 10.02 : sF11(51) = 3.58
         sG1(51) = 0.7 : sG2(51) = 104.1 : sG3(51) = 2.66 : sG6(51) = 46.82 : sG7(51) = 101.99
 
         sA(52) = 168.51 : sC(52) = 88.2 : sD75(52) = 74.56 : sF2(52) = 4.02 : sF7(52) = 10.11 : sF11(52) = 3.01
@@ -644,10 +644,11 @@ Public Class frmTristimulusConeActivation
       Next
 
       ' Draws the finished bitmap at once. The Paint handler redraws OffBMPIll whenever the box is
-      ' repainted later.
+      ' repainted later; under Mono the CreateGraphics drawing is lost, so each box is invalidated.
       Igraph = PictureBoxIlluminante.CreateGraphics()
       Igraph.Clear(PictureBoxIlluminante.BackColor)
       Igraph.DrawImage(OffBMPIll, 0, 0)
+      PictureBoxIlluminante.Invalidate()
 
 
    End Sub
@@ -696,6 +697,7 @@ Public Class frmTristimulusConeActivation
       Igraph = PictureBoxGraficoRiflessione.CreateGraphics()
       Igraph.Clear(PictureBoxGraficoRiflessione.BackColor)
       Igraph.DrawImage(OffBMPRifl, 0, 0)
+      PictureBoxGraficoRiflessione.Invalidate()
 
 
    End Sub
@@ -742,6 +744,7 @@ Public Class frmTristimulusConeActivation
       GraphL = PictureBoxL.CreateGraphics()
       GraphL.Clear(PictureBoxL.BackColor)
       GraphL.DrawImage(OffBMPL, 0, 0)
+      PictureBoxL.Invalidate()
 
       OffBMPM = New Bitmap(PictureBoxM.Width, PictureBoxM.Height)
 
@@ -771,6 +774,7 @@ Public Class frmTristimulusConeActivation
       GraphM = PictureBoxM.CreateGraphics()
       GraphM.Clear(PictureBoxM.BackColor)
       GraphM.DrawImage(OffBMPM, 0, 0)
+      PictureBoxM.Invalidate()
 
       OffBMPS = New Bitmap(PictureBoxS.Width, PictureBoxS.Height)
 
@@ -800,6 +804,7 @@ Public Class frmTristimulusConeActivation
       GraphS = PictureBoxS.CreateGraphics()
       GraphS.Clear(PictureBoxS.BackColor)
       GraphS.DrawImage(OffBMPS, 0, 0)
+      PictureBoxS.Invalidate()
 
    End Sub
 
@@ -846,6 +851,7 @@ Public Class frmTristimulusConeActivation
       GraphL = PictureBoxAttivazioneL.CreateGraphics()
       GraphL.Clear(PictureBoxAttivazioneL.BackColor)
       GraphL.DrawImage(OffBMPAttL, 0, 0)
+      PictureBoxAttivazioneL.Invalidate()
 
       OffBMPAttM = New Bitmap(PictureBoxAttivazioneM.Width, PictureBoxAttivazioneM.Height)
 
@@ -872,6 +878,7 @@ Public Class frmTristimulusConeActivation
       GraphM = PictureBoxAttivazioneM.CreateGraphics()
       GraphM.Clear(PictureBoxAttivazioneM.BackColor)
       GraphM.DrawImage(OffBMPAttM, 0, 0)
+      PictureBoxAttivazioneM.Invalidate()
 
             OffBMPAttS = New Bitmap(PictureBoxAttivazioneS.Width, PictureBoxAttivazioneS.Height)
 
@@ -903,6 +910,7 @@ Public Class frmTristimulusConeActivation
             GraphS = PictureBoxAttivazioneS.CreateGraphics()
             GraphS.Clear(PictureBoxAttivazioneS.BackColor)
             GraphS.DrawImage(OffBMPAttS, 0, 0)
+            PictureBoxAttivazioneS.Invalidate()
 
     End Sub
 
