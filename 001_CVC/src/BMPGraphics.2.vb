@@ -78,6 +78,8 @@ Partial Public Class BMPGraphics
         Next
 
         GP.DrawImage(IBMP, 0, 0)
+        GPen.Dispose()
+        GP.Dispose()
 
         Return NewBMP
     End Function
@@ -122,8 +124,10 @@ Partial Public Class BMPGraphics
         LlwRR = New RectangleF(0, hr, CXY, hr)
         Dim Brush As SolidBrush = New SolidBrush(UpC)
         GP.FillRectangle(Brush, LupRR)
+        Brush.Dispose()
         Brush = New SolidBrush(LwC)
         GP.FillRectangle(Brush, LlwRR)
+        Brush.Dispose()
 
 
         LCS.AddArc(CInt(CXY / 2 - yf), hr - yf, 2 * yf, 2 * yf, 0, 360)
@@ -133,6 +137,8 @@ Partial Public Class BMPGraphics
         LCS.CloseFigure()
         Brush = New SolidBrush(CC)
         GP.FillPath(Brush, LCS)
+        Brush.Dispose()
+        LCS.Dispose()
 
         ' The gap spans x from the ring's left edge to the centre and 30 px either side of the
         ' dividing line, so it cuts the left side of the ring.
@@ -140,11 +146,14 @@ Partial Public Class BMPGraphics
         LcirRR = New RectangleF(CInt(CXY / 2 - yf), hr, yf, CInt(yb / 2))
         Brush = New SolidBrush(UpC)
         GP.FillRectangle(Brush, LcirRE)
+        Brush.Dispose()
         Brush = New SolidBrush(LwC)
         GP.FillRectangle(Brush, LcirRR)
+        Brush.Dispose()
 
 
         GP.DrawImage(IBMP, 0, 0)
+        GP.Dispose()
         Return NewBMP
     End Function
 
