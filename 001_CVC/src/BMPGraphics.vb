@@ -547,7 +547,7 @@ Public Class BMPGraphics
         Pen = New Pen(Color.Red, 1.0!)
         Brush = New SolidBrush(Color.Red)
         i = 0
-        StepWL = 360
+        StepWL = 361
         ' Sample 0 is placed at x = 0, the 360 nm edge; later samples take x from CMF.WaveLength.
         PZ.X = 0
         PZ.Y = IBMP.Height - ax(i) * MaxY - ZeroLine
@@ -577,7 +577,7 @@ Public Class BMPGraphics
         Brush = New SolidBrush(Color.Green)
 
         i = 0
-        StepWL = 360
+        StepWL = 361
         PZ.X = 0
         PZ.Y = IBMP.Height - ay(i) * MaxY - ZeroLine
 
@@ -602,7 +602,7 @@ Public Class BMPGraphics
         Pen = New Pen(Color.Blue, 1.0!)
         Brush = New SolidBrush(Color.Blue)
         i = 0
-        StepWL = 360
+        StepWL = 361
         PZ.X = 0
         PZ.Y = IBMP.Height - az(i) * MaxY - ZeroLine
 
@@ -645,8 +645,9 @@ Public Class BMPGraphics
 
     ''' <summary>
     ''' Plots the three functions of CMF as given, with HMax as the value that reaches the top edge.
-    ''' With bwl every sample gets a small marker. A larger one goes where StepWL, advanced by
-    ''' CMF.WaveStep from 360, is a multiple of 100; with step 5 that is 400, 500, 600 and 700.
+    ''' With bwl every sample gets a small marker. A larger one goes where StepWL, the plotted
+    ''' sample's wavelength counted by CMF.WaveStep from 360, is a multiple of 100; with step 5 that
+    ''' is 400, 500, 600 and 700.
     ''' </summary>
     Private Shared Function DrawCMF(ByVal IBMP As Bitmap, ByVal CMF As CMFCC.struct_CMF, ByVal HMax As Single, ByVal bwl As Boolean, ByVal MWLC As Color, ByVal ZeroLine As Single, ByVal ZC As Color) As Bitmap
 
@@ -682,7 +683,7 @@ Public Class BMPGraphics
         Dim Pen As Pen = New Pen(Color.Red, 1.0!)
         Dim Brush As SolidBrush = New SolidBrush(Color.Red)
         i = 0
-        StepWL = 360
+        StepWL = 360 + CMF.WaveStep
         PZ.X = 0
         PZ.Y = IBMP.Height - CMF.Xcmf(i) * MaxY - ZeroLine
 
@@ -706,7 +707,7 @@ Public Class BMPGraphics
         Pen = New Pen(Color.Green, 1.0!)
         Brush = New SolidBrush(Color.Green)
         i = 0
-        StepWL = 360
+        StepWL = 360 + CMF.WaveStep
         PZ.X = 0
         PZ.Y = IBMP.Height - CMF.Ycmf(i) * MaxY - ZeroLine
 
@@ -729,7 +730,7 @@ Public Class BMPGraphics
         Pen = New Pen(Color.Blue, 1.0!)
         Brush = New SolidBrush(Color.Blue)
         i = 0
-        StepWL = 360
+        StepWL = 360 + CMF.WaveStep
         PZ.X = 0
         PZ.Y = IBMP.Height - CMF.Zcmf(i) * MaxY - ZeroLine
 
@@ -1437,11 +1438,14 @@ Public Class BMPGraphics
                     B = New SolidBrush(Color)
                     GP.DrawEllipse(PenCD, PX.X - 1, PX.Y - 1, 2, 2)
                     GP.FillEllipse(B, PX.X - 1, PX.Y - 1, 2, 2)
+                    PenCD.Dispose()
+                    B.Dispose()
                 End If
             Next
         Next
 
         GP.DrawImage(IBMP, 0, 0)
+        GP.Dispose()
 
         Return NewBMP
 
@@ -1567,11 +1571,11 @@ Public Class BMPGraphics
                     xP = -xx
                     yP = yy
                 End If
-                If i >= 26 And i < 38 Then
+                If i >= 26 And i < 37 Then
                     xP = -xx
                     yP = -yy
                 End If
-                If i >= 38 Then
+                If i >= 37 Then
                     xP = xx
                     yP = -yy
                 End If
@@ -1916,7 +1920,7 @@ Public Class BMPGraphics
         ' The locus starts at sample 20 rather than 0. The marker counter then advances by one per
         ' sample.
         iStart = 20
-        StepWL = 381
+        StepWL = 380
         PS.X = ax(iStart)
         PS.Y = ay(iStart)
         PS = Matrix.ScaleAndTraslateP(PS, CentroXY, Scale)
