@@ -61,6 +61,9 @@ Partial Public Class BMPGraphics
 
         GP.DrawImage(IBMP, 0, 0)
 
+        PenA.Dispose()
+        PenC.Dispose()
+        GP.Dispose()
         Return NewBMP
     End Function
 
@@ -223,6 +226,8 @@ Partial Public Class BMPGraphics
 
         GP.DrawImage(IBMP, 0, 0)
 
+        PenCD.Dispose()
+        GP.Dispose()
         Return NewBMP
 
     End Function
@@ -355,6 +360,8 @@ Partial Public Class BMPGraphics
 
         GP.DrawImage(IBMP, 0, 0)
 
+        PenA.Dispose()
+        GP.Dispose()
         Return NewBMP
     End Function
 
@@ -456,6 +463,8 @@ Partial Public Class BMPGraphics
 
         GP.DrawImage(IBMP, 0, 0)
 
+        PenA.Dispose()
+        GP.Dispose()
         Return NewBMP
     End Function
 
@@ -544,6 +553,8 @@ Partial Public Class BMPGraphics
 
         GP.DrawImage(IBMP, 0, 0)
 
+        PenCD.Dispose()
+        GP.Dispose()
         Return NewBMP
     End Function
 
@@ -630,6 +641,8 @@ Partial Public Class BMPGraphics
 
         GP.DrawImage(IBMP, 0, 0)
 
+        PenCD.Dispose()
+        GP.Dispose()
         Return NewBMP
     End Function
 
@@ -739,6 +752,8 @@ Partial Public Class BMPGraphics
 
         GP.DrawImage(IBMP, 0, 0)
 
+        PenA.Dispose()
+        GP.Dispose()
         Return NewBMP
     End Function
 
@@ -844,6 +859,8 @@ Partial Public Class BMPGraphics
 
         GP.DrawImage(IBMP, 0, 0)
 
+        PenA.Dispose()
+        GP.Dispose()
         Return NewBMP
     End Function
 
