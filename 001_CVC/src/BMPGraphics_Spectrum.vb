@@ -47,10 +47,12 @@ Partial Public Class BMPGraphics
             Colorcc = cdc.Colorcc(IdxWL)
             Dim Pen As New Pen(Colorcc, 1)
             GP.DrawLine(Pen, PS, PE)
+            Pen.Dispose()
             PS = PE
         Next
 
         GP.DrawImage(IBMP, 0, 0)
+        GP.Dispose()
 
         Return NewBMP
     End Function
@@ -165,6 +167,7 @@ Partial Public Class BMPGraphics
         End If
 
         GP.DrawImage(IBMP, 0, 0)
+        GP.Dispose()
 
         Return NewBMP
     End Function
@@ -288,6 +291,7 @@ Partial Public Class BMPGraphics
         End If
 
         GP.DrawImage(IBMP, 0, 0)
+        GP.Dispose()
 
         Return NewBMP
     End Function
@@ -437,6 +441,7 @@ Partial Public Class BMPGraphics
 
         GP.DrawImage(IBMP, 0, 0)
 
+        GP.Dispose()
         Return NewBMP
     End Function
 
@@ -485,6 +490,7 @@ Partial Public Class BMPGraphics
 
         GP.DrawImage(IBMP, 0, 0)
 
+        GP.Dispose()
         Return NewBMP
     End Function
 
@@ -533,6 +539,7 @@ Partial Public Class BMPGraphics
 
         GP.DrawImage(IBMP, 0, 0)
 
+        GP.Dispose()
         Return NewBMP
     End Function
 
@@ -595,6 +602,7 @@ Partial Public Class BMPGraphics
 
         GP.DrawImage(IBMP, 0, 0)
 
+        GP.Dispose()
         Return NewBMP
 
     End Function
@@ -626,14 +634,15 @@ Partial Public Class BMPGraphics
         ' 7 gives 4. Rows past the bottom are clipped.
         For i = 0 To Hei / 2
             If Even Then
-                GP.DrawLine(Pen, 0, i * 2, Hei, i * 2)
+                GP.DrawLine(Pen, 0, i * 2, NewBMP.Width, i * 2)
             Else
-                GP.DrawLine(Pen, 0, i * 2 + 1, Hei, i * 2 + 1)
+                GP.DrawLine(Pen, 0, i * 2 + 1, NewBMP.Width, i * 2 + 1)
             End If
 
         Next
 
         GP.DrawImage(IBMP, 0, 0)
+        GP.Dispose()
 
         Return NewBMP
     End Function
