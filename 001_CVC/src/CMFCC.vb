@@ -302,9 +302,9 @@ Public Class CMFCC
         ElseIf WLEnd = 830 Then
             idx2 = 471
         End If
-        ' Count of wavelengths from start to end inclusive, e.g. 360 to 780 gives 421 and 390 to
-        ' 830 gives 441.
-        idx3 = WLEnd - WLStart + 1
+        ' Count of wavelengths from 360 to the end inclusive, e.g. an end of 780 gives 421 and an
+        ' end of 830 gives 471.
+        idx3 = idx2
         Dim ChromaticityDiagram As New struct_ChromaticityDiagram(idx3)
         Dim sColorPoint As System.Drawing.Color
         Dim RGBColorPoint As ColorSpace.struct_RGB
