@@ -133,10 +133,13 @@ Public Class CVCCommonRoutines
         PatchGraph = Graphics.FromImage(tempBBP)
         PatchGraph.Clear(BackGroundColor)
         PatchGraph.DrawImage(OffBMP, 0, 0)
+        PatchGraph.Dispose()
         ' Drawing through CreateGraphics is not retained, so the next repaint of the PictureBox
         ' erases it.
         PatchGraph = PB.CreateGraphics()
         PatchGraph.DrawImage(tempBBP, 0, 0)
+        PatchGraph.Dispose()
+        tempBBP.Dispose()
     End Sub
 #End Region
 #End Region
