@@ -97,6 +97,8 @@ Public Class CVCDatabase
             DBCMD.Connection.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            If DataBaseConnection IsNot Nothing Then DataBaseConnection.Close()
         End Try
 
     End Sub
