@@ -140,18 +140,27 @@ Public Class SSFR
                 SSVOS.Mss = CType(SpectralSensitivities.Mss.Clone(), Single())
                 SSVOS.Sss = CType(SpectralSensitivities.Sss.Clone(), Single())
                 SSVOS.WaveStep = SpectralSensitivities.WaveStep
+                SSVOS.MaxLss = SpectralSensitivities.MaxLss
+                SSVOS.MaxMss = SpectralSensitivities.MaxMss
+                SSVOS.MaxSss = SpectralSensitivities.MaxSss
             Case "SS2 LMS"
                 SSSS2.WaveLength = CType(SpectralSensitivities.WaveLength.Clone(), Integer())
                 SSSS2.Lss = CType(SpectralSensitivities.Lss.Clone(), Single())
                 SSSS2.Mss = CType(SpectralSensitivities.Mss.Clone(), Single())
                 SSSS2.Sss = CType(SpectralSensitivities.Sss.Clone(), Single())
                 SSSS2.WaveStep = SpectralSensitivities.WaveStep
+                SSSS2.MaxLss = SpectralSensitivities.MaxLss
+                SSSS2.MaxMss = SpectralSensitivities.MaxMss
+                SSSS2.MaxSss = SpectralSensitivities.MaxSss
             Case "SS10 LMS"
                 SSSS10.WaveLength = CType(SpectralSensitivities.WaveLength.Clone(), Integer())
                 SSSS10.Lss = CType(SpectralSensitivities.Lss.Clone(), Single())
                 SSSS10.Mss = CType(SpectralSensitivities.Mss.Clone(), Single())
                 SSSS10.Sss = CType(SpectralSensitivities.Sss.Clone(), Single())
                 SSSS10.WaveStep = SpectralSensitivities.WaveStep
+                SSSS10.MaxLss = SpectralSensitivities.MaxLss
+                SSSS10.MaxMss = SpectralSensitivities.MaxMss
+                SSSS10.MaxSss = SpectralSensitivities.MaxSss
         End Select
     End Sub
 
