@@ -159,13 +159,13 @@ Public Class frmIlluminantSpectra
         SpectrumIndex = SpectrumIndex + 1
     End Sub
     Private Sub ButtonDrawI_Click(sender As System.Object, e As System.EventArgs) Handles ButtonDrawI.Click
-        If SpectrumIndex < 4 Then
+        If SpectrumIndex < 5 Then
             MessageBox.Show("You need more than 4 points!", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If
         ' Keep only the filled slots. Clicks arrive in any order, so sort by wavelength before
         ' interpolating over 360 to 780 nm.
-        CRWSpectrum = Spectrum.CompressSpectrum(CRWSpectrum, 0, SpectrumIndex)
+        CRWSpectrum = Spectrum.CompressSpectrum(CRWSpectrum, 0, SpectrumIndex - 1)
         CRWSpectrum = Spectrum.SortSpectrum(CRWSpectrum)
         CRWSpectrum = Spectrum.GetLagrangeInterpolation(CRWSpectrum, 360, 780)
         ReferenceWhite.CustomReferenceWhiteSpectrum = CRWSpectrum

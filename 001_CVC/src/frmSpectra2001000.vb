@@ -380,7 +380,7 @@ Public Class frmSpectra2001000
         Dim FindNeg As Boolean = False
 
         'Check spectrum index
-        If SpectrumIndex < 4 Then
+        If SpectrumIndex < 5 Then
             MessageBox.Show("You need more than 4 points!", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Else
 
@@ -388,7 +388,7 @@ Public Class frmSpectra2001000
             Dim SBackup As Spectrum.struct_Spectrum = CustSpectrum
             ' Only the first SpectrumIndex entries were filled by clicks. Sorting follows because
             ' clicks can come in any wavelength order.
-            CustSpectrum = Spectrum.CompressSpectrum(CustSpectrum, 0, SpectrumIndex)
+            CustSpectrum = Spectrum.CompressSpectrum(CustSpectrum, 0, SpectrumIndex - 1)
 
             CustSpectrum = Spectrum.SortSpectrum(CustSpectrum)
             CustLISpectrum = Spectrum.GetLagrangeInterpolation(CustSpectrum, 200, 1000)

@@ -110,7 +110,7 @@ Public Class Spectrum
         CompressedSpectrum.WavelengthEnd = EndPoint
         lCounter = 0
 
-        For lPoint = StartPoint To EndPoint - 1
+        For lPoint = StartPoint To EndPoint
             CompressedSpectrum.WaveLength(lCounter) = SpectrumInput.WaveLength(lPoint)
             CompressedSpectrum.Value(lCounter) = SpectrumInput.Value(lPoint)
             If CompressedSpectrum.Value(lCounter) > CompressedSpectrum.MaxValue Then CompressedSpectrum.MaxValue = CompressedSpectrum.Value(lCounter)
@@ -140,8 +140,9 @@ Public Class Spectrum
                 lValue2 = InputSpectrum.Value(lPoint2)
 
                 If (lWavelength1 > lWavelength2) Then ' do swapping
-                    InputSpectrum.WaveLength(lPoint) = lWavelength2
-                    InputSpectrum.WaveLength(lPoint2) = lWavelength1
+                    Dim sWaveTemp As Single = InputSpectrum.WaveLength(lPoint)
+                    InputSpectrum.WaveLength(lPoint) = InputSpectrum.WaveLength(lPoint2)
+                    InputSpectrum.WaveLength(lPoint2) = sWaveTemp
                     InputSpectrum.Value(lPoint) = lValue2
                     InputSpectrum.Value(lPoint2) = lValue1
                 End If
@@ -204,10 +205,11 @@ Public Class Spectrum
         datay = InputSpectrum.Value
 
         ' lOldLength is the last index, not the count, so the check fires below five points. The
-        ' message does not stop the run.
+        ' message is followed by returning Nothing.
         lOldLength = datax.Length - 1
         If lOldLength < 4 Then
             MessageBox.Show("You need more than 4 points!", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Return Nothing
         End If
 
         'We assume that xStartNew and xEndNew are inside the spectral range defined by the first and the last points
@@ -292,6 +294,8 @@ Public Class Spectrum
                 cfp = lagX2 + lStep
                 'leaving if interpolation data are finished
                 If cfp > xEndNew Then GoTo InterpolationDone
+                'skipping points before the requested start
+                If cfp < xStartNew Then Continue For
 
                 ' Let's find leg1, leg2, leg3 and leg4 for every value of cfp
                 leg1 = (cfp - x02) * (cfp - x03) * (cfp - x04)
@@ -416,6 +420,7 @@ InterpolationDone:
         ' File number 1 is fixed and shared across the application by the VB file functions, so no
         ' other file may hold number 1 while this runs.
         FileOpen(1, sOpenFilePath, OpenMode.Input, OpenAccess.Read) 'We open the file for reading only
+        Try
         ' Input splits fields on commas and spaces, so the "wavelength , value" lines written by
         ' SaveSpectrum read back as two numbers.
         Input(1, iLength)       'Input() reads from a sequential file, assigns its values to variables and moves the file pointer 
@@ -449,6 +454,10 @@ InterpolationDone:
         NewSpectrum.WavelengthStart = NewSpectrum.WaveLength(0)
         NewSpectrum.WavelengthEnd = NewSpectrum.WaveLength(iLength - 1)
 
+        Catch
+            FileClose(1)
+            Throw
+        End Try
         FileClose(1)
         Return NewSpectrum
     End Function
