@@ -78,7 +78,7 @@ Public Class frmGammaGraphic
         myGraphic.DrawEllipse(GammaPen, Lato + 30 - 3, 27, 6, 6)
         myGraphic.FillEllipse(Brush1, Lato + 30 - 3, 27, 6, 6)
         For i = 0 To nPassiG
-            myGraphic.DrawEllipse(GammaPen, Lato + 30 - 3, 27, 6, 6)
+            myGraphic.DrawEllipse(GammaPen, 30 + Lato * EnG(i) - 3, 30 + Lato - Lato * LvG(i) - 3, 6, 6)
             ' Levels are fractions of Lato, with Y flipped because screen Y grows downwards. The
             ' loop includes nPassiG, so it must not exceed 20.
             myGraphic.FillEllipse(Brush1, 30 + Lato * EnG(i) - 3, 30 + Lato - Lato * LvG(i) - 3, 6, 6)
@@ -127,9 +127,13 @@ Public Class frmGammaGraphic
         Next j
         ' This draws to the screen only once; repaints rely on PBGrafico_Paint redrawing the
         ' bitmap.
+        myGraphic.Dispose()
         myGraphic = PBGrafico.CreateGraphics
         myGraphic.Clear(Color.White)
         myGraphic.DrawImage(OffBMPGamma, 0, 0)
+        myGraphic.Dispose()
+        GammaPen.Dispose()
+        Brush1.Dispose()
         LabelGamma.Text = GammaG(FosforoG)
         LabelGain.Text = GainG(FosforoG)
         LabelOffset.Text = OffsetG(FosforoG)
@@ -149,6 +153,7 @@ Public Class frmGammaGraphic
     End Sub
 
     Private Sub ScrollBarGrigio_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles ScrollBarGrigio.Scroll
+        Me.ScrollBarGrigio.Value = e.NewValue
         Me.LabelGrigio.Text = Me.ScrollBarGrigio.Value
     End Sub
 
