@@ -428,10 +428,8 @@ Public Class LightSource
             i = i + 1
         End While
 
-        'darkest Y =100
-        sngXZ = sngY / 100
-        ' The divisor is this object's own Y, so every object comes out with Y = 100 whatever its
-        ' reflectance. Only the X:Y:Z ratios carry its color.
+        ' The divisor is the reference white's weighted Y sum, so a perfect reflector comes out
+        ' with Y = 100 and darker objects lower.
         sngX = sngX / sngXZ
         sngY = sngY / sngXZ
         sngZ = sngZ / sngXZ
@@ -506,8 +504,6 @@ Public Class LightSource
             i = i + 1
         End While
 
-        'darkest Y =100
-        sngXZ = sngY / 100
         sngX = sngX / sngXZ
         sngY = sngY / sngXZ
         sngZ = sngZ / sngXZ
@@ -571,8 +567,6 @@ Public Class LightSource
         GetNonSelfluminousBody.Spectrum = OSLI
 
         '##########################################
-        'darkest Y =100
-        sngXZ = sngY / 100
         sngX = sngX / sngXZ
         sngY = sngY / sngXZ
         sngZ = sngZ / sngXZ
@@ -802,8 +796,6 @@ Public Class LightSource
             i = i + 1
         End While
 
-        'darkest = 100
-        sngXZ = sngY / 100
         sngX = sngX / sngXZ
         sngY = sngY / sngXZ
         sngZ = sngZ / sngXZ
