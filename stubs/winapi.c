@@ -1,7 +1,7 @@
 /*
- * Stand-in for the four Windows API functions that CVC and ColorimetriceXercise declare
- * (gdi32 GetDeviceCaps, user32 GetDC, GetSystemMenu, RemoveMenu). Under Mono on Linux there is
- * no gdi32 or user32; the assemblies' .config files map those names to this library.
+ * Stand-in for the five Windows API functions that CVC and ColorimetriceXercise declare
+ * (gdi32 GetDeviceCaps, user32 GetDC, ReleaseDC, GetSystemMenu, RemoveMenu). Under Mono on
+ * Linux there is no gdi32 or user32; the assemblies' .config files map those names to this library.
  * GetDeviceCaps answers from the X display; X windows have no system menu, so GetSystemMenu
  * and RemoveMenu answer 0.
  */
@@ -17,6 +17,13 @@ int GetDC(int hwnd)
 {
     (void)hwnd;
     return 1; /* the screen */
+}
+
+int ReleaseDC(int hwnd, int hdc)
+{
+    (void)hwnd;
+    (void)hdc;
+    return 1; /* released */
 }
 
 int GetDeviceCaps(int hdc, int nIndex)

@@ -153,6 +153,7 @@ Public Class Monitor
 
     Private Declare Function GetDeviceCaps Lib "gdi32" (ByVal hdc As Integer, ByVal nIndex As Integer) As Integer
     Private Declare Function GetDC Lib "user32" (ByVal hwnd As Integer) As Integer
+    Private Declare Function ReleaseDC Lib "user32" (ByVal hwnd As Integer, ByVal hdc As Integer) As Integer
 
 #End Region
 
@@ -320,6 +321,7 @@ Public Class Monitor
         tMonitor.CurrentSettings.VerticalResolution = GetDeviceCaps(dc, VERTRES)
         tMonitor.CurrentSettings.BitsPerPixel = GetDeviceCaps(dc, BITSPIXEL)
         tMonitor.CurrentSettings.VerticalRefresh = GetDeviceCaps(dc, VREFRESH)
+        ReleaseDC(0, dc)
         CalculateResizeRatio()
 
     End Sub
