@@ -80,7 +80,7 @@ Public Class OSA
          Exit Function
       End If
       tOSAPatch.PatchOK = True
-      tOSAPatch.Lgj.L = DataSetNumber
+      tOSAPatch.Lgj.L = CType(nDB, Integer)
       tOSAPatch.Lgj.j = CType(j, Integer)
       tOSAPatch.Lgj.g = CType(g, Integer)
       Dim xOSA, yOSA, LumOSA As Single
@@ -125,7 +125,7 @@ Public Class OSA
          Exit Function
       End If
       tOSAPatch.PatchOK = True
-      tOSAPatch.Lgj.L = DSOSA
+      tOSAPatch.Lgj.L = DataSetNumber
       tOSAPatch.Lgj.j = CType(DataViewOSAPatches.Item(0).Item(1), Integer)
       tOSAPatch.Lgj.g = CType(DataViewOSAPatches.Item(0).Item(2), Integer)
       Dim xOSA, yOSA, LumOSA As Single
