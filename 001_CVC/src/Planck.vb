@@ -166,7 +166,7 @@ Public Class Planck
          End If
       Loop
 
-      TC = CInt(TC + 0.5)
+      TC = CInt(TC)
 
       If TC > 25000.0F Then tColorTemperature.O25000 = True
 
