@@ -536,8 +536,8 @@ Public Class ScreenPlatePrinting
             ' tUserInk is filled first because GetAllUI and GetUserInkReferenceWhite both read
             ' it.
             tUserInk = GetUI()
-            GetAllUI()
             GetUserInkReferenceWhite()
+            GetAllUI()
         End Sub
 
         Private Shared Sub GetDSAllUserInks()
