@@ -149,6 +149,7 @@ Public Class frmBlackbodyDaylight
 
         ' A new bitmap is made for each black body computation. VisualizzaDaylight then draws onto
         ' this same bitmap.
+        If OffBmpIll IsNot Nothing Then OffBmpIll.Dispose()
         OffBmpIll = New Bitmap(PBSpectra.Width, PBSpectra.Height)
         ' Drawn on the MaxH scale of the label, the reference lines and the daylight curve.
         OffBmpIll = BMPGraphics.Spectrum200To1000(OffBmpIll, Nothing, Color.White, Color.White, CBBLI, Color.Red, MaxH, Color.LightGray, Color.Gray, ZEROLINE, MWL)
@@ -172,9 +173,12 @@ Public Class frmBlackbodyDaylight
         M.X = CSng(PBSpectra.Width)
         M.Y = PBSpectra.Height - 100 * fYZoom - ZEROLINE
         offg.DrawLine(Ip, N.X, N.Y, M.X, M.Y)
+        Ip.Dispose()
+        offg.Dispose()
         OffGraphIll = PBSpectra.CreateGraphics 'initialize Graphics object.
         OffGraphIll.Clear(BGC)
         OffGraphIll.DrawImage(OffBmpIll, 0, 0) '<- DrawImage by displaying the Bitmap Grfx  through Grfx inizialized on PictureBox.
+        OffGraphIll.Dispose()
     End Sub
     Private Sub CalcoloSpettroDaylight()
         Dim TC1 As Single, TC2 As Single, TC3 As Single, Xd As Single, M2 As Single, S1 As Single, S2 As Single, M1 As Single
@@ -225,6 +229,7 @@ Public Class frmBlackbodyDaylight
         OffBmpIll = BMPGraphics.Spectrum200To1000(OffBmpIll, CDL, MWL, Color.White, CDLLI, Color.Green, MaxH, Color.LightGray, Color.Gray, ZEROLINE, MWL)
         OffGraphIll = PBSpectra.CreateGraphics 'initialize Graphics object.
         OffGraphIll.DrawImage(OffBmpIll, 0, 0) '<- DrawImage by displaying the Bitmap Grfx  through Grfx inizialized on PictureBox.
+        OffGraphIll.Dispose()
     End Sub
 
     Private Sub RBBGC_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBBlack.CheckedChanged, RBWhite.CheckedChanged
