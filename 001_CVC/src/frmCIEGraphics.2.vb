@@ -160,6 +160,7 @@ Partial Public Class frmCIEGraphics
         screen = PBCD.CreateGraphics()
         screen.Clear(Greyv)
         screen.DrawImage(OffBMPCD, 0, 0)
+        screen.Dispose()
 
     End Sub
 
@@ -206,6 +207,7 @@ Partial Public Class frmCIEGraphics
         screen = PBLab.CreateGraphics()
         screen.Clear(Greyv)
         screen.DrawImage(OffBMPLab, 0, 0)
+        screen.Dispose()
 
 
     End Sub
@@ -251,6 +253,7 @@ Partial Public Class frmCIEGraphics
         screen = PBLuv.CreateGraphics
         screen.Clear(Greyv)
         screen.DrawImage(OffBMPLuv, 0, 0)
+        screen.Dispose()
 
 
     End Sub
@@ -260,19 +263,23 @@ Partial Public Class frmCIEGraphics
         Dim OffScreenBMP As Bitmap
         Dim screen As Graphics
 
+        If OffBMPBarY IsNot Nothing Then OffBMPBarY.Dispose()
         OffBMPBarY = New Bitmap(PBBarY.Width, PBBarY.Height)
         OffBMPBarY = LevelBarBMP(OffBMPBarY, xyYC.Ybig, Color.Black, Color.White, Color.Green)
         screen = PBBarY.CreateGraphics
         ' The bar's picture box is cleared to black before the bitmap is copied onto it.
         screen.Clear(Color.Black)
         screen.DrawImage(OffBMPBarY, 0, 0)
+        screen.Dispose()
 
         If ShowLabLuvv Then
+            If OffBMPBarLst IsNot Nothing Then OffBMPBarLst.Dispose()
             OffBMPBarLst = New Bitmap(PBBarLst.Width, PBBarLst.Height)
             OffBMPBarLst = LevelBarBMP(OffBMPBarLst, LabstC.Lstar, Color.Black, Color.White, Color.Green)
             screen = PBBarLst.CreateGraphics
             screen.Clear(Color.Black)
             screen.DrawImage(OffBMPBarLst, 0, 0)
+            screen.Dispose()
         Else
             ' Without Lab values there is no L* to show, so the bar and its caption are hidden.
             PBBarLst.Visible = False
@@ -401,11 +408,13 @@ Partial Public Class frmCIEGraphics
 
         PBARDIN.Visible = True
 
+        If OffBMPBarD IsNot Nothing Then OffBMPBarD.Dispose()
         OffBMPBarD = New Bitmap(PBBarD.Width, PBBarD.Height)
         OffBMPBarD = DINDunkelstufeLevelBarBMP(OffBMPBarD, D, Color.Black, Color.White, Color.Blue)
         screen = PBBarD.CreateGraphics
         screen.Clear(Color.Black)
         screen.DrawImage(OffBMPBarD, 0, 0)
+        screen.Dispose()
 
         ' The radius and centre must match DrawAllCD so the DIN overlays land on the same diagram.
         radius = 260
@@ -421,6 +430,7 @@ Partial Public Class frmCIEGraphics
         screen = PBCD.CreateGraphics
         screen.Clear(Greyv)
         screen.DrawImage(OffBMPCD, 0, 0)
+        screen.Dispose()
 
     End Sub
 
@@ -454,11 +464,13 @@ Partial Public Class frmCIEGraphics
         ' CInt raises an error if the taken characters are not a number.
         value = CInt(sPn)
 
+        If OffBMPBarV IsNot Nothing Then OffBMPBarV.Dispose()
         OffBMPBarV = New Bitmap(PBBarV.Width, PBBarV.Height)
         OffBMPBarV = MunsellValueLevelBarBMP(OffBMPBarV, value, Color.Black, Color.White, Color.Blue)
         screen = PBBarV.CreateGraphics
         screen.Clear(Color.Black)
         screen.DrawImage(OffBMPBarV, 0, 0)
+        screen.Dispose()
 
     End Sub
 
