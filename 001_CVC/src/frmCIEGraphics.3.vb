@@ -24,6 +24,7 @@ Partial Public Class frmCIEGraphics
         Dim g2 As System.Drawing.Graphics = PBBarLOSA.CreateGraphics
         g2.Clear(Color.Black)
         g2.DrawImage(OffBMPBarLOSA, 0, 0)
+        g2.Dispose()
     End Sub
 
     ''' <summary>
@@ -70,14 +71,17 @@ Partial Public Class frmCIEGraphics
         Dim g As System.Drawing.Graphics = PBBarCyan.CreateGraphics
         g.Clear(Color.Black)
         g.DrawImage(OffBMPBarCyan, 0, 0)
+        g.Dispose()
 
         g = PBBarMagenta.CreateGraphics
         g.Clear(Color.Black)
         g.DrawImage(OffBMPBarMagenta, 0, 0)
+        g.Dispose()
 
         g = PBBarYellow.CreateGraphics
         g.Clear(Color.Black)
         g.DrawImage(OffBMPBarYellow, 0, 0)
+        g.Dispose()
 
     End Sub
 
