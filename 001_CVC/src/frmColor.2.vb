@@ -659,6 +659,7 @@ seguente3:
     ''' LabelGrigio_TextChanged.
     ''' </summary>
     Private Sub ScrollBarGrigio_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles ScrollBarGrigio.Scroll
+        ScrollBarGrigio.Value = e.NewValue
         LabelGrigio.Text = ScrollBarGrigio.Value
     End Sub
 
@@ -685,6 +686,7 @@ seguente3:
                 frmFundGraphicsv.InitializefrmVOSGraphics(sObs, XYZN.X, XYZN.Y, XYZN.Z, XYZC)
 
                 frmFundGraphicsv.ShowDialog()
+                frmFundGraphicsv.Dispose()
 
             Case Else
 
@@ -706,6 +708,7 @@ seguente3:
                 ' Modal, so this form waits until the diagram is closed. The RGB and whiteness
                 ' windows are modeless.
                 frmCIEGraphicsv.ShowDialog()
+                frmCIEGraphicsv.Dispose()
 
         End Select
 
