@@ -150,11 +150,11 @@ Partial Public Class frmColor
         PrintLine(1, sObs)
 
         ' Print Neutral XYZ
-        s = "NEUT," & XYZN.X & "," & XYZN.Y & "," & XYZN.Z
+        s = "NEUT," & XYZN.X.ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & XYZN.Y.ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & XYZN.Z.ToString(System.Globalization.CultureInfo.InvariantCulture)
         PrintLine(1, s)
 
         ' Print Color XYZ
-        s = "COLOR," & XYZC.X & "," & XYZC.Y & "," & XYZC.Z
+        s = "COLOR," & XYZC.X.ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & XYZC.Y.ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & XYZC.Z.ToString(System.Globalization.CultureInfo.InvariantCulture)
         PrintLine(1, s)
 
         ' Print Show Options
@@ -181,11 +181,11 @@ Partial Public Class frmColor
             If WMUNSELL Then
                 s = s & "M," & sMPatch
             ElseIf WDIN Then
-                s = s & "D," & DC & "," & TC & "," & SC
+                s = s & "D," & DC.ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & TC.ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & SC.ToString(System.Globalization.CultureInfo.InvariantCulture)
             ElseIf WOSA Then
-                s = s & "O," & LOSA & "," & gOSA & "," & jOSA
+                s = s & "O," & LOSA.ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & gOSA.ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & jOSA.ToString(System.Globalization.CultureInfo.InvariantCulture)
             ElseIf WNCS Then
-                s = s & "N," & HC & "," & swC & "," & cC
+                s = s & "N," & HC & "," & swC.ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & cC.ToString(System.Globalization.CultureInfo.InvariantCulture)
             ElseIf WOSTW Then
                 s = s & "W," & OSTWHue & "," & sOSTWPatch
             Else
