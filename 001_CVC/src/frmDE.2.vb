@@ -438,8 +438,8 @@ Partial Public Class frmDE
 
         End Select
 
-        ' This only turns labels on; for CIE '31 or an unrecognised observer their visibility is
-        ' left as it was, since ResettaPendici is not called here.
+        ' Labels are turned on for a suffixed observer; for CIE '31 or an unrecognised observer
+        ' they are hidden by ResettaPendici.
         If Pendici Then
             pendice1.Visible = True
             pendice2.Visible = True
@@ -465,6 +465,8 @@ Partial Public Class frmDE
 
             pendice31.Visible = True
             pendice32.Visible = True
+        Else
+            ResettaPendici()
         End If
     End Sub
     Public Sub VisualizzaPendici()
