@@ -12,15 +12,16 @@ Partial Public Class frmDE
         PrintLine(1, StringtoWrite)
         PrintLine(1, sObs) 'observer
 
-        StringtoWrite = "NEUT," & XYZN.X & "," & XYZN.Y & "," & XYZN.Z
+        StringtoWrite = "NEUT," & Convert.ToString(XYZN.X, Globalization.CultureInfo.InvariantCulture) & "," & Convert.ToString(XYZN.Y, Globalization.CultureInfo.InvariantCulture) & "," & Convert.ToString(XYZN.Z, Globalization.CultureInfo.InvariantCulture)
         PrintLine(1, StringtoWrite)
 
-        StringtoWrite = "COLOR," & XYZSt.X & "," & XYZSt.Y & "," & XYZSt.Z & "," & XYZBc.X & "," & XYZBc.Y & "," & XYZBc.Z
+        StringtoWrite = "COLOR," & Convert.ToString(XYZSt.X, Globalization.CultureInfo.InvariantCulture) & "," & Convert.ToString(XYZSt.Y, Globalization.CultureInfo.InvariantCulture) & "," & Convert.ToString(XYZSt.Z, Globalization.CultureInfo.InvariantCulture) & "," & _
+            Convert.ToString(XYZBc.X, Globalization.CultureInfo.InvariantCulture) & "," & Convert.ToString(XYZBc.Y, Globalization.CultureInfo.InvariantCulture) & "," & Convert.ToString(XYZBc.Z, Globalization.CultureInfo.InvariantCulture)
         PrintLine(1, StringtoWrite)
 
-        StringtoWrite = "PF," & ColorSpace.DESetting.CMCl & "," & ColorSpace.DESetting.CMCc & "," & ColorSpace.DESetting.CIE94kL & "," & _
-            ColorSpace.DESetting.CIE94kC & "," & ColorSpace.DESetting.CIE94kH & "," & ColorSpace.DESetting.CIEDE00kL & "," & _
-            ColorSpace.DESetting.CIEDE00kC & "," & ColorSpace.DESetting.CIEDE00kH
+        StringtoWrite = "PF," & Convert.ToString(ColorSpace.DESetting.CMCl, Globalization.CultureInfo.InvariantCulture) & "," & Convert.ToString(ColorSpace.DESetting.CMCc, Globalization.CultureInfo.InvariantCulture) & "," & Convert.ToString(ColorSpace.DESetting.CIE94kL, Globalization.CultureInfo.InvariantCulture) & "," & _
+            Convert.ToString(ColorSpace.DESetting.CIE94kC, Globalization.CultureInfo.InvariantCulture) & "," & Convert.ToString(ColorSpace.DESetting.CIE94kH, Globalization.CultureInfo.InvariantCulture) & "," & Convert.ToString(ColorSpace.DESetting.CIEDE00kL, Globalization.CultureInfo.InvariantCulture) & "," & _
+            Convert.ToString(ColorSpace.DESetting.CIEDE00kC, Globalization.CultureInfo.InvariantCulture) & "," & Convert.ToString(ColorSpace.DESetting.CIEDE00kH, Globalization.CultureInfo.InvariantCulture)
         PrintLine(1, StringtoWrite)
 
         FileClose(1)
