@@ -180,6 +180,7 @@ Public Class frmDaylightSimulator
     ''' </summary>
     Private Sub ButtonCalcola_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonCalcola.Click
         'provenienti da file
+        If cmbStandard.SelectedItem Is Nothing Then Exit Sub
         IniziaDaFile()
 
         ButtonShowSpectra.Enabled = True
@@ -340,6 +341,7 @@ Public Class frmDaylightSimulator
 
         frmSimulatorSpectra2001000.SetMaxGRLabel(MaxValue)
         frmSimulatorSpectra2001000.ShowDialog()
+        frmSimulatorSpectra2001000.Dispose()
 
     End Sub
 
@@ -584,6 +586,7 @@ Public Class frmDaylightSimulator
         ' The results use the raw spectra, FileISD and FileDLSim, not the interpolated ones.
         Call frmDSResults.InitializefrmDSResults(T6R, T6Std, T7betaR, T7Q, T7F, T8DT8DR, FileISD, FileDLSim)
         frmDSResults.ShowDialog()
+        frmDSResults.Dispose()
 
     End Sub
 
