@@ -164,6 +164,7 @@ Public Class frmFundGraphics
 
         ' A new bitmap is built on every draw. Each BMPGraphics call returns the bitmap to draw on
         ' next, so the call order sets the layering.
+        If OffBMPCD IsNot Nothing Then OffBMPCD.Dispose()
         OffBMPCD = New Bitmap(PBCD.Width, PBCD.Height)
         OffBMPCD = BMPGraphics.CromaticityDiagramBMP(OffBMPCD, BackPoint, sObs, Color.Black, tmpaa, Nothing, False)
         OffBMPCD = BMPGraphics.AxisCDBMP(OffBMPCD, BackPoint, Color.Black, tmpaa)
@@ -186,6 +187,7 @@ Public Class frmFundGraphics
         g = Me.PBCD.CreateGraphics
         g.Clear(Me.Greyv)
         g.DrawImage(OffBMPCD, 0, 0)
+        g.Dispose()
 
     End Sub
     Private Sub DrawAllF()
@@ -203,6 +205,7 @@ Public Class frmFundGraphics
         BackPoint.X = 50.0!
         BackPoint.Y = 370.0!
 
+        If OffBMPF IsNot Nothing Then OffBMPF.Dispose()
         OffBMPF = New Bitmap(PBF.Width, PBF.Height)
         OffBMPF = BMPGraphics.FundamentalReferenceFrameBMP(OffBMPF, BackPoint, sObs_FRF, Color.Black, tmpaa)
 
@@ -224,10 +227,12 @@ Public Class frmFundGraphics
         g = Me.PBF.CreateGraphics
         g.Clear(Me.Greyv)
         g.DrawImage(OffBMPF, 0, 0)
+        g.Dispose()
 
     End Sub
     Private Sub DrawBar()
 
+        If OffBMPBarY IsNot Nothing Then OffBMPBarY.Dispose()
         OffBMPBarY = New Bitmap(PBBarY.Width, PBBarY.Height)
 
         ' The bar is scaled by the color's Y against the fixed 0 to 100 ticks in GroupBoxLum.
@@ -237,6 +242,7 @@ Public Class frmFundGraphics
         g = Me.PBBarY.CreateGraphics
         g.Clear(Color.Black)
         g.DrawImage(OffBMPBarY, 0, 0)
+        g.Dispose()
 
     End Sub
 
@@ -523,6 +529,7 @@ Public Class frmFundGraphics
 
         ' The clone is taken at click time, so a later redraw that replaces OffBMPCD does not
         ' change what gets saved. The diagram must already have been drawn by an Initialize call.
+        If Me.tmpSBMP IsNot Nothing Then Me.tmpSBMP.Dispose()
         Me.tmpSBMP = CType(Me.OffBMPCD.Clone, Bitmap)
 
         ' The dialog result is not checked here; the file is written only in FileOk, which fires
@@ -535,6 +542,7 @@ Public Class frmFundGraphics
     Private Sub ButtonSaveF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSaveF.Click
 
         ' Both save buttons share tmpSBMP, so FileOk saves whichever diagram was cloned last.
+        If Me.tmpSBMP IsNot Nothing Then Me.tmpSBMP.Dispose()
         Me.tmpSBMP = CType(Me.OffBMPF.Clone, Bitmap)
 
         Me.SaveFileDialog1.ShowDialog()
