@@ -276,6 +276,7 @@ Public Class frmGammaEvaluation
             frmX.EnG(j) = En(j)
         Next
         frmX.ShowDialog()
+        frmX.Dispose()
 
     End Sub
 
@@ -376,6 +377,8 @@ Public Class frmGammaEvaluation
 
         ' A new bitmap is transparent, so BGC shows through wherever GammaLines leaves pixels
         ' unpainted.
+        If OffGraphMezza IsNot Nothing Then OffGraphMezza.Dispose()
+        If OffBmpMezza IsNot Nothing Then OffBmpMezza.Dispose()
         OffBmpMezza = New Bitmap(PBMezza.Width, PBMezza.Height)
         OffBmpMezza = Global.CVC.BMPGraphics.GammaLines(OffBmpMezza, Color.Black, Even)
         ' Draws straight to the screen; PBMezza_Paint redraws BGC and the bitmap when the control is
