@@ -93,10 +93,13 @@ Public Class frmGammaTest
         ' Any one patch repainting redraws the line pattern on every even-index patch, over the
         ' BackColor set by colora.
         For I As Integer = 0 To 39 Step 2
-            Dim grafica As New Bitmap(myPics(I).Width, myPics(I).Height)
-            grafica = BMPGraphics.GammaLines(grafica, Color.Black, Even)
-            Dim gr As Graphics = myPics(I).CreateGraphics()
-            gr.DrawImage(grafica, 0, 0)
+            Using tela As New Bitmap(myPics(I).Width, myPics(I).Height)
+                Using grafica As Bitmap = BMPGraphics.GammaLines(tela, Color.Black, Even)
+                    Using gr As Graphics = myPics(I).CreateGraphics()
+                        gr.DrawImage(grafica, 0, 0)
+                    End Using
+                End Using
+            End Using
         Next
     End Sub
 
@@ -144,7 +147,7 @@ Public Class frmGammaTest
     Private Sub ScrollBarGamma_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles ScrollBarGamma.Scroll
 
         For I As Integer = 0 To 3
-            gammat(I) = (ScrollBarGamma.Value + deltat(I)) / 100
+            gammat(I) = (e.NewValue + deltat(I)) / 100
         Next
         LabelGammaRosso.Text = gammat(0).ToString("#0.00")
         LabelGammaVerde.Text = gammat(1).ToString("#0.00")
