@@ -145,6 +145,7 @@ Public Class frmIlluminantSpectra
         ' Only a repeat of the immediately previous wavelength is ignored; earlier wavelengths can
         ' still be stored again.
         If x = WlPrev Then Exit Sub
+        If SpectrumIndex >= BufferSize Then Exit Sub
         Y = PBIlluminant.Height - P.Y
         Y = CInt(Y) : Y = Y / PBIlluminant.Height
         CRWSpectrum.WaveLength(SpectrumIndex) = x

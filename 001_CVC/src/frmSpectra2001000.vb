@@ -347,6 +347,7 @@ Public Class frmSpectra2001000
         ' dot has already been drawn. Only the previous click is compared, so an earlier
         ' wavelength can still repeat.
         If currwl = WlPrev Then Exit Sub
+        If SpectrumIndex >= nsdata Then Exit Sub
         ypoint = PBSpectra.Height - ZEROLINE
         currP = (ypoint - mouspointerloc.Y) * 1 / ypoint
         If CUSTOMOS = True Then
