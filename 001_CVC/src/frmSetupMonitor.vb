@@ -109,6 +109,7 @@ Public Class frmSetupMonitor
 
     Private Sub ComboMonitor_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboMonitor.SelectedIndexChanged
         If INIZIO Then
+            Salvataggio = False
             ' CaricaInfo runs last and refills every box from f.Phosphores, so it must follow the
             ' switch and the data fetch.
             Call ChangeMonitor(ComboMonitor.Text)
@@ -117,9 +118,29 @@ Public Class frmSetupMonitor
         End If
     End Sub
 
+    Private Sub txtValori_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+            txtxRCIE31.TextChanged, txtyRCIE31.TextChanged, txtxGCIE31.TextChanged, txtyGCIE31.TextChanged, _
+            txtxBCIE31.TextChanged, txtyBCIE31.TextChanged, txtxWCIE31.TextChanged, txtyWCIE31.TextChanged, _
+            txtxRCIE64.TextChanged, txtyRCIE64.TextChanged, txtxGCIE64.TextChanged, txtyGCIE64.TextChanged, _
+            txtxBCIE64.TextChanged, txtyBCIE64.TextChanged, txtxWCIE64.TextChanged, txtyWCIE64.TextChanged, _
+            txtxRCIESDO31.TextChanged, txtyRCIESDO31.TextChanged, txtxGCIESDO31.TextChanged, txtyGCIESDO31.TextChanged, _
+            txtxBCIESDO31.TextChanged, txtyBCIESDO31.TextChanged, txtxWCIESDO31.TextChanged, txtyWCIESDO31.TextChanged, _
+            txtxRCIESDO64.TextChanged, txtyRCIESDO64.TextChanged, txtxGCIESDO64.TextChanged, txtyGCIESDO64.TextChanged, _
+            txtxBCIESDO64.TextChanged, txtyBCIESDO64.TextChanged, txtxWCIESDO64.TextChanged, txtyWCIESDO64.TextChanged, _
+            txtxRVOS.TextChanged, txtyRVOS.TextChanged, txtxGVOS.TextChanged, txtyGVOS.TextChanged, _
+            txtxBVOS.TextChanged, txtyBVOS.TextChanged, txtxWVOS.TextChanged, txtyWVOS.TextChanged, _
+            txtxRSS2.TextChanged, txtyRSS2.TextChanged, txtxGSS2.TextChanged, txtyGSS2.TextChanged, _
+            txtxBSS2.TextChanged, txtyBSS2.TextChanged, txtxWSS2.TextChanged, txtyWSS2.TextChanged, _
+            txtxRSS10.TextChanged, txtyRSS10.TextChanged, txtxGSS10.TextChanged, txtyGSS10.TextChanged, _
+            txtxBSS10.TextChanged, txtyBSS10.TextChanged, txtxWSS10.TextChanged, txtyWSS10.TextChanged, _
+            txtModel.TextChanged
+        Salvataggio = False
+    End Sub
+
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         Salvataggio = True
         Call SalvaInfo()
+        MUI = f.ComboIndex
     End Sub
 
     Private Sub SalvaInfo()
@@ -165,7 +186,7 @@ Public Class frmSetupMonitor
     End Sub
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
-        ' Salvataggio is never reset, so after one save, later edits close without a prompt.
+        ' Salvataggio is cleared by any later edit or monitor switch, so those prompt again.
         If Salvataggio = False Then
             Dim MessageBoxButton As DialogResult
             MessageBoxButton = MessageBox.Show("Are you sure you want to exit without saving?", "", MessageBoxButtons.YesNo)
@@ -189,18 +210,21 @@ Public Class frmSetupMonitor
 
     Private Sub ButtonShowMatrix_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonShowMatrix.Click
         ' This local f hides the shared f inside this method.
-        Dim f As New frmShowMatrix
-        f.ShowDialog()
+        Using f As New frmShowMatrix
+            f.ShowDialog()
+        End Using
     End Sub
 
     Private Sub ButtonShowSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonShowSettings.Click
-        Dim f As New frmShowSettings
-        f.ShowDialog()
+        Using f As New frmShowSettings
+            f.ShowDialog()
+        End Using
     End Sub
 
     Private Sub ButtonShowGamut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonShowGamut.Click
-        Dim f As New frmShowGamut
-        f.ShowDialog()
+        Using f As New frmShowGamut
+            f.ShowDialog()
+        End Using
     End Sub
 
 End Class
