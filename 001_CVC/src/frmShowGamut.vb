@@ -59,6 +59,7 @@ Public Class frmShowGamut
     Private Sub DisegnaRiferimenti()
         ' This replaces the bitmap made by the caller. Each helper returns the bitmap it drew on,
         ' and the gamut fill is applied after the diagram, monitor gamut and axes.
+        If OffBMP IsNot Nothing Then OffBMP.Dispose()
         OffBMP = New Bitmap(PBGrafico.Width, PBGrafico.Height)
         VisualizzaRiferimentoxyY()
         VisualizzaRiferimentoMonitor()
@@ -66,6 +67,7 @@ Public Class frmShowGamut
         OffGraph = PBGrafico.CreateGraphics
         OffGraph.Clear(BGC)
         OffGraph.DrawImage(OffBMP, 0, 0)
+        OffGraph.Dispose()
     End Sub
 
     Private Sub ButtonVisualizza_Click(ByVal sender As System.Object, _
@@ -74,6 +76,7 @@ Public Class frmShowGamut
         ProgressBar1.Visible = True
         ProgressBar1.Value = 0  'initialize the Value property to 0.
 
+        If OffBMP IsNot Nothing Then OffBMP.Dispose()
         OffBMP = New Bitmap(PBGrafico.Width, PBGrafico.Height)
         sObs = Me.ComboBoxOsservatore.Text
         ' Only these three names are remapped; every other item is passed on unchanged as the
@@ -96,6 +99,7 @@ Public Class frmShowGamut
         OffGraph.Clear(BGC)
         ProgressBar1.Value = 70
         OffGraph.DrawImage(OffBMP, 0, 0)
+        OffGraph.Dispose()
         ' The designer sets ProgressBar1.Maximum to 80, so this is a full bar.
         ProgressBar1.Value = 80
         ProgressBar1.Visible = False
