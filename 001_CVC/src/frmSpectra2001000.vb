@@ -394,15 +394,17 @@ Public Class frmSpectra2001000
             CustSpectrum = Spectrum.SortSpectrum(CustSpectrum)
             CustLISpectrum = Spectrum.GetLagrangeInterpolation(CustSpectrum, 200, 1000)
 
-            ' The interpolated spectrum is published before the negative check, so it is set even
-            ' when negatives are found.
-            LightSource.CustomLightSourceSpectrum = CustLISpectrum
-
             'Set max label
             SetMaxGRLabel(CustLISpectrum.MaxValue)
 
             'Find negative interpolation data
             FindNeg = Utility.FindNegativeValue(CustLISpectrum.WaveLength, CustLISpectrum.Value, 360, 780)
+
+            ' The interpolated spectrum is published only for a custom light source without
+            ' negative interpolated data.
+            If CUSTOMLS = True And CUSTOMOS = False And FindNeg = False Then
+                LightSource.CustomLightSourceSpectrum = CustLISpectrum
+            End If
 
             If FindNeg = True Then
                 MessageBox.Show("Spectrum with negative interpolated data. Draw the spectrum with more points!", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
