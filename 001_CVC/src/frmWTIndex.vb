@@ -57,11 +57,14 @@ Public Class frmWTIndex
         lblTW.Text = WTIv.TintIndex
 
         ' An exact match on this observer string switches the subscripts to the 10° form. The
-        ' designer hides "F10" and labels the tint "W", and nothing here turns them back for
-        ' another observer.
+        ' designer hides "F10" and labels the tint "W", and any other observer gets those
+        ' defaults back.
         If sObs = "CIE '64" Then
             pendice1.Visible = True
             pendice2.Text = "W,10"
+        Else
+            pendice1.Visible = False
+            pendice2.Text = "W"
         End If
     End Sub
 #End Region
