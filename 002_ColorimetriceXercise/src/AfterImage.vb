@@ -40,6 +40,7 @@ Public Class AfterImage
         gr = PBAI.CreateGraphics
 
         gr.DrawImage(OffBMPAI, 0, 0)
+        gr.Dispose()
     End Sub
     Private Sub ScrollBarGrigio_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles ScrollBarGrigio.Scroll
         LabelGrigio.Text = ScrollBarGrigio.Value
