@@ -109,6 +109,7 @@ Public Class NagelTest
         OffBMPYellow = CVC.BMPGraphics.ChangeBMPBackGround(OffBMPYellow, CCYellow(255 - SBYellow.Value))
         GrY = Me.PBYellow.CreateGraphics()
         GrY.DrawImage(OffBMPYellow, 0, 0)
+        GrY.Dispose()
         lblRV.Text = CCYellow(255 - SBYellow.Value).R
         lblGV.Text = CCYellow(255 - SBYellow.Value).G
         lblBV.Text = CCYellow(255 - SBYellow.Value).B
@@ -126,6 +127,7 @@ Public Class NagelTest
         OffBMPRedGreen = CVC.BMPGraphics.ChangeBMPBackGround(OffBMPRedGreen, CCRedGreen(255 - SBRedGreen.Value))
         GrRG = Me.PBRedGreen.CreateGraphics()
         GrRG.DrawImage(OffBMPRedGreen, 0, 0)
+        GrRG.Dispose()
         lblRH.Text = CCRedGreen(255 - SBRedGreen.Value).R
         lblGH.Text = CCRedGreen(255 - SBRedGreen.Value).G
         lblBH.Text = CCRedGreen(255 - SBRedGreen.Value).B
