@@ -94,11 +94,16 @@ Public Class frm2Graph
                 g.DrawLine(DrawPenM, pt1, pt2)
             End If
             pt1 = pt2
+            CBrushM.Dispose()
+            DrawPenM.Dispose()
         Next iG
+        DrawPen.Dispose()
+        g.Dispose()
         ' This draws at once; later repaints and saves use the bitmap stored below.
         g = PBSpectrum.CreateGraphics()
         g.Clear(PBBackground)
         g.DrawImage(PBOffBmp, 0, 0)
+        g.Dispose()
 
         OffBmpSpectrum = PBOffBmp
     End Sub
@@ -133,6 +138,7 @@ Public Class frm2Graph
         g.DrawLine(DrawPen, 2 * dx, 0, 2 * dx, dy)
 
         For i = 0 To 10
+            DrawPen.Dispose()
             DrawPen = New Drawing.Pen(CIG(i), 1)
             For ly = 1 To 15
                 pt1.X = A0.X + Ax * (ly - 1)
@@ -146,9 +152,12 @@ Public Class frm2Graph
             Next
 
         Next
+        DrawPen.Dispose()
+        g.Dispose()
         g = PBLogSK.CreateGraphics()
         g.Clear(PBBackground)
         g.DrawImage(PBOffBmp, 0, 0)
+        g.Dispose()
 
         OffBmpLog = PBOffBmp
 
@@ -182,6 +191,7 @@ Public Class frm2Graph
         g.DrawLine(DrawPen, 2 * dx, 0, 2 * dx, dy)
 
         For i = 0 To 10
+            DrawPen.Dispose()
             DrawPen = New Drawing.Pen(CIG(i), 1)
             For ly = 1 To 15
                 pt1.X = Ax * (ly - 1)
@@ -194,9 +204,12 @@ Public Class frm2Graph
             Next
 
         Next
+        DrawPen.Dispose()
+        g.Dispose()
         g = PBRiflessione.CreateGraphics()
         g.Clear(PBBackground)
         g.DrawImage(PBOffBmp, 0, 0)
+        g.Dispose()
 
         OffBmpRifl = PBOffBmp
 
