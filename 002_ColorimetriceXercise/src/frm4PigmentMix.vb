@@ -211,20 +211,28 @@ Public Class frm4PigmentMix
         ' fourth covers the others when they coincide. Since all four slots start as "White a",
         ' only one dot shows at first.
         GrD.FillEllipse(aBrush, CD_LeftBottomCorner.X + PM1.CIEColorSystems.xyY.x * PBsize - 6.0!, CD_LeftBottomCorner.Y - PM1.CIEColorSystems.xyY.y * PBsize - 6.0!, 12, 12)
+        aBrush.Dispose()
         aBrush = New SolidBrush(PM2.ColorP)
         GrD.FillEllipse(aBrush, CD_LeftBottomCorner.X + PM2.CIEColorSystems.xyY.x * PBsize - 6.0!, CD_LeftBottomCorner.Y - PM2.CIEColorSystems.xyY.y * PBsize - 6.0!, 12, 12)
+        aBrush.Dispose()
         aBrush = New SolidBrush(PM3.ColorP)
         GrD.FillEllipse(aBrush, CD_LeftBottomCorner.X + PM3.CIEColorSystems.xyY.x * PBsize - 6.0!, CD_LeftBottomCorner.Y - PM3.CIEColorSystems.xyY.y * PBsize - 6.0!, 12, 12)
+        aBrush.Dispose()
         aBrush = New SolidBrush(PM4.ColorP)
         GrD.FillEllipse(aBrush, CD_LeftBottomCorner.X + PM4.CIEColorSystems.xyY.x * PBsize - 6.0!, CD_LeftBottomCorner.Y - PM4.CIEColorSystems.xyY.y * PBsize - 6.0!, 12, 12)
         '-------------------------------------------------------------------
+        aBrush.Dispose()
+        aPen.Dispose()
+        GrD.Dispose()
         GrD = PBSpectrum.CreateGraphics
         ' Drawing through CreateGraphics is lost on the next repaint. OffBmpSpectrum is kept so
         ' that PBSpectrum_Paint can redraw it.
         GrD.Clear(PBBackground)
         GrD.DrawImage(Qui, 0, 0)
+        GrD.Dispose()
         ' The kept image holds no background fill. The grey is applied only on screen, so a saved
         ' image lacks it.
+        If OffBmpSpectrum IsNot Nothing AndAlso OffBmpSpectrum IsNot Qui Then OffBmpSpectrum.Dispose()
         OffBmpSpectrum = Qui
     End Sub
 
@@ -254,6 +262,7 @@ Public Class frm4PigmentMix
         Qui.Pigm3 = lblTerzoPigmento.Text
         Qui.Pigm4 = lblQuartoPigmento.Text
         Qui.ShowDialog()
+        Qui.Dispose()
     End Sub
 
     Private Sub VSBGrey_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles VSBGrey.Scroll
@@ -267,8 +276,11 @@ Public Class frm4PigmentMix
         GrD.Clear(PBBackground)
         GrD.DrawImage(OffBmpSpectrum, 0, 0)
         '---------------------------------------------------------------
+        GrD.Dispose()
         GrD = PBSpectrum.CreateGraphics
         GrD.DrawImage(OffBMP, 0, 0)
+        GrD.Dispose()
+        OffBMP.Dispose()
     End Sub
 
     Private Sub PBSpectrum_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PBSpectrum.Paint
@@ -288,6 +300,7 @@ Public Class frm4PigmentMix
         Dim Qui As New frm4Graph
         Qui.Initializefrm4Graph(PM1, PM2, PM3, PM4)
         Qui.ShowDialog()
+        Qui.Dispose()
     End Sub
 
     Private Sub ButtonShow2Graph_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonShow2Graph.Click
@@ -297,6 +310,7 @@ Public Class frm4PigmentMix
         Dim Qui As New frm2Graph
         Qui.Initializefrm2Graph(Mix.ColorIM, Array.ConvertAll(Mix.xyzccIM, Function(c) c.xcc), Array.ConvertAll(Mix.xyzccIM, Function(c) c.ycc), Mix.ReflIM, Mix.LogFIM)
         Qui.ShowDialog()
+        Qui.Dispose()
     End Sub
 
 End Class
