@@ -86,6 +86,7 @@ Public Class frmCIELabstHAC
         Else
             gr.DrawLine(Pn, 208, 0, 208, 576)
         End If
+        Pn.Dispose()
     End Sub
     Private Sub CalcolaIlluminante()
         '----------------------------------------------------------
@@ -342,7 +343,7 @@ Public Class frmCIELabstHAC
             Dim XG As Single = RW.CIEColorSystems.XYZ.X / 100 * ScrollBarGrigio.Value
             Dim YG As Single = RW.CIEColorSystems.XYZ.Y / 100 * ScrollBarGrigio.Value
             Dim ZG As Single = RW.CIEColorSystems.XYZ.Z / 100 * ScrollBarGrigio.Value
-            Dim RGBv As CVC.ColorSpace.struct_RGB = CVC.ColorSpace.ConvertXYZToRGBMonitor("CIE '31", XG, YG, ZG, RGBFCT)
+            Dim RGBv As CVC.ColorSpace.struct_RGB = CVC.ColorSpace.ConvertXYZToRGBMonitor(ComboBoxOsservatore.Text, XG, YG, ZG, RGBFCT)
             Me.BackGroundCl = Color.FromArgb(RGBv.R, RGBv.G, RGBv.B)
             Me.BackColor = Me.BackGroundCl
         End If

@@ -549,7 +549,7 @@ Perckm:
         Y = RW.CIEColorSystems.XYZ.Y / 100 * ScrollBarGrigio.Value
         Z = RW.CIEColorSystems.XYZ.Z / 100 * ScrollBarGrigio.Value
         Dim RGB As CVC.ColorSpace.struct_RGB
-        RGB = CVC.ColorSpace.ConvertXYZToRGBMonitor("CIE '31", X, Y, Z, RGBFCT)
+        RGB = CVC.ColorSpace.ConvertXYZToRGBMonitor(ComboBoxOsservatore.Text, X, Y, Z, RGBFCT)
         BackGroundCl = Color.FromArgb(RGB.R, RGB.G, RGB.B)
         Me.BackColor = BackGroundCl
     End Sub
