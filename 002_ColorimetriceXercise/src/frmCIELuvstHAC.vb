@@ -79,12 +79,13 @@ Public Class frmCIELuvstHAC
         Dim grObj As Graphics = e.Graphics
         grObj.Clear(BackGroundCl)
 
-        Dim linePen As New Pen(Color.Black, 2)
-        If RBContatto.Checked Then
-            grObj.DrawLine(linePen, 230, 0, 230, 576)
-        Else
-            grObj.DrawLine(linePen, 228, 0, 228, 576)
-        End If
+        Using linePen As New Pen(Color.Black, 2)
+            If RBContatto.Checked Then
+                grObj.DrawLine(linePen, 230, 0, 230, 576)
+            Else
+                grObj.DrawLine(linePen, 228, 0, 228, 576)
+            End If
+        End Using
 
     End Sub
     Private Sub CalcolaIlluminante()
@@ -350,7 +351,7 @@ Public Class frmCIELuvstHAC
         IZ = RW.CIEColorSystems.XYZ.Z / 100 * ScrollBarGrigio.Value
 
 
-        xRGB = CVC.ColorSpace.ConvertXYZToRGBMonitor("CIE '31", IX, IY, IZ, RGBFCT)
+        xRGB = CVC.ColorSpace.ConvertXYZToRGBMonitor(ComboBoxOsservatore.Text, IX, IY, IZ, RGBFCT)
 
         BackGroundCl = Color.FromArgb(xRGB.R, xRGB.G, xRGB.B)
 

@@ -652,7 +652,7 @@ ripeti3:
         Dim XSpec As Single = (RW.CIEColorSystems.XYZ.X / 100) * ScrollBarGrigio.Value
         Dim YSpec As Single = (RW.CIEColorSystems.XYZ.Y / 100) * ScrollBarGrigio.Value
         Dim ZSpec As Single = (RW.CIEColorSystems.XYZ.Z / 100) * ScrollBarGrigio.Value
-        Dim RGB As CVC.ColorSpace.struct_RGB = CVC.ColorSpace.ConvertXYZToRGBMonitor("CIE '31", XSpec, YSpec, ZSpec, RGBFCT)
+        Dim RGB As CVC.ColorSpace.struct_RGB = CVC.ColorSpace.ConvertXYZToRGBMonitor(ComboBoxOsservatore.Text, XSpec, YSpec, ZSpec, RGBFCT)
         BackGroundCl = Color.FromArgb(RGB.R, RGB.G, RGB.B)
         Me.BackColor = BackGroundCl
 
