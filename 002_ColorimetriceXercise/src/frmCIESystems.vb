@@ -189,6 +189,10 @@ Public Class frmCIESystems
                 Exit Sub
             End If
         End If
+        If Not (IsNumeric(txtPv.Text) AndAlso IsNumeric(txtSv.Text) AndAlso IsNumeric(txtTv.Text)) Then
+            MessageBox.Show("Input values must be numeric!", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         ' Must run before CalculateColor, which uses RWv as the white point and RGBfct from it.
         CalculateIlluminant()
         CalculateColor()
