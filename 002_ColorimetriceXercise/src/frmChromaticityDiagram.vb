@@ -174,9 +174,12 @@ Public Class frmChromaticityDiagram
         Dim col_y As Double
         Dim lum_Y As Double
         ' The text boxes are converted with the current culture, and empty or non-numeric text
-        ' makes the conversion throw.
-        col_x = CType(txtPv.Text, Single)
-        col_y = CType(txtSv.Text, Single)
+        ' leaves the point undrawn.
+        Dim sx As Single
+        Dim sy As Single
+        If Not Single.TryParse(txtPv.Text, sx) OrElse Not Single.TryParse(txtSv.Text, sy) Then Exit Sub
+        col_x = sx
+        col_y = sy
         ' Luminance is fixed at 100, so only the typed chromaticity decides the colour of the dot.
         lum_Y = 100
         pt_xy.X = col_x
@@ -239,6 +242,7 @@ Public Class frmChromaticityDiagram
         ' rebuilt, so a repaint or a save shows the previous projection.
         Dim pDraw As Graphics = PBGrafico.CreateGraphics
         pDraw.Clear(Color.White)
+        pDraw.Dispose()
 
     End Sub
 
@@ -308,6 +312,7 @@ Public Class frmChromaticityDiagram
         ProgressBar1.Value = 70
 
         pDraw.DrawImage(OffBMP, 0, 0)
+        pDraw.Dispose()
 
         ProgressBar1.Value = 80
 
