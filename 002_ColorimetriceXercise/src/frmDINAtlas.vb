@@ -121,6 +121,7 @@ Public Class frmDINAtlas
 
         BMPAxis = New Bitmap(Me.Width, Me.Height)
         Dim g1 As Graphics = Graphics.FromImage(BMPAxis)
+        Dim BMPFirst As Bitmap = BMPAxis
 
 
         ' 16, 16 match the patch grid, and 33, 22 and 4 repeat Larghezza, Altezza and Gap. Change
@@ -128,6 +129,8 @@ Public Class frmDINAtlas
         BMPAxis = AtlasAxis(BMPAxis, 76, 506, 639, 452, 16, 16, 33, 22, 4, Color.Black, True, Offset)
 
         g1.DrawImage(BMPAxis, 0, 0)
+        g1.Dispose()
+        If BMPFirst IsNot BMPAxis Then BMPFirst.Dispose()
 
     End Sub
 
