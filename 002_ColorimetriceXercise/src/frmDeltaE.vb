@@ -405,9 +405,18 @@ Public Class frmDeltaE
         PrendiIlluminante()
 
         If FromVal Then
-            IniziaDaValore()
+            Try
+                IniziaDaValore()
+            Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
+                ButtonColoreSt.Enabled = False
+                ButtonColoreBc.Enabled = False
+                ButtonShowDE.Enabled = False
+                MessageBox.Show("Please enter valid numeric values.", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End Try
         Else
             IniziaDaFile()
+            If sOpenFilePathSt = sOpenFilePathBc Then Exit Sub
         End If
 
         ButtonColoreSt.Enabled = True
@@ -516,6 +525,7 @@ Public Class frmDeltaE
         Select Case sObs
             Case "CIE '31"
                 fff = False
+                ResettaPendici()
             Case "CIE '64"
                 fff = True
                 pendice1.Text = "10"
