@@ -86,8 +86,8 @@ Public Class frmDominantWavelength
                 OKPen = True
                 pendiceccx.Text = "SDO,10"
                 pendiceccy.Text = "SDO,10"
-                pendicenx.Text = "SDO,10"
-                pendiceny.Text = "SDO,10"
+                pendicenx.Text = "SDO,10,n"
+                pendiceny.Text = "SDO,10,n"
         End Select
 
         If OKPen = True Then
@@ -201,6 +201,7 @@ Public Class frmDominantWavelength
         Call MyDomWaveXYCalc.InitializefrmDWlGraphics(sOss, CSng(txtxN.Text), CSng(txtyN.Text), CSng(txtxC.Text), CSng(txtyC.Text))
         ' Modal, so this form waits until the plot window is closed.
         MyDomWaveXYCalc.ShowDialog()
+        MyDomWaveXYCalc.Dispose()
 
 
     End Sub
