@@ -231,20 +231,20 @@ Public Class frmFundSystems
                     lblPv.Text = "L"
                     lblSv.Text = "M"
                     lblTv.Text = "S"
+                    pendice1.Visible = True
+                    pendice2.Visible = True
+                    pendice3.Visible = True
+                    Select Case sOss
+                        Case "SS2 XYZ"
+                            pendice1.Text = ""
+                            pendice2.Text = ""
+                            pendice3.Text = ""
+                        Case "SS10 XYZ"
+                            pendice1.Text = "10"
+                            pendice2.Text = "10"
+                            pendice3.Text = "10"
+                    End Select
                 End If
-                pendice1.Visible = True
-                pendice2.Visible = True
-                pendice3.Visible = True
-                Select Case sOss
-                    Case "SS2 XYZ"
-                        pendice1.Text = ""
-                        pendice2.Text = ""
-                        pendice3.Text = ""
-                    Case "SS10 XYZ"
-                        pendice1.Text = "10"
-                        pendice2.Text = "10"
-                        pendice3.Text = "10"
-                End Select
 
             Case "lsY"
                 If (so = "VOS" Or so = "VOS XYZ") Then
@@ -300,6 +300,7 @@ Public Class frmFundSystems
                 sOss = "SS10 XYZ"
         End Select
         ChangeLabels(FromIngr, sOss)
+        ButtonOutput.Enabled = False
 
     End Sub
     Private Sub ComboBoxIlluminante_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbIlluminant.SelectedIndexChanged
@@ -325,7 +326,13 @@ Public Class frmFundSystems
         End If
         ' Order matters: the illuminant sets RWv and RGBfct, which the colour and RGB steps read.
         Call CalculateIlluminant()
-        Call CalculateColor()
+        Try
+            Call CalculateColor()
+        Catch ex As InvalidCastException
+            ButtonOutput.Enabled = False
+            MessageBox.Show("Invalid value!", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End Try
         Call CalculateRGB()
         ButtonOutput.Enabled = True
     End Sub
