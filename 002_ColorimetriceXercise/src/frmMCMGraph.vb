@@ -197,6 +197,9 @@ Public Class frmMCMGraph
         ' OffBMPCD.
         OffGraph = PBCD.CreateGraphics()
         OffGraph.DrawImage(OffBMPCD, 0, 0)
+        OffGraph.Dispose()
+        myBrush.Dispose()
+        myPen.Dispose()
     End Sub
 
     Private Sub DisegnaRGB()
@@ -242,6 +245,9 @@ Public Class frmMCMGraph
 
         OffGraph = PBRGB.CreateGraphics()
         OffGraph.DrawImage(OffBMPRGB, 0, 0)
+        OffGraph.Dispose()
+        myBrush.Dispose()
+        myPen.Dispose()
     End Sub
 
     Private Sub PBCMF_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
