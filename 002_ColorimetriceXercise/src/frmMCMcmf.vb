@@ -112,6 +112,7 @@ Public Class frmMCMcmf
         ' Rounded to 4 places for the axis label, e.g. 1.234567 shows as 1.2346.
         lblMaxcmf.Text = CStr(Math.Round(MaxCMF, 4))
         '--------------------------------------------------------------------------
+        If OffBMPCMF IsNot Nothing Then OffBMPCMF.Dispose()
         OffBMPCMF = New Bitmap(PBCMF.Width, PBCMF.Height)
         OffBMPCMF = CMFBMP(OffBMPCMF, sObs, MT, True, MWL, 130.0F, MWL)
         ' Drawing on CreateGraphics does not persist. PBCMF_Paint repaints from OffBMPCMF, so that
@@ -120,6 +121,7 @@ Public Class frmMCMcmf
         'Delete everything
         OffGraph.Clear(BGC)
         OffGraph.DrawImage(OffBMPCMF, 0, 0)
+        OffGraph.Dispose()
     End Sub
     Private Sub PBCMF_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PBCMF.Paint
         ' Paint can fire before the first DisegnaCMF has built the bitmap.
