@@ -107,6 +107,9 @@ Public Class frmNagelGraphic
         Next
 
         gr.DrawImage(OffBMPNagel, 0, 0)
+        gr.Dispose()
+        penskala.Dispose()
+        brushskalp.Dispose()
 
     End Sub
 #End Region
