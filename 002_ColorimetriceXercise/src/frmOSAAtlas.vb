@@ -180,7 +180,7 @@ Public Class frmOSAAtlas
         Next
     End Sub
     Private Sub frmOSAAtlas_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
-        Dim Asse As New Bitmap(Me.Width, Me.Height)
+        Dim Asse As Bitmap = Nothing
 
         If RBL.Checked Then
             Asse = BMPAxisL
@@ -313,11 +313,13 @@ Public Class frmOSAAtlas
         lblX.Text = "g"
         lblY.Text = "j"
 
+        If BMPAxisL IsNot Nothing Then BMPAxisL.Dispose()
         BMPAxisL = BMPAxisBase.Clone
         Dim g As Graphics = Graphics.FromImage(BMPAxisL)
 
         g.DrawLine(myPen, Xa + 7 * Tor, Ya, Xa + 7 * Tor, Ya - 20 * Tvr)
         g.DrawLine(myPen, Xa, Ya - 7 * Tvr, Xa + 20 * Tor, Ya - 7 * Tvr)
+        g.Dispose()
         lbl0x.Location = New Point(Xa - Tor, Ya - 7 * Tvr - 10)
         lbl0y.Location = New Point(Xa + 7 * Tor - 7, Ya + 10)
 
@@ -383,11 +385,13 @@ Public Class frmOSAAtlas
         lblX.Text = "g"
         lblY.Text = "L"
 
+        If BMPAxisj IsNot Nothing Then BMPAxisj.Dispose()
         BMPAxisj = BMPAxisBase.Clone
         Dim g As Graphics = Graphics.FromImage(BMPAxisj)
 
         g.DrawLine(myPen, Xa + 7 * Tor, Ya, Xa + 7 * Tor, Ya - 20 * Tvr)
         g.DrawLine(myPen, Xa, Ya - 8 * Tvr, Xa + 20 * Tor, Ya - 8 * Tvr)
+        g.Dispose()
         lbl0x.Location = New Point(Xa - Tor, Ya - 8 * Tvr - 10)
         lbl0y.Location = New Point(Xa + 7 * Tor - 7, Ya + 10)
 
@@ -453,11 +457,13 @@ Public Class frmOSAAtlas
         lblX.Text = "j"
         lblY.Text = "L"
 
+        If BMPAxisg IsNot Nothing Then BMPAxisg.Dispose()
         BMPAxisg = BMPAxisBase.Clone
         Dim g As Graphics = Graphics.FromImage(BMPAxisg)
 
         g.DrawLine(myPen, Xa + 7 * Tor, Ya, Xa + 7 * Tor, Ya - 20 * Tvr)
         g.DrawLine(myPen, Xa, Ya - 8 * Tvr, Xa + 20 * Tor, Ya - 8 * Tvr)
+        g.Dispose()
         lbl0x.Location = New Point(Xa - Tor, Ya - 8 * Tvr - 10)
         lbl0y.Location = New Point(Xa + 7 * Tor - 7, Ya + 10)
 
@@ -547,11 +553,13 @@ Public Class frmOSAAtlas
         lblX.Text = "g"
         lblY.Text = "L"
 
+        If BMPAxisjg IsNot Nothing Then BMPAxisjg.Dispose()
         BMPAxisjg = BMPAxisBase.Clone
         Dim g As Graphics = Graphics.FromImage(BMPAxisjg)
 
         g.DrawLine(myPen, Xa + 7 * Tor, Ya, Xa + 7 * Tor, Ya - 20 * Tvr)
         g.DrawLine(myPen, Xa, Ya - 8 * Tvr, Xa + 20 * Tor, Ya - 8 * Tvr)
+        g.Dispose()
         lbl0x.Location = New Point(Xa - Tor, Ya - 8 * Tvr - 10)
         lbl0y.Location = New Point(Xa + 7 * Tor - 7, Ya + 10)
 
@@ -619,11 +627,13 @@ Public Class frmOSAAtlas
         lblX.Text = "g"
         lblY.Text = "L"
 
+        If BMPAxisjgm IsNot Nothing Then BMPAxisjgm.Dispose()
         BMPAxisjgm = BMPAxisBase.Clone
         Dim g As Graphics = Graphics.FromImage(BMPAxisjgm)
 
         g.DrawLine(myPen, Xa + 7 * Tor, Ya, Xa + 7 * Tor, Ya - 20 * Tvr)
         g.DrawLine(myPen, Xa, Ya - 8 * Tvr, Xa + 20 * Tor, Ya - 8 * Tvr)
+        g.Dispose()
         lbl0x.Location = New Point(Xa - Tor, Ya - 8 * Tvr - 10)
         lbl0y.Location = New Point(Xa + 7 * Tor - 7, Ya + 10)
 
@@ -694,11 +704,13 @@ Public Class frmOSAAtlas
         lblX.Text = "g"
         lblY.Text = "j"
 
+        If BMPAxisLj IsNot Nothing Then BMPAxisLj.Dispose()
         BMPAxisLj = BMPAxisBase.Clone
         Dim g As Graphics = Graphics.FromImage(BMPAxisLj)
 
         g.DrawLine(myPen, Xa + 7 * Tor, Ya, Xa + 7 * Tor, Ya - 20 * Tvr)
         g.DrawLine(myPen, Xa, Ya - 8 * Tvr, Xa + 20 * Tor, Ya - 8 * Tvr)
+        g.Dispose()
         lbl0x.Location = New Point(Xa - Tor, Ya - 8 * Tvr - 10)
         lbl0y.Location = New Point(Xa + 7 * Tor - 7, Ya + 10)
 
@@ -772,11 +784,13 @@ Public Class frmOSAAtlas
         lblX.Text = "g"
         lblY.Text = "j"
 
+        If BMPAxisLjm IsNot Nothing Then BMPAxisLjm.Dispose()
         BMPAxisLjm = BMPAxisBase.Clone
         Dim g As Graphics = Graphics.FromImage(BMPAxisLjm)
 
         g.DrawLine(myPen, Xa + 7 * Tor, Ya, Xa + 7 * Tor, Ya - 20 * Tvr)
         g.DrawLine(myPen, Xa, Ya - 7 * Tvr, Xa + 20 * Tor, Ya - 7 * Tvr)
+        g.Dispose()
         lbl0x.Location = New Point(Xa - Tor, Ya - 7 * Tvr - 10)
         lbl0y.Location = New Point(Xa + 7 * Tor - 7, Ya + 10)
 
@@ -851,11 +865,13 @@ Public Class frmOSAAtlas
         lblX.Text = "g"
         lblY.Text = "j"
 
+        If BMPAxisLg IsNot Nothing Then BMPAxisLg.Dispose()
         BMPAxisLg = BMPAxisBase.Clone
         Dim g As Graphics = Graphics.FromImage(BMPAxisLg)
 
         g.DrawLine(myPen, Xa + 7 * Tor, Ya, Xa + 7 * Tor, Ya - 20 * Tvr)
         g.DrawLine(myPen, Xa, Ya - 7 * Tvr, Xa + 20 * Tor, Ya - 7 * Tvr)
+        g.Dispose()
         lbl0x.Location = New Point(Xa - Tor, Ya - 7 * Tvr - 10)
         lbl0y.Location = New Point(Xa + 7 * Tor - 7, Ya + 10)
 
@@ -927,11 +943,13 @@ Public Class frmOSAAtlas
         lblX.Text = "g"
         lblY.Text = "j"
 
+        If BMPAxisLgm IsNot Nothing Then BMPAxisLgm.Dispose()
         BMPAxisLgm = BMPAxisBase.Clone
         Dim g As Graphics = Graphics.FromImage(BMPAxisLgm)
 
         g.DrawLine(myPen, Xa + 7 * Tor, Ya, Xa + 7 * Tor, Ya - 20 * Tvr)
         g.DrawLine(myPen, Xa, Ya - 7 * Tvr, Xa + 20 * Tor, Ya - 7 * Tvr)
+        g.Dispose()
         lbl0x.Location = New Point(Xa - Tor, Ya - 7 * Tvr - 10)
         lbl0y.Location = New Point(Xa + 7 * Tor - 7, Ya + 10)
 
@@ -940,7 +958,7 @@ Public Class frmOSAAtlas
     Private Sub LjgScrollBar_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles LjgScrollBar.Scroll
         Dim lValue As Integer
 
-        lValue = LjgScrollBar.Value
+        lValue = e.NewValue
 
         If RBL.Checked = True Then
         End If
@@ -953,36 +971,36 @@ Public Class frmOSAAtlas
             ' negative odd values. An odd value moves up to the next even one, e.g. -7 becomes -6,
             ' because the sum and difference planes step in twos.
             If Math.Abs(lValue) Mod 2 = 1 Then
-                LjgScrollBar.Value = lValue + 1
+                e.NewValue = lValue + 1
             End If
         End If
         If RBjgm.Checked = True Then
             If Math.Abs(lValue) Mod 2 = 1 Then
-                LjgScrollBar.Value = lValue + 1
+                e.NewValue = lValue + 1
             End If
         End If
         If RBLj.Checked = True Then
             If Math.Abs(lValue) Mod 2 = 1 Then
-                LjgScrollBar.Value = lValue + 1
+                e.NewValue = lValue + 1
             End If
         End If
         If RBLjm.Checked = True Then
             If Math.Abs(lValue) Mod 2 = 1 Then
-                LjgScrollBar.Value = lValue + 1
+                e.NewValue = lValue + 1
             End If
         End If
         If RBLg.Checked = True Then
             If Math.Abs(lValue) Mod 2 = 1 Then
-                LjgScrollBar.Value = lValue + 1
+                e.NewValue = lValue + 1
             End If
         End If
         If RBLgm.Checked = True Then
             If Math.Abs(lValue) Mod 2 = 1 Then
-                LjgScrollBar.Value = lValue + 1
+                e.NewValue = lValue + 1
             End If
         End If
 
-        LabelValue.Text = LjgScrollBar.Value
+        LabelValue.Text = e.NewValue
     End Sub
 
     ''' <summary>
@@ -1187,6 +1205,7 @@ Public Class frmOSAAtlas
         Me.Refresh()
     End Sub
     Private Sub HScrollBar1_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles ScrollBarGrigio.Scroll
+        ScrollBarGrigio.Value = e.NewValue
         LabelGrigio.Text = ScrollBarGrigio.Value
     End Sub
     Private Sub LabelGrigio_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelGrigio.TextChanged
