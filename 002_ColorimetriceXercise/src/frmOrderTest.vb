@@ -200,11 +200,13 @@ Public Class frmOrderTest
         If (UserChoice(12) = -1) And (PBOut(12).Pic.Visible = False) Then
             MessageBox.Show("Choose all panels!", "", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Else
-            With New frmTestResult
-                .BGCR = Me.BGCO
-                .OrdineUtente = UserChoice
-                .ShowDialog()
-            End With
+            Using frm As New frmTestResult
+                With frm
+                    .BGCR = Me.BGCO
+                    .OrdineUtente = UserChoice
+                    .ShowDialog()
+                End With
+            End Using
         End If
 
     End Sub
