@@ -79,6 +79,7 @@ Public Class frmSPPGamut
         Dim NominalScale As Int32
 
         ' ↓↓↓ Place here the code for graphing
+        If OffBmp IsNot Nothing Then OffBmp.Dispose()
         OffBmp = New Bitmap(PictureBoxGrafico.Width, PictureBoxGrafico.Height)
         Graph = Graphics.FromImage(OffBmp)
         ' The pen takes MWL as it is now, so a colour switch needs this whole redraw.
@@ -98,6 +99,7 @@ Public Class frmSPPGamut
         OffBmp = CVC.BMPGraphics.MonitorGammutOnCDBMP(OffBmp, OrigCD, "CIE '31", MWL, NominalScale, Nothing)
 
         ' Draws the chromaticity coordinates of the inks on the DC
+        Graph.Dispose()
         Graph = Graphics.FromImage(OffBmp)
 
         Dim BrushR As New SolidBrush(Color.Red)
@@ -126,12 +128,21 @@ Public Class frmSPPGamut
         Graph.DrawLine(Pen, OrigCD.X + xB * NominalScale, OrigCD.Y - yB * NominalScale, OrigCD.X + xM * NominalScale, OrigCD.Y - yM * NominalScale)
         Graph.DrawLine(Pen, OrigCD.X + xM * NominalScale, OrigCD.Y - yM * NominalScale, OrigCD.X + xR * NominalScale, OrigCD.Y - yR * NominalScale)
         Graph.DrawLine(Pen, OrigCD.X + xY * NominalScale, OrigCD.Y - yY * NominalScale, OrigCD.X + xG * NominalScale, OrigCD.Y - yG * NominalScale)
+        Graph.Dispose()
+        Pen.Dispose()
+        BrushR.Dispose()
+        BrushG.Dispose()
+        BrushB.Dispose()
+        BrushC.Dispose()
+        BrushM.Dispose()
+        BrushY.Dispose()
 
         ' Drawing straight onto the control shows the change at once; Paint redraws from OffBmp
         ' whenever the control is invalidated.
         Graph = PictureBoxGrafico.CreateGraphics()
         Graph.Clear(BGC)
         Graph.DrawImage(OffBmp, 0, 0)
+        Graph.Dispose()
 
     End Sub
 
