@@ -145,11 +145,14 @@ Partial Public Class frmScreenPlatePrinting
         ' PREPARA BITMAP PER DISEGNO ASSI
         BMPAxis = New Bitmap(Me.Width, Me.Height)
         Dim GraphicDati As Graphics = Graphics.FromImage(BMPAxis)
+        GraphicDati.Dispose()
+        BMPAxis.Dispose()
         ' Inizializza bitmap linee assi
         BMPAxis = New Bitmap(Me.Width, Me.Height)
         GraphicDati = Graphics.FromImage(BMPAxis)
         BMPAxis = CVC.BMPGraphics.AtlasAxis(BMPAxis, 50, 490, 480, 480, 11, 11, 40, 40, 0, Color.Black, False, Offset)
         GraphicDati.DrawImage(BMPAxis, 0, 0)
+        GraphicDati.Dispose()
     End Sub
 
     Private Sub DisegnaAssi()
@@ -158,6 +161,7 @@ Partial Public Class frmScreenPlatePrinting
         ' again after every repaint.
         g = Me.CreateGraphics()
         g.DrawImage(BMPAxis, 0, 0)
+        g.Dispose()
     End Sub
 
     Private Sub ColoraPicturebox()
@@ -516,6 +520,7 @@ Partial Public Class frmScreenPlatePrinting
             frm.InitializefrmSPPGamut("User inks", CVC.ScreenPlatePrinting.UserInkSPP.UI.sObs, CVC.ScreenPlatePrinting.UserInkSPP.UI.sIll, CVC.ScreenPlatePrinting.UserInkSPP.UserInkColorSet)
         End If
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub Patch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -575,6 +580,7 @@ Partial Public Class frmScreenPlatePrinting
         Dim frm As New CVC.frmUserInks
         frm.InitializeUserInks(uitmp)
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
 
