@@ -49,6 +49,8 @@ Public Class frmTestResult
         ' done, so those early calls draw nothing.
         If INIZIO = False Then Exit Sub
         'set the buffer that will contain the graph
+        If GXY IsNot Nothing Then GXY.Dispose()
+        If OffBMP IsNot Nothing Then OffBMP.Dispose()
         OffBMP = New Bitmap(PictureBox1.Width, PictureBox1.Height)
         'setting this buffer to the drawer
         GXY = Graphics.FromImage(OffBMP)
@@ -148,6 +150,7 @@ Public Class frmTestResult
         GXY.DrawLine(MyPen, CentroXY.X + (xRed * Altezza), CentroXY.Y - (yRed * Altezza), CentroXY.X + (xGreen * Altezza), CentroXY.Y - (yGreen * Altezza))
         GXY.DrawLine(MyPen, CentroXY.X + (xGreen * Altezza), CentroXY.Y - (yGreen * Altezza), CentroXY.X + (xBlue * Altezza), CentroXY.Y - (yBlue * Altezza))
         GXY.DrawLine(MyPen, CentroXY.X + (xBlue * Altezza), CentroXY.Y - (yBlue * Altezza), CentroXY.X + (xRed * Altezza), CentroXY.Y - (yRed * Altezza))
+        MyPen.Dispose()
     End Sub
     Private Sub ColoraCerchi()
         Dim MyBrush As SolidBrush
@@ -163,6 +166,7 @@ Public Class frmTestResult
         xFine.Y = PFT.CIEColorSystems.xyY.y
         xInizio = xFine
         GXY.FillEllipse(MyBrush, CentroXY.X + (xInizio.X * Altezza) - 5, CentroXY.Y - (xInizio.Y * Altezza) - 5, 10, 10)
+        MyBrush.Dispose()
         GXY.DrawEllipse(MyPen, CentroXY.X + (xInizio.X * Altezza) - 5, CentroXY.Y - (xInizio.Y * Altezza) - 5, 10, 10)
         ' Twelve segments join the 13 caps in the user's order.
         For I = 1 To 12
@@ -171,10 +175,12 @@ Public Class frmTestResult
             xFine.X = PFT.CIEColorSystems.xyY.x
             xFine.Y = PFT.CIEColorSystems.xyY.y
             GXY.FillEllipse(MyBrush, CentroXY.X + (xFine.X * Altezza) - 5, CentroXY.Y - (xFine.Y * Altezza) - 5, 10, 10)
+            MyBrush.Dispose()
             GXY.DrawEllipse(MyPen, CentroXY.X + (xFine.X * Altezza) - 5, CentroXY.Y - (xFine.Y * Altezza) - 5, 10, 10)
             GXY.DrawLine(MyPen, CentroXY.X + (xInizio.X * Altezza), CentroXY.Y - (xInizio.Y * Altezza), CentroXY.X + (xFine.X * Altezza), CentroXY.Y - (xFine.Y * Altezza))
             xInizio = xFine
         Next
+        MyPen.Dispose()
     End Sub
     Private Sub DisegnaLineeConfusione(ByVal colore As Color, ByVal xFinale As Single, ByVal Yfinale As Single)
         Dim MyPen As Pen
@@ -190,6 +196,7 @@ Public Class frmTestResult
             yParz = (CentroXY.Y - (CCD.ycc(I) * Altezza))
             GXY.DrawLine(MyPen, xParz, yParz, xFinale, Yfinale)
         Next
+        MyPen.Dispose()
     End Sub
     Private Sub RBprotanope_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBprotanope.CheckedChanged
         TipoLinea = 1
