@@ -589,6 +589,7 @@ Public Class frmTristimulusConeActivation
       'e la luminanza massima deve essere PictureBoxIlluminante.Height
       'inizio con un semplice sfondo nero senza scala.
 
+      If OffBMPIll IsNot Nothing Then OffBMPIll.Dispose()
       OffBMPIll = New Bitmap(PictureBoxIlluminante.Width, PictureBoxIlluminante.Height)
 
       Dim Igraph As Graphics = Graphics.FromImage(OffBMPIll)
@@ -634,6 +635,7 @@ Public Class frmTristimulusConeActivation
          PointF2.X = (i - 1) * DeltaXMax
          PointF2.Y = PictureBoxIlluminante.Height - (Sorg(i) * aMaxIlll)
          coloreS = ColorePunti(D)
+         penna.Dispose()
          penna = New Pen(coloreS, WidthPenna)
          ' The first sample only seeds PointF1, since a segment needs a previous point.
          If i > 1 Then
@@ -645,9 +647,12 @@ Public Class frmTristimulusConeActivation
 
       ' Draws the finished bitmap at once. The Paint handler redraws OffBMPIll whenever the box is
       ' repainted later; under Mono the CreateGraphics drawing is lost, so each box is invalidated.
+      penna.Dispose()
+      Igraph.Dispose()
       Igraph = PictureBoxIlluminante.CreateGraphics()
       Igraph.Clear(PictureBoxIlluminante.BackColor)
       Igraph.DrawImage(OffBMPIll, 0, 0)
+      Igraph.Dispose()
       PictureBoxIlluminante.Invalidate()
 
 
@@ -667,6 +672,7 @@ Public Class frmTristimulusConeActivation
         ' Reflectance is in percent, so 100 reaches the top, at 1.6 px per percent for 160 px. For
         ' 5 R/7/8, 73.64% at 600 nm plots at y ≈ 42.
         aMaxR = PictureBoxGraficoRiflessione.Height / 100
+        If OffBMPRifl IsNot Nothing Then OffBMPRifl.Dispose()
         OffBMPRifl = New Bitmap(PictureBoxGraficoRiflessione.Width, PictureBoxGraficoRiflessione.Height)
 
       Dim Igraph As Graphics = Graphics.FromImage(OffBMPRifl)
@@ -686,17 +692,21 @@ Public Class frmTristimulusConeActivation
          PointF2.X = ((K - 1) * DeltaXMax)
          PointF2.Y = PictureBoxGraficoRiflessione.Height - (RFL(NPatch, K) * aMaxR)
          coloreS = ColorePunti(D)
+         penna.Dispose()
          penna = New Pen(coloreS, WidthPenna)
-         If K > 2 Then
+         If K > 1 Then
             Igraph.DrawLine(penna, PointF1, PointF2)
          End If
          D = D + 5
          PointF1 = PointF2
       Next
 
+      penna.Dispose()
+      Igraph.Dispose()
       Igraph = PictureBoxGraficoRiflessione.CreateGraphics()
       Igraph.Clear(PictureBoxGraficoRiflessione.BackColor)
       Igraph.DrawImage(OffBMPRifl, 0, 0)
+      Igraph.Dispose()
       PictureBoxGraficoRiflessione.Invalidate()
 
 
@@ -713,6 +723,7 @@ Public Class frmTristimulusConeActivation
       Dim coloreS As Color
       Dim penna As Pen
 
+        If OffBMPL IsNot Nothing Then OffBMPL.Dispose()
         OffBMPL = New Bitmap(PictureBoxL.Width, PictureBoxL.Height)
 
       Dim GraphL As Graphics = Graphics.FromImage(OffBMPL)
@@ -733,6 +744,7 @@ Public Class frmTristimulusConeActivation
          PointF2.X = (K - 1) * DeltaXMax
          PointF2.Y = PictureBoxL.Height - (Lcmf(K) * aMaxc)
          coloreS = ColorePunti(D)
+         penna.Dispose()
          penna = New Pen(coloreS, WidthPenna)
          If K > 1 Then
             GraphL.DrawLine(penna, PointF1, PointF2)
@@ -741,11 +753,15 @@ Public Class frmTristimulusConeActivation
          PointF1 = PointF2
       Next
 
+      penna.Dispose()
+      GraphL.Dispose()
       GraphL = PictureBoxL.CreateGraphics()
       GraphL.Clear(PictureBoxL.BackColor)
       GraphL.DrawImage(OffBMPL, 0, 0)
+      GraphL.Dispose()
       PictureBoxL.Invalidate()
 
+      If OffBMPM IsNot Nothing Then OffBMPM.Dispose()
       OffBMPM = New Bitmap(PictureBoxM.Width, PictureBoxM.Height)
 
       Dim GraphM As Graphics = Graphics.FromImage(OffBMPM)
@@ -763,6 +779,7 @@ Public Class frmTristimulusConeActivation
             PointF2.X = (K - 1) * DeltaXMax
             PointF2.Y = PictureBoxM.Height - (Mcmf(K) * aMaxc)
             coloreS = ColorePunti(D)
+            penna.Dispose()
             penna = New Pen(coloreS, WidthPenna)
             If K > 1 Then
                 GraphM.DrawLine(penna, PointF1, PointF2)
@@ -771,11 +788,15 @@ Public Class frmTristimulusConeActivation
             PointF1 = PointF2
         Next
 
+      penna.Dispose()
+      GraphM.Dispose()
       GraphM = PictureBoxM.CreateGraphics()
       GraphM.Clear(PictureBoxM.BackColor)
       GraphM.DrawImage(OffBMPM, 0, 0)
+      GraphM.Dispose()
       PictureBoxM.Invalidate()
 
+      If OffBMPS IsNot Nothing Then OffBMPS.Dispose()
       OffBMPS = New Bitmap(PictureBoxS.Width, PictureBoxS.Height)
 
       Dim GraphS As Graphics = Graphics.FromImage(OffBMPS)
@@ -793,6 +814,7 @@ Public Class frmTristimulusConeActivation
             PointF2.X = (K - 1) * DeltaXMax
             PointF2.Y = PictureBoxS.Height - (Scmf(K) * aMaxc)
             coloreS = ColorePunti(D)
+            penna.Dispose()
             penna = New Pen(coloreS, WidthPenna)
             If K > 1 Then
                 GraphS.DrawLine(penna, PointF1, PointF2)
@@ -801,9 +823,12 @@ Public Class frmTristimulusConeActivation
             PointF1 = PointF2
         Next
 
+      penna.Dispose()
+      GraphS.Dispose()
       GraphS = PictureBoxS.CreateGraphics()
       GraphS.Clear(PictureBoxS.BackColor)
       GraphS.DrawImage(OffBMPS, 0, 0)
+      GraphS.Dispose()
       PictureBoxS.Invalidate()
 
    End Sub
@@ -823,6 +848,7 @@ Public Class frmTristimulusConeActivation
       Dim penna As Pen
       Dim AL, AM, [AS] As Single
 
+      If OffBMPAttL IsNot Nothing Then OffBMPAttL.Dispose()
       OffBMPAttL = New Bitmap(PictureBoxAttivazioneL.Width, PictureBoxAttivazioneL.Height)
 
       Dim GraphL As Graphics = Graphics.FromImage(OffBMPAttL)
@@ -842,17 +868,20 @@ Public Class frmTristimulusConeActivation
          PointF2.X = (K - 1) * DeltaXMax
          ' For D75, FSorg / 1.5 gives 1.333 px per unit of activation.
          PointF2.Y = PictureBoxAttivazioneL.Height - (AL * FSorg / 1.5)
-         If K > 2 Then
+         If K > 1 Then
             GraphL.DrawLine(penna, PointF1, PointF2)
          End If
          PointF1 = PointF2
       Next
 
+      GraphL.Dispose()
       GraphL = PictureBoxAttivazioneL.CreateGraphics()
       GraphL.Clear(PictureBoxAttivazioneL.BackColor)
       GraphL.DrawImage(OffBMPAttL, 0, 0)
+      GraphL.Dispose()
       PictureBoxAttivazioneL.Invalidate()
 
+      If OffBMPAttM IsNot Nothing Then OffBMPAttM.Dispose()
       OffBMPAttM = New Bitmap(PictureBoxAttivazioneM.Width, PictureBoxAttivazioneM.Height)
 
       Dim GraphM As Graphics = Graphics.FromImage(OffBMPAttM)
@@ -869,17 +898,20 @@ Public Class frmTristimulusConeActivation
          AM = Mcmf(K) * RFL(NPatch, K) / 100 * Sorg(K)
          PointF2.X = (K - 1) * DeltaXMax
          PointF2.Y = PictureBoxAttivazioneM.Height - (AM * FSorg / 1.5)
-         If K > 2 Then
+         If K > 1 Then
             GraphM.DrawLine(penna, PointF1, PointF2)
          End If
          PointF1 = PointF2
       Next
 
+      GraphM.Dispose()
       GraphM = PictureBoxAttivazioneM.CreateGraphics()
       GraphM.Clear(PictureBoxAttivazioneM.BackColor)
       GraphM.DrawImage(OffBMPAttM, 0, 0)
+      GraphM.Dispose()
       PictureBoxAttivazioneM.Invalidate()
 
+            If OffBMPAttS IsNot Nothing Then OffBMPAttS.Dispose()
             OffBMPAttS = New Bitmap(PictureBoxAttivazioneS.Width, PictureBoxAttivazioneS.Height)
 
       Dim GraphS As Graphics = Graphics.FromImage(OffBMPAttS)
@@ -901,15 +933,17 @@ Public Class frmTristimulusConeActivation
                 ' at 445 nm, 1.7826 * 0.6414 * 127.1 ≈ 145.3, plotted at about 194 px against a
                 ' 160 px box.
                 PointF2.Y = PictureBoxAttivazioneS.Height - ([AS] * FSorg / 1.5)
-                If K > 2 Then
+                If K > 1 Then
                     GraphS.DrawLine(penna, PointF1, PointF2)
                 End If
                 PointF1 = PointF2
             Next
 
+            GraphS.Dispose()
             GraphS = PictureBoxAttivazioneS.CreateGraphics()
             GraphS.Clear(PictureBoxAttivazioneS.BackColor)
             GraphS.DrawImage(OffBMPAttS, 0, 0)
+            GraphS.Dispose()
             PictureBoxAttivazioneS.Invalidate()
 
     End Sub
