@@ -118,6 +118,10 @@ Public Class ColourWindowJobsTests
             Assert.Equal(35, CDbl(Values("lblM")), 2)
             Assert.Equal(20, CDbl(Values("lblS")), 2)
         Next
+        ' A box left empty is refused with a message, and Output is disabled.
+        SetText(frm, {"txtPv"}, {""})
+        WithModal(Sub() Click(frm, "ButtonDataEnter"), AddressOf IsMessageBox)
+        Assert.False(Find(Of Button)(frm, "ButtonOutput").Enabled)
         frm.Close()
     End Sub
 

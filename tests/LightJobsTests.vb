@@ -193,6 +193,22 @@ Public Class LightJobsTests
     End Sub
 
     <Fact>
+    Public Sub DrawnSpectrumKeepsEachClickedPointInWavelengthOrder()
+        ' Five clicks, out of order, in the 421-slot buffer of the custom-draw window. Draw keeps
+        ' the filled slots (0 to SpectrumIndex - 1), sorts them and interpolates over 360-780 nm.
+        Dim S As New DORVOVIK.Spectrum.struct_Spectrum(421)
+        Dim Clicks = {500.0F, 360.0F, 780.0F, 600.0F, 450.0F}
+        For i = 0 To 4
+            S.WaveLength(i) = Clicks(i) : S.Value(i) = 0.5F
+        Next
+        S = DORVOVIK.Spectrum.SortSpectrum(DORVOVIK.Spectrum.CompressSpectrum(S, 0, 4))
+        Assert.Equal({360.0F, 450.0F, 500.0F, 600.0F, 780.0F}, S.WaveLength)
+        Dim LI = DORVOVIK.Spectrum.GetLagrangeInterpolation(S, 360, 780)
+        Assert.Equal(421, LI.Value.Length)
+        Assert.All(LI.Value, Sub(v) Assert.Equal(0.5, v, 3))
+    End Sub
+
+    <Fact>
     Public Sub TristimulusValuesAndConeActivationOfTwoSamples()
         StartPath.Main()
         StartPath.ClickMenu("Light", "Tristimulus values and cone activation")
@@ -228,6 +244,9 @@ Public Class LightJobsTests
 
         StartPath.ClickMenu("Light", "Daylight simulator")
         Dim frm = StartPath.OpenForm(Of CVC.frmDaylightSimulator)()
+        ' Data enter before any file is added computes nothing and leaves the results disabled.
+        Find(Of Button)(frm, "ButtonCalcola").PerformClick()
+        Assert.False(Find(Of Button)(frm, "ButtonOutput").Enabled)
         Dim Results As New Dictionary(Of String, String())
         Dim Spectra As New List(Of String)
         For Each Run In {({"D65", sD65}), ({"D65", sF7}), ({"D50", sF7})}

@@ -126,7 +126,10 @@ Public Class MonitorJobsTests
                 Find(Of TextBox)(Setup, "txtxRCIE31").Text = "0.68"
                 Find(Of TextBox)(Setup, "txtyRCIE31").Text = "0.31"
                 WithModal(Sub() Find(Of Button)(Setup, "cmdSave").PerformClick(), AddressOf IsMessageBox)
-                Find(Of Button)(Setup, "cmdOK").PerformClick()
+                ' An edit after saving asks again on OK; leaving without saving drops only the edit.
+                Find(Of TextBox)(Setup, "txtyRCIE31").Text = "0.32"
+                WithModal(Sub() Find(Of Button)(Setup, "cmdOK").PerformClick(), AddressOf IsMessageBox,
+                          Sub(Box) Box.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Yes").PerformClick())
                 Application.DoEvents()
 
                 ' Reopening the program reads the active monitor back from the database.

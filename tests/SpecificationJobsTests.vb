@@ -51,6 +51,10 @@ Public Class SpecificationJobsTests
         ' The colour window's own swatches are painted by its Load.
         Assert.Equal(Swatch, Find(Of PictureBox)(C, "PictureBoxColore1").BackColor.ToArgb())
         C.Dispose()
+        ' A box left empty is refused with a message; the swatch keeps the last colour.
+        SetText(frm, {"txtPv"}, {""})
+        WithModal(Sub() Find(Of Button)(frm, "ButtonDataEnter").PerformClick(), AddressOf IsMessageBox)
+        Assert.Equal(Swatch, Find(Of PictureBox)(frm, "PBColor").BackColor.ToArgb())
         frm.Close()
     End Sub
 
@@ -137,6 +141,10 @@ Public Class SpecificationJobsTests
         D = ClickThroughDialog(Find(Of Button)(frm, "ButtonShowDE"))
         Assert.Equal({8.66, 5.671, 5.738, 5.637}, Results.Select(Function(s) Math.Round(CDbl(Num(D, s)), 3)).ToArray())
         D.Dispose()
+        ' A box left empty is refused with a message, and the output buttons are disabled.
+        SetText(frm, {"txtPv2"}, {""})
+        WithModal(Sub() Find(Of Button)(frm, "ButtonVisualizza").PerformClick(), AddressOf IsMessageBox)
+        Assert.False(Find(Of Button)(frm, "ButtonShowDE").Enabled)
         frm.Close()
     End Sub
 
