@@ -1,4 +1,0 @@
-Partial Public Class frm4MixColors
-    Inherits System.Windows.Forms.Form
-
-End Class
