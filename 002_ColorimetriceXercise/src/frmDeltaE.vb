@@ -520,14 +520,14 @@ Public Class frmDeltaE
     ''' observer name in sObs.
     ''' </summary>
     Private Sub SetPendiciCIE()
-        Dim fff As Boolean
+        Dim Pendici As Boolean
 
         Select Case sObs
             Case "CIE '31"
-                fff = False
+                Pendici = False
                 ResettaPendici()
             Case "CIE '64"
-                fff = True
+                Pendici = True
                 pendice1.Text = "10"
                 pendice2.Text = "10"
                 pendice3.Text = "10"
@@ -535,7 +535,7 @@ Public Class frmDeltaE
                 pendice5.Text = "10"
                 pendice6.Text = "10"
             Case "CIE SDO '31"
-                fff = True
+                Pendici = True
                 pendice1.Text = "SDO"
                 pendice2.Text = "SDO"
                 pendice3.Text = "SDO"
@@ -543,7 +543,7 @@ Public Class frmDeltaE
                 pendice5.Text = "SDO"
                 pendice6.Text = "SDO"
             Case "CIE SDO '64"
-                fff = True
+                Pendici = True
                 pendice1.Text = "SDO,10"
                 pendice2.Text = "SDO,10"
                 pendice3.Text = "SDO,10"
@@ -552,7 +552,7 @@ Public Class frmDeltaE
                 pendice6.Text = "SDO,10"
         End Select
 
-        If fff Then
+        If Pendici Then
             pendice1.Visible = True
             pendice2.Visible = True
             pendice3.Visible = True
@@ -563,16 +563,16 @@ Public Class frmDeltaE
     End Sub
 
     Public Sub VisualizzaPendici()
-        Dim ff As String = ""
+        Dim CIE As String = ""
         Select Case sObs
             Case "CIE '31"
-                ff = "CIE '31"
+                CIE = "CIE '31"
             Case "CIE '64"
-                ff = "CIE '64"
+                CIE = "CIE '64"
             Case "CIE SDO '31"
-                ff = "CIE SDO '31"
+                CIE = "CIE SDO '31"
             Case "CIE SDO '64"
-                ff = "CIE SDO '64"
+                CIE = "CIE SDO '64"
         End Select
 
         SetPendiciCIE()
