@@ -12,16 +12,16 @@ Partial Public Class frmDE
         PrintLine(1, StringtoWrite)
         PrintLine(1, sObs) 'observer
 
-        StringtoWrite = "NEUT," & Convert.ToString(XYZN.X, Globalization.CultureInfo.InvariantCulture) & "," & Convert.ToString(XYZN.Y, Globalization.CultureInfo.InvariantCulture) & "," & Convert.ToString(XYZN.Z, Globalization.CultureInfo.InvariantCulture)
+        StringtoWrite = "NEUT," & XYZN.X.ToString(Globalization.CultureInfo.InvariantCulture) & "," & XYZN.Y.ToString(Globalization.CultureInfo.InvariantCulture) & "," & XYZN.Z.ToString(Globalization.CultureInfo.InvariantCulture)
         PrintLine(1, StringtoWrite)
 
-        StringtoWrite = "COLOR," & Convert.ToString(XYZSt.X, Globalization.CultureInfo.InvariantCulture) & "," & Convert.ToString(XYZSt.Y, Globalization.CultureInfo.InvariantCulture) & "," & Convert.ToString(XYZSt.Z, Globalization.CultureInfo.InvariantCulture) & "," & _
-            Convert.ToString(XYZBc.X, Globalization.CultureInfo.InvariantCulture) & "," & Convert.ToString(XYZBc.Y, Globalization.CultureInfo.InvariantCulture) & "," & Convert.ToString(XYZBc.Z, Globalization.CultureInfo.InvariantCulture)
+        StringtoWrite = "COLOR," & XYZSt.X.ToString(Globalization.CultureInfo.InvariantCulture) & "," & XYZSt.Y.ToString(Globalization.CultureInfo.InvariantCulture) & "," & XYZSt.Z.ToString(Globalization.CultureInfo.InvariantCulture) & "," & _
+            XYZBc.X.ToString(Globalization.CultureInfo.InvariantCulture) & "," & XYZBc.Y.ToString(Globalization.CultureInfo.InvariantCulture) & "," & XYZBc.Z.ToString(Globalization.CultureInfo.InvariantCulture)
         PrintLine(1, StringtoWrite)
 
-        StringtoWrite = "PF," & Convert.ToString(ColorSpace.DESetting.CMCl, Globalization.CultureInfo.InvariantCulture) & "," & Convert.ToString(ColorSpace.DESetting.CMCc, Globalization.CultureInfo.InvariantCulture) & "," & Convert.ToString(ColorSpace.DESetting.CIE94kL, Globalization.CultureInfo.InvariantCulture) & "," & _
-            Convert.ToString(ColorSpace.DESetting.CIE94kC, Globalization.CultureInfo.InvariantCulture) & "," & Convert.ToString(ColorSpace.DESetting.CIE94kH, Globalization.CultureInfo.InvariantCulture) & "," & Convert.ToString(ColorSpace.DESetting.CIEDE00kL, Globalization.CultureInfo.InvariantCulture) & "," & _
-            Convert.ToString(ColorSpace.DESetting.CIEDE00kC, Globalization.CultureInfo.InvariantCulture) & "," & Convert.ToString(ColorSpace.DESetting.CIEDE00kH, Globalization.CultureInfo.InvariantCulture)
+        StringtoWrite = "PF," & ColorSpace.DESetting.CMCl.ToString(Globalization.CultureInfo.InvariantCulture) & "," & ColorSpace.DESetting.CMCc.ToString(Globalization.CultureInfo.InvariantCulture) & "," & ColorSpace.DESetting.CIE94kL.ToString(Globalization.CultureInfo.InvariantCulture) & "," & _
+            ColorSpace.DESetting.CIE94kC.ToString(Globalization.CultureInfo.InvariantCulture) & "," & ColorSpace.DESetting.CIE94kH.ToString(Globalization.CultureInfo.InvariantCulture) & "," & ColorSpace.DESetting.CIEDE00kL.ToString(Globalization.CultureInfo.InvariantCulture) & "," & _
+            ColorSpace.DESetting.CIEDE00kC.ToString(Globalization.CultureInfo.InvariantCulture) & "," & ColorSpace.DESetting.CIEDE00kH.ToString(Globalization.CultureInfo.InvariantCulture)
         PrintLine(1, StringtoWrite)
 
         FileClose(1)
