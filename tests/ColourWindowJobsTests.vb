@@ -200,6 +200,21 @@ Public Class ColourWindowJobsTests
                                      End Sub)
         Click(Col, "ButtonDiagrammi")
         Assert.True(GraphClosedByBack)
+        ' The diagram windows also take the white by name or as a reference white structure.
+        Dim Red As New ColorSpace.struct_XYZ With {.X = 41.24, .Y = 21.26, .Z = 1.93}
+        Dim W31 = ReferenceWhite.ReferenceWhite("CIE '31", "D65"), WVos = ReferenceWhite.ReferenceWhite("VOS XYZ", "D65")
+        Dim FundRef As New frmFundGraphics
+        FundRef.InitializefrmVOSGraphics("VOS XYZ", WVos.CIEColorSystems.XYZ.X, WVos.CIEColorSystems.XYZ.Y, WVos.CIEColorSystems.XYZ.Z, Red)
+        For Each ByName In {True, False}
+            Dim G As New frmCIEGraphics With {.ShowLABLUV = True}
+            If ByName Then G.InitializefrmCIEGraphics("CIE '31", "D65", Red) Else G.InitializefrmCIEGraphics("CIE '31", W31, Red)
+            Assert.Equal(LabShown, Num(G, "lblLstar"))
+            Dim F As New frmFundGraphics
+            If ByName Then F.InitializefrmVOSGraphics("VOS XYZ", "D65", Red) Else F.InitializefrmVOSGraphics("VOS XYZ", WVos, Red)
+            Assert.Equal(Find(Of Control)(FundRef, "PBCD").BackColor, Find(Of Control)(F, "PBCD").BackColor)
+            G.Dispose() : F.Dispose()
+        Next
+        FundRef.Dispose()
         Click(Col, "ButtonMRGB")
         Dim RGBw = StartPath.OpenForm(Of frmRGB)()
         Assert.True(RGBw.Visible)

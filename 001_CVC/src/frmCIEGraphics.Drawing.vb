@@ -37,6 +37,8 @@ Partial Public Class frmCIEGraphics
 
         RWv = ReferenceWhite.ReferenceWhite(sObs, sReferenceWhite)
 
+        XYZN = RWv.CIEColorSystems.XYZ
+
         XYZC = XYZColor
 
         GetAllInfo()
@@ -50,6 +52,8 @@ Partial Public Class frmCIEGraphics
         sObs = sObserver
 
         RWv = ReferenceWhite
+
+        XYZN = RWv.CIEColorSystems.XYZ
 
         XYZC = XYZColor
 

@@ -67,6 +67,7 @@ Public Class frmFundGraphics
 
         sRW = sReferenceWhite
         RWv = ReferenceWhite.ReferenceWhite(sObs, sReferenceWhite)
+        XYZN = RWv.CIEColorSystems.XYZ
         XYZC = XYZColor
 
         GetAllInfo()
@@ -78,6 +79,7 @@ Public Class frmFundGraphics
         SetObserversGraphics()
 
         RWv = ReferenceWhite
+        XYZN = RWv.CIEColorSystems.XYZ
         XYZC = XYZColor
 
         GetAllInfo()
