@@ -233,9 +233,14 @@ Public Class ColourWindowJobsTests
             Assert.Equal(Find(Of Control)(Col, s).Text, Find(Of Control)(Reopened, s).Text)
         Next
         Reopened.Close()
+        ' A truncated file fails to open; the next file still opens.
+        Dim sCut = Path.Combine(Path.GetTempPath(), "i5b-cut.cvc")
+        File.WriteAllLines(sCut, File.ReadAllLines(sFile).Take(2))
+        Assert.ThrowsAny(Of Exception)(Sub() Utility.OpenCVCFile(sCut))
+        SaveAndReopen(Col, sFile).Close()
         Click(Col, "ButtonOK")
         Assert.True(Col.IsDisposed)
-        File.Delete(sFile)
+        File.Delete(sFile) : File.Delete(sCut)
     End Sub
 
     <Fact>

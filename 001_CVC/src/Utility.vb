@@ -300,6 +300,7 @@ Public Class Utility
 
         'will open IO file...
         FileOpen(Filenumber, sOpenFilePath, OpenMode.Input, OpenAccess.Read)
+        Try
 
         Dim DEsetting As ColorSpace.struct_DESetting
         Dim ReferenceXYZ As ColorSpace.struct_XYZ
@@ -446,8 +447,10 @@ Public Class Utility
             newfrmColor.Focus()
         End If
         ' Closes the file only after all reads are done, because the forms take their values
-        ' during the reads above.
-        FileClose(Filenumber)
+        ' during the reads above; a read that fails closes it too.
+        Finally
+            FileClose(Filenumber)
+        End Try
 
 
     End Sub
