@@ -64,6 +64,13 @@ Public Class ColourWindowJobsTests
         R = DominantWavelength(0, "0.3127", "0.3290", "0.40", "0.30")
         Assert.Equal("", R("txtOD1"))
         Assert.InRange(CDbl(R("txtCOD1")), 495, 499)
+        ' An empty box is refused with a message; no plot window opens.
+        StartPath.ClickMenu("Colour specification", "Dominant wavelength and purity")
+        Dim frm = StartPath.OpenForm(Of frmDominantWavelength)()
+        SetText(frm, {"txtxC"}, {""})
+        WithModal(Sub() Click(frm, "ButtonCalcola"), AddressOf IsMessageBox)
+        Assert.Empty(Application.OpenForms.OfType(Of frmDWlGraphics))
+        frm.Close()
     End Sub
 
     <Fact>

@@ -196,8 +196,12 @@ Public Class frmDominantWavelength
 
         End Select
 
-        ' CSng reads the text with the current culture's decimal separator; non-numeric text
-        ' throws InvalidCastException before the window opens.
+        ' CSng reads the text with the current culture's decimal separator.
+        If Not (IsNumeric(txtxN.Text) AndAlso IsNumeric(txtyN.Text) AndAlso IsNumeric(txtxC.Text) AndAlso IsNumeric(txtyC.Text)) Then
+            MessageBox.Show("Input values must be numeric!", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MyDomWaveXYCalc.Dispose()
+            Exit Sub
+        End If
         Call MyDomWaveXYCalc.InitializefrmDWlGraphics(sOss, CSng(txtxN.Text), CSng(txtyN.Text), CSng(txtxC.Text), CSng(txtyC.Text))
         ' Modal, so this form waits until the plot window is closed.
         MyDomWaveXYCalc.ShowDialog()
