@@ -85,6 +85,11 @@ Public Class PlaneAtlasJobsTests
             ' The colour window's own Load wires its back arrow, which closes it.
             Find(Of Button)(c, "ButtonOK").PerformClick()
             Assert.True(c.IsDisposed)
+            ' The bar moved without Show: the patch still drawn is hue 8's ge.
+            Scroll(Find(Of ScrollBar)(frm, "ScrollBarOSTW"), 3)
+            c = ClickPatch(ge)
+            Assert.Equal("8", Find(Of Control)(c, "lblHue").Text)
+            Assert.Equal(27.1689, Num(c, "lblYBig"), 3)
         Finally
             CloseAll(Of CVC.frmColor)()
             frm.Close()

@@ -15,6 +15,7 @@ Public Class frmOstwaldAtlas
     Private BMPAxis As Bitmap
     Private BGGrigio As Color
     Private px, py As Single
+    Private LValueOSTW As Integer 'hue drawn by the last OSTW
 
     ''' <summary>
     ''' Array elements are value types, but Pic is a reference. Writing OP(i, j).Pic.BackColor
@@ -360,6 +361,7 @@ Public Class frmOstwaldAtlas
         Dim OP_Patch As CVC.Ostwald.struct_OstwaldPatch
         Dim c, C1 As Integer
         Dim LValue As Integer = ScrollBarOSTW.Value
+        LValueOSTW = LValue
         Dim LValueCompl As Integer
         ' Complementary hue is 12 steps away on the 1 to 24 circle. For example, 5 gives 17, 20
         ' gives 8 and 12 gives 24, so the result always stays in 1 to 24. The same rule is
@@ -642,9 +644,9 @@ Public Class frmOstwaldAtlas
     Private Sub ShowPatch(ByVal i As Integer, ByVal j As Integer, _
                             ByVal complp As Boolean)
 
-        ' The hue number comes from the scroll bar at click time, not from the hue last drawn by
-        ' OSTW. Moving the bar without pressing Show changes the number the detail window shows.
-        Dim LValue As Integer = ScrollBarOSTW.Value
+        ' The hue number is the one last drawn by OSTW, so moving the bar without pressing Show
+        ' does not change the number the detail window shows.
+        Dim LValue As Integer = LValueOSTW
         Dim LValueCompl As Integer
         If LValue > 12 Then
             LValueCompl = LValue - 12
