@@ -197,13 +197,17 @@ Public Class frmLandoltC
 
         'OPERAZIONI PER IL DOUBLE BUFFERING
         '-INIZIALIZZA LA VARIABILE BITMAP CON LE DIMENSIONI DEL CONTROLLO (PICKBOXNOME.WIDTH/HEIGHT)
+        If OffBMP IsNot Nothing Then OffBMP.Dispose()
         OffBMP = New Bitmap(PBCL.Width, PBCL.Height)
+        Dim BlankBMP As Bitmap = OffBMP
         ' OffBMP is replaced by the result. Paint and the save both use this last drawn bitmap.
         OffBMP = CVC.BMPGraphics.LandoltC(OffBMP, coloreSuperiore, coloreInferiore, coloreC)
+        BlankBMP.Dispose()
         'Crea l'oggetot graphics sulla PBCL
         OffGraph = PBCL.CreateGraphics
         'Disegna il bmp sulla PBCL senza dover per forza attendere il Paint_Event
         OffGraph.DrawImage(OffBMP, 0, 0)
+        OffGraph.Dispose()
     End Sub
 
     Private Sub PBCL_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PBCL.Paint
