@@ -159,12 +159,34 @@ Public Class LightJobsTests
         Dim sBb = WriteSpectrum("BB700.txt", Wl, Bb.Select(Function(v) v / Mx * 100).ToArray(), Enumerable.Range(380, 401))
         Dim sBbh = WriteSpectrum("BB40000.txt", Wl, Bbh.Select(Function(v) v / Mxh * 100).ToArray(), Enumerable.Range(380, 401))
 
+        Dim sBad = IO.Path.Combine(Dir, "bad.txt")
+        IO.File.WriteAllLines(sBad, {"5", "380 , 1", "390 , 2"})
+
         StartPath.ClickMenu("Light", "Colour rendering index")
         Dim frm = StartPath.OpenForm(Of frmColorRenderingIndex)()
         Dim Cmb = Find(Of ComboBox)(frm, "cmbIlluminant")
+        Dim Calc As Action = Sub() Find(Of Button)(frm, "ButtonCalcola").PerformClick()
+        ' Handplot with nothing drawn, a truncated illuminant file and a truncated tile file are
+        ' each refused with a message.
+        Cmb.SelectedItem = "Handplot"
+        WithModal(Calc, AddressOf IsMessageBox)
+        Assert.False(Find(Of Button)(frm, "ButtonAvanti").Enabled)
+        AnswerFileDialog(sBad)
+        Cmb.SelectedItem = "From File ..."
+        WithModal(Calc, AddressOf IsMessageBox)
+        Cmb.SelectedItem = "D65"
+        Find(Of RadioButton)(frm, "RBReflectedLight").Checked = True
+        AnswerFileDialog(sBad)
+        Find(Of ComboBox)(frm, "ComboBoxSWTile").SelectedItem = "From File ..."
+        WithModal(Calc, AddressOf IsMessageBox)
+        Find(Of RadioButton)(frm, "RBDirectLight").Checked = True
+
+        Dim NoMessage = WhenShown(AddressOf IsMessageBox)
         AnswerFileDialog(sF7)
         Cmb.SelectedItem = "From File ..."
-        Find(Of Button)(frm, "ButtonCalcola").PerformClick()
+        Calc()
+        Assert.True(NoMessage.Enabled, "the file after a truncated one was refused")
+        NoMessage.Dispose()
         Assert.InRange(Tc(frm), 6490, 6510)
         Assert.Equal("90", Ra8(frm))
 
@@ -176,6 +198,18 @@ Public Class LightJobsTests
         Assert.Equal("ColorChecker White 9.5", Find(Of ComboBox)(frm, "ComboBoxSWTile").Text)
         Assert.InRange(Tc(frm), 4235, 4255)
         Assert.Equal("64", Ra8(frm))
+        ' A tile file that starts below 360 nm is divided wavelength by wavelength: the linear
+        ' tile w - 330 read from 340 nm gives what it gives read from 360 nm.
+        Dim TcRa As New List(Of String)
+        For Each iStart In {360, 340}
+            Dim Wt = Enumerable.Range(0, (780 - iStart) \ 5 + 1).Select(Function(i) CSng(iStart + 5 * i)).ToArray()
+            AnswerFileDialog(WriteSpectrum("tile" & iStart & ".txt", Wt, Wt.Select(Function(w) w - 330).ToArray(), Wt.Select(Function(w) CInt(w))))
+            Find(Of ComboBox)(frm, "ComboBoxSWTile").SelectedIndex = 0
+            Find(Of ComboBox)(frm, "ComboBoxSWTile").SelectedItem = "From File ..."
+            Calc()
+            TcRa.Add(Tc(frm) & " " & Ra8(frm))
+        Next
+        Assert.Equal(TcRa(0), TcRa(1))
 
         Find(Of RadioButton)(frm, "RBDirectLight").Checked = True
         AnswerFileDialog(sBb)

@@ -231,9 +231,10 @@ Public Class frmColorRenderingIndex
         Next
     End Sub
 
-    Private Sub CalcolaIllTestFromFile()
+    Private Function CalcolaIllTestFromFile() As Boolean
 
         PrendiValoriFile()
+        If WlSorg Is Nothing Then Return False
 
         Dim InterpTestFS As struct_Spectrum
         'LetaggiaSpettro
@@ -251,8 +252,9 @@ Public Class frmColorRenderingIndex
         InterpTest.WaveLength = Interp360a780.WaveLength
         InterpTest.Value = Interp360a780.Value
         InterpTest.MaxValue = Interp360a780.MaxValue
+        Return True
 
-    End Sub
+    End Function
 
     Private Sub PrendiValoriFile()
         Dim a As Integer
@@ -283,6 +285,8 @@ Public Class frmColorRenderingIndex
 
 errorhandler:
         MessageBox.Show("Error Reading File")
+        FileClose(1)
+        WlSorg = Nothing
 
     End Sub
 
@@ -295,7 +299,7 @@ errorhandler:
         Next
     End Sub
 
-    Private Sub CalcolaIllTest()
+    Private Function CalcolaIllTest() As Boolean
 
         'prendi lo spettro dell'illuminante
         Dim srt As struct_Spectrum
@@ -303,10 +307,10 @@ errorhandler:
 
         Select Case cmbIlluminant.Text
             Case "Handplot"
-                If IsNothing(frmG) Then
+                If IsNothing(frmG) OrElse IsNothing(frmG.CustomReferenceWhiteSpectrum.WaveLength) Then
                     MessageBox.Show("Handplot illuminant not defined!", "", _
                     MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    Exit Sub
+                    Return False
                 End If
 
         End Select
@@ -324,8 +328,9 @@ errorhandler:
         InterpTest.WaveLength = srt.WaveLength
         InterpTest.Value = srt.Value
         InterpTest.MaxValue = srt.MaxValue
+        Return True
 
-    End Sub
+    End Function
     Private Sub CalcolaCromIllTest()
 
         Dim X, Y, Z As Single
@@ -870,6 +875,7 @@ errorhandler:
 errorhandler:
         MessageBox.Show("Error Reading File")
         FileClose(2)
+        WlSWT = Nothing
     End Sub
 
     Private Sub Tavoletta(ByVal sOss As String, ByVal sIll As String, _
@@ -880,6 +886,7 @@ errorhandler:
             ' calcola interpolazione della tavoletta e dell' illuminante tra 360 e 780
             If sSourceSWTile = "SWTILEConFile" Then
                 PrendiValoriFileSWT()
+                If WlSWT Is Nothing Then Exit Sub
             Else
                 CalcolaSWTile(sOss, sIll, sSWTile)
             End If
@@ -888,9 +895,8 @@ errorhandler:
 
             ' dividi i vettori e crea nuove pendici 
             Dim i As Integer
-            ' Each test sample is divided by the tile reflectance at the same index. This relies
-            ' on InterpSWT starting at the same wavelength as InterpTest. A zero reflectance gives
-            ' an infinite Single.
+            ' Each test sample is divided by the tile reflectance at the same index; both run
+            ' from 360 to 780 nm. A zero reflectance gives an infinite Single.
             For i = 0 To InterpTest.WaveLength.Length - 1
                 InterpTestTOT.WaveLength(i) = InterpTest.WaveLength(i)
                 InterpTestTOT.Value(i) = InterpTest.Value(i) / InterpSWT.Value(i)
@@ -941,6 +947,7 @@ errorhandler:
         wlE = If(WlSWT(WlSWT.Length - 1) > 780, CInt(WlSWT(WlSWT.Length - 1)), 780)
 
         InterpSWT = GetLagrangeInterpolation(WlSWT, SWT, wlI, wlE)
+        InterpSWT = SubsampleSpectrum(InterpSWT, 360, 780)
 
         WlSWTLI = ConvertFSingleToInteger(InterpSWT.WaveLength)
         SWTLI = InterpSWT.Value
@@ -1005,13 +1012,16 @@ errorhandler:
         Rap = 0
         CRI = 0
 
+        Dim IllOK As Boolean
         If FromFile = True Then
-            CalcolaIllTestFromFile()
+            IllOK = CalcolaIllTestFromFile()
         Else
-            CalcolaIllTest()
+            IllOK = CalcolaIllTest()
         End If
+        If Not IllOK Then ProgressBar1.Visible = False : ButtonAvanti.Enabled = False : Exit Sub
         ' The tile data is always requested for "EE", whatever cmbIlluminant shows.
         Tavoletta(sOss, "EE", ComboBoxSWTile.Text)
+        If UseSWTile AndAlso WlSWT Is Nothing Then ProgressBar1.Visible = False : ButtonAvanti.Enabled = False : Exit Sub
         CalcolaCromIllTest()
         ProgressBar1.Value = 10
         ProgressBar1.Value = 20
@@ -1077,7 +1087,8 @@ errorhandler:
 
         ProgressBar1.Value = 200
 
-        ' frmG is replaced after every calculation, so ButtonShowIllSpectra always finds a form.
+        ' frmG is replaced after every completed calculation, so ButtonShowIllSpectra always finds
+        ' a form.
         frmG = New frmIlluminantSpectra()
 
         ProgressBar1.Visible = False
