@@ -158,8 +158,20 @@ Public Class SpecificationJobsTests
         ' batch 32.9510, 42.1635, 60.0446 -> 70.984, -23.681, -14.038.
         StartPath.ClickMenu("Colour specification", "CIE colour specification from spectra")
         Dim frm = StartPath.OpenForm(Of frmColorSpecification)()
+        ' A truncated tile file, then a truncated reflectance file, are refused with a message.
+        Dim sBad = IO.Path.Combine(IO.Path.GetTempPath(), "SpecificationJobsTests_bad.txt")
+        IO.File.WriteAllLines(sBad, {"5", "380 , 1", "390 , 2"})
+        Find(Of RadioButton)(frm, "RBReflectedLight").Checked = True
+        AnswerFileDialog(sBad)
+        Find(Of ComboBox)(frm, "ComboBoxSWTile").SelectedItem = "From File ..."
+        WithModal(Sub() Find(Of Button)(frm, "ButtonVisualizza").PerformClick(), AddressOf IsMessageBox)
         Find(Of RadioButton)(frm, "RBCorpoOpaco").Checked = True
         Dim Cmb = Find(Of ComboBox)(frm, "ComboBoxCorpoOpaco")
+        AnswerFileDialog(sBad)
+        Cmb.SelectedItem = "From File ..."
+        WithModal(Sub() Find(Of Button)(frm, "ButtonVisualizza").PerformClick(), AddressOf IsMessageBox)
+        Assert.False(Find(Of Button)(frm, "ButtonOutput").Enabled)
+        Cmb.SelectedIndex = 0
         AnswerFileDialog(sStandard)
         Cmb.SelectedItem = "From File ..."
         Find(Of Button)(frm, "ButtonVisualizza").PerformClick()
@@ -181,7 +193,7 @@ Public Class SpecificationJobsTests
         Assert.Equal({31.85, 23.49, 21.75, 18.98}, {"lblCIE76", "lblCMC", "lblCIE94", "lblCIEDE00"}.Select(Function(s) Math.Round(CDbl(Num(D, s)), 2)).ToArray())
         D.Dispose()
         frmD.Close()
-        IO.File.Delete(sStandard) : IO.File.Delete(sBatch)
+        IO.File.Delete(sStandard) : IO.File.Delete(sBatch) : IO.File.Delete(sBad)
     End Sub
 
     <Fact>

@@ -191,6 +191,7 @@ Public Class frmColorSpecification
         ' The tile is evaluated under the equal-energy illuminant "EE". Tavoletta leaves InterpTot
         ' equal to InterpSorg unless the reflected-light option is on.
         Tavoletta(sIll, ComboBoxSWTile.Text)
+        If InterpTot.Value Is Nothing Then Return
 
         ' An equal-energy weighting of 1 at all 421 wavelengths, so the light source is integrated
         ' against the CMFs alone.
@@ -239,11 +240,13 @@ Public Class frmColorSpecification
 
     Private Sub PartenzaDaSorgenteLuceConFile()
         PrendiValoriFile()
+        If WlSorg Is Nothing Then Return
         CalcolaLagrangeInterpolation()
 
         Dim sIll As String = "EE"
 
         Tavoletta(sIll, ComboBoxSWTile.Text)
+        If InterpTot.Value Is Nothing Then Return
 
         ReDim SpectrIll(420)
         Dim j As Integer
@@ -267,6 +270,7 @@ Public Class frmColorSpecification
         End If
 
         PrendiValoriFile()
+        If WlSorg Is Nothing Then Return
         CalcolaLagrangeInterpolation()
 
         InterpTot = InterpSorg
@@ -302,6 +306,7 @@ Public Class frmColorSpecification
         If UseSWTile = True Then
             ' The tile comes from the chosen text file or from the built-in list.
             If sSourceSWTile = "SWTILEConFile" Then PrendiValoriFileSWT() Else CalcolaSWTile(sIll, sSWTile)
+            If WlSWT Is Nothing Then Return
 
             CalcolaLagrangeInterpolationSWT()
 
@@ -675,6 +680,7 @@ Public Class frmColorSpecification
 ErrorHandler:
         MessageBox.Show("Error Reading File")
         FileClose(1)
+        WlSorg = Nothing
         Exit Sub
 
     End Sub
@@ -749,6 +755,7 @@ ErrorHandler:
 ErrorHandler:
         MessageBox.Show("Error Reading File")
         FileClose(2)
+        WlSWT = Nothing
         Exit Sub
 
     End Sub
