@@ -878,15 +878,15 @@ errorhandler:
         WlSWT = Nothing
     End Sub
 
-    Private Sub Tavoletta(ByVal sOss As String, ByVal sIll As String, _
-                ByVal sSWTile As String)
+    Private Function Tavoletta(ByVal sOss As String, ByVal sIll As String, _
+                ByVal sSWTile As String) As Boolean
 
         If UseSWTile = True Then
 
             ' calcola interpolazione della tavoletta e dell' illuminante tra 360 e 780
             If sSourceSWTile = "SWTILEConFile" Then
                 PrendiValoriFileSWT()
-                If WlSWT Is Nothing Then Exit Sub
+                If WlSWT Is Nothing Then Return False
             Else
                 CalcolaSWTile(sOss, sIll, sSWTile)
             End If
@@ -906,8 +906,9 @@ errorhandler:
         Else
             InterpTestTOT = InterpTest
         End If
+        Return True
 
-    End Sub
+    End Function
     Private Sub CalcolaSWTile(ByVal sOss As String, ByVal sIll As String, _
                     ByVal sSWTile As String)
         Dim i As Integer
@@ -1018,10 +1019,9 @@ errorhandler:
         Else
             IllOK = CalcolaIllTest()
         End If
-        If Not IllOK Then ProgressBar1.Visible = False : ButtonAvanti.Enabled = False : Exit Sub
         ' The tile data is always requested for "EE", whatever cmbIlluminant shows.
-        Tavoletta(sOss, "EE", ComboBoxSWTile.Text)
-        If UseSWTile AndAlso WlSWT Is Nothing Then ProgressBar1.Visible = False : ButtonAvanti.Enabled = False : Exit Sub
+        If IllOK Then IllOK = Tavoletta(sOss, "EE", ComboBoxSWTile.Text)
+        If Not IllOK Then ProgressBar1.Visible = False : ButtonAvanti.Enabled = False : Exit Sub
         CalcolaCromIllTest()
         ProgressBar1.Value = 10
         ProgressBar1.Value = 20
