@@ -169,6 +169,10 @@ Public Class frmDominantWavelength
 
     'comando computa
     Private Sub ButtonCalcola_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCalcola.Click
+        If Not (IsNumeric(txtxN.Text) AndAlso IsNumeric(txtyN.Text) AndAlso IsNumeric(txtxC.Text) AndAlso IsNumeric(txtyC.Text)) Then
+            MessageBox.Show("Input values must be numeric!", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         Dim MyDomWaveXYCalc As New CVC.frmDWlGraphics
         ' Read again so the value passed on is the current selection, not one already used for
         ' relabelling.
@@ -197,11 +201,6 @@ Public Class frmDominantWavelength
         End Select
 
         ' CSng reads the text with the current culture's decimal separator.
-        If Not (IsNumeric(txtxN.Text) AndAlso IsNumeric(txtyN.Text) AndAlso IsNumeric(txtxC.Text) AndAlso IsNumeric(txtyC.Text)) Then
-            MessageBox.Show("Input values must be numeric!", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            MyDomWaveXYCalc.Dispose()
-            Exit Sub
-        End If
         Call MyDomWaveXYCalc.InitializefrmDWlGraphics(sOss, CSng(txtxN.Text), CSng(txtyN.Text), CSng(txtxC.Text), CSng(txtyC.Text))
         ' Modal, so this form waits until the plot window is closed.
         MyDomWaveXYCalc.ShowDialog()
